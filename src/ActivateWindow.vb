@@ -1,0 +1,10 @@
+Public Class ActivateWindow
+    Private Sub Activate_OpenSite_Label_Click(sender As Object, e As EventArgs) Handles Activate_OpenSite_Label.Click
+        ' Handing the URL to explorer.exe opens it in the user's default browser.
+        Process.Start("explorer.exe", "https://vendor.example/downloads/easy-gamer-utility-pro/")
+    End Sub
+
+    Private Sub Activate_Contact_Us_Label_Click(sender As Object, e As EventArgs) Handles Activate_Contact_Us_Label.Click
+        Process.Start("explorer.exe", "https://vendor.example/contact-us/")
+    End Sub
+End Class

@@ -1,0 +1,56 @@
+Partial Class Form1
+	Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Main_TabControl As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Amd_Clean_Button As System.Windows.Forms.Button
+    Friend WithEvents Nvidia_Clean_Button As System.Windows.Forms.Button
+    Friend WithEvents Battlenet_Clean_Button As System.Windows.Forms.Button
+    Friend WithEvents EA_Clean_Button As System.Windows.Forms.Button
+    Friend WithEvents Ubisoft_Clean_Button As System.Windows.Forms.Button
+    Friend WithEvents Epic_Clean_Button As System.Windows.Forms.Button
+    Friend WithEvents Steam_Clean_Button As System.Windows.Forms.Button
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Amd_Open_Folder_Label As System.Windows.Forms.Label
+    Friend WithEvents Nvidia_Open_Folder_Label As System.Windows.Forms.Label
+    Friend WithEvents Battlenet_Open_Folder_Label As System.Windows.Forms.Label
+    Friend WithEvents EA_Open_Folder_Label As System.Windows.Forms.Label
+    Friend WithEvents Ubisoft_Open_Folder_Label As System.Windows.Forms.Label
+    Friend WithEvents Epic_Open_Folder_Label As System.Windows.Forms.Label
+    Friend WithEvents Steam_Open_Folder_Label As System.Windows.Forms.Label
+    Friend WithEvents Check_For_Updates_Label As System.Windows.Forms.Label
+    Friend WithEvents Info_Textbox As System.Windows.Forms.TextBox
+    Friend WithEvents Info_Textbox_Label As System.Windows.Forms.Label
+    Friend WithEvents Helpful_Links_ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents SteamID_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Config_Button As System.Windows.Forms.Button
+    Friend WithEvents Save_Data_Button As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Game_ListBox As System.Windows.Forms.ListBox
+    Friend WithEvents Steam_ID3_Help_Label As System.Windows.Forms.Label
+    Friend WithEvents Intel_Open_Folder_Label As System.Windows.Forms.Label
+    Friend WithEvents Intel_Clean_Button As System.Windows.Forms.Button
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents AMD_Driver_Clean_Button As System.Windows.Forms.Button
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Nvidia_Driver_Open_Folder_Label As System.Windows.Forms.Label
+    Friend WithEvents Nvidia_Driver_Clean_Button As System.Windows.Forms.Button
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents AMD_Driver_Open_Folder_Label As System.Windows.Forms.Label
+    Friend WithEvents egu_version As System.Windows.Forms.Label
+    Friend WithEvents Mods_Button As System.Windows.Forms.Button
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents Internet_Connection_Label As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents Server_Status_Button As Button
+    Friend WithEvents Label21 As Label
+End Class

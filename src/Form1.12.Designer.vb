@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Remove_Network_Adapter_CheckBox As CheckBox
+    Friend WithEvents Label70 As Label
+    Friend WithEvents Settings_Saved_Label2 As Label
+    Friend WithEvents Label71 As Label
+    Friend WithEvents Game_Fixer_Fortnite_Label As Label
+    Friend WithEvents Game_Fixer_Fortnite_Button As Button
+    Friend WithEvents Label72 As Label
+    Friend WithEvents Game_Fixer_Warzone_Label As Label
+    Friend WithEvents Game_Fixer_Warzone_Button As Button
+    Friend WithEvents Timer_Task As Timer
+    Friend WithEvents Game_Fixer_Upgrade_PRO_Label As Label
+    Friend WithEvents Label74 As Label
+    Friend WithEvents Game_Fixer_Roblox_App_Label As Label
+    Friend WithEvents Game_Fixer_Roblox_App_Button As Button
+    Friend WithEvents Label79 As Label
+    Friend WithEvents Game_Fixer_Locate_Browse_Button As Button
+    Friend WithEvents Label78 As Label
+    Friend WithEvents Label77 As Label
+    Friend WithEvents Game_Fixer_Launcher_Client_ComboBox As ComboBox
+    Friend WithEvents Game_Fixer_Locate_Game_TextBox As TextBox
+    Friend WithEvents Game_Fixer_Attempt_Fix_All_Games_Button As Button
+    Friend WithEvents Game_Fixer_All_Games_Label As Label
+    Friend WithEvents DirectX_Open_Folder_Label As Label
+    Friend WithEvents DirectX_Clean_Button As Button
+    Friend WithEvents Label80 As Label
+    Friend WithEvents GPU_Tab_Graphics_Name_Label As Label
+    Friend WithEvents LinkLabel1 As LinkLabel
+    Friend WithEvents TabPage8 As TabPage
+    Friend WithEvents Tab_Control_Tweaks_Label As Label
+    Friend WithEvents Tweaks_Apply_Button As Button
+    Friend WithEvents Tweaks_Ultimate_Power_Plan_CheckBox As CheckBox
+    Friend WithEvents Tweaks_Create_Restore_Point_Button As Button
+    Friend WithEvents Tweaks_Xbox_Game_Bar_CheckBox As CheckBox
+    Friend WithEvents Tweaks_MPO_CheckBox As CheckBox
+    Friend WithEvents Label85 As Label
+    Friend WithEvents Label81 As Label
+    Friend WithEvents Label86 As Label
+    Friend WithEvents Tweaks_Upgrade_PRO_Label As Label
+    Friend WithEvents Game_Fixer_Attempt_Deep_Fix_All_Games_Button As Button
+    Friend WithEvents Label87 As Label
+    Friend WithEvents GPU_Tab_Graphics_Guides_Links_LinkLabel1 As LinkLabel
+    Friend WithEvents GPU_Tab_Graphics_Guides_Links_LinkLabel3 As LinkLabel
+    Friend WithEvents GPU_Tab_Graphics_Guides_Links_LinkLabel2 As LinkLabel
+    Friend WithEvents Label88 As Label
+    Friend WithEvents Settings_Auto_Update_CheckBox As CheckBox
+    Friend WithEvents EGU_User_Plan_Label As Label
+    Friend WithEvents Settings_Membership_Faq_Button As Button
+    Friend WithEvents Tweaks_AVX_CheckBox As CheckBox
+    Friend WithEvents Tweaks_Run_As_Admin_Label As Label
+    Friend WithEvents Settings_Give_Feedback_Label As Label
+    Friend WithEvents Settings_Clear_Cache_Windows_Startup_CheckBox As CheckBox
+    Friend WithEvents Label89 As Label
+End Class

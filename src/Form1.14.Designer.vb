@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Analyze_Clean_Software_Button As Button
+    Friend WithEvents Clean_Tab_TabControl_Apps_Label As Label
+    Friend WithEvents Game_Fixer_Tab_TabControl_Emulators_Label As Label
+    Friend WithEvents TabPage20 As TabPage
+    Friend WithEvents Emulator_Fixer_BlueStacksX_Button As Button
+    Friend WithEvents Emulator_Fixer_BlueStacksX_Label As Label
+    Friend WithEvents Label28 As Label
+    Friend WithEvents Emulator_Fixer_GameLoop_Button As Button
+    Friend WithEvents Emulator_Fixer_GameLoop_Label As Label
+    Friend WithEvents Label35 As Label
+    Friend WithEvents Label46 As Label
+    Friend WithEvents Emulator_Fixer_Backup_Folder_Button As Button
+    Friend WithEvents Emulator_Fixer_NoxPlayer_Button As Button
+    Friend WithEvents Emulator_Fixer_NoxPlayer_Label As Label
+    Friend WithEvents Label43 As Label
+    Friend WithEvents Game_Fixer_Upgrade_PRO_Label2 As Label
+    Friend WithEvents Game_Fixer_Upgrade_PRO_Label3 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents Launch_Tab_TabControl_Game_Launching2_Label As Label
+    Friend WithEvents TabPage21 As TabPage
+    Friend WithEvents LaunchTab_Game_launching2_Tab_Steam_Label As Label
+    Friend WithEvents LaunchTab_Game_launching2_Tab_ListView As ListView
+    Friend WithEvents Tweaks_Clear_Cache_Memory_Button As Button
+    Friend WithEvents ImageList As ImageList
+    Friend WithEvents Settings_GL2_Show_Non_Detected_Games_CheckBox As CheckBox
+    Friend WithEvents Settings_Startup_Tab_ComboBox2 As ComboBox
+    Friend WithEvents Label29 As Label
+    Friend WithEvents Settings_Startup_Tab_ComboBox1 As ComboBox
+    Friend WithEvents LaunchTab_Game_launching2_Tab_All_Games_Label As Label
+    Friend WithEvents LaunchTab_Game_launching2_Tab_EA_App_Label As Label
+    Friend WithEvents LaunchTab_Game_launching2_Tab_Xbox_App_Label As Label
+    Friend WithEvents Settings_GL2_Enable_DesktopGL2SteamForm_CheckBox As CheckBox
+    Friend WithEvents Settings_GL2_Enable_DesktopGL2EAAppForm_CheckBox As CheckBox
+    Friend WithEvents Label44 As Label
+    Friend WithEvents Settings_GL2_DesktopGL2Forms_Opacity_TrackBar As TrackBar
+    Friend WithEvents TabPage22 As TabPage
+    Friend WithEvents Game_Points_Label As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Game_TabControl_Upgrades_Label As Label
+    Friend WithEvents Tab_Control_Game_Progress_Label As Label
+    Friend WithEvents Game_PictureBox As PictureBox
+    Friend WithEvents Game_Idle_Timer_Button As Button
+    Friend WithEvents Game_Timer As Timer
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Game_TabControl_Unlocks_Label As Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Booster_Tab_Game_Boost_Mode_ProgressBar As ProgressBar
+    Friend WithEvents Booster_Tab_Custom_Close_Services_CheckBox As CheckBox
+    Friend WithEvents Booster_Tab_Custom_Close_Programs_CheckBox As CheckBox
+    Friend WithEvents Booster_Tab_Custom_Close_Programs_Button As Button
+    Friend WithEvents Booster_Tab_Custom_Close_Services_Button As Button
+    Friend WithEvents Booster_Tab_Custom_Panel As Panel
+    Friend WithEvents Booster_Tab_Custom_Panel_Close_Label As Label
+    Friend WithEvents Booster_Tab_Custom_Panel_TextBox As TextBox
+    Friend WithEvents Booster_Tab_Custom_Panel_Add_Button As Button
+    Friend WithEvents Booster_Tab_Custom_Panel_Remove_Button As Button
+    Friend WithEvents Booster_Tab_Custom_Panel_ListBox1 As ListBox
+    Friend WithEvents Booster_Tab_Custom_Panel_Label As Label
+    Friend WithEvents Booster_Tab_Close_GPU_Panels_CheckBox As CheckBox
+    Friend WithEvents Tab_Control_Community_Label As Label
+    Friend WithEvents Booster_Tab_Custom_Panel_ListBox2 As ListBox
+    Friend WithEvents Tab_Control_Settings_PictureBox As PictureBox
+    Friend WithEvents Label83 As Label
+    Friend WithEvents Label76 As Label
+    Friend WithEvents Label84 As Label
+    Friend WithEvents Booster_Tab_Windows_Game_Mode_CheckBox As CheckBox
+    Friend WithEvents Label91 As Label
+    Friend WithEvents Booster_Tab_Pause_Windows_Updates_CheckBox As CheckBox
+    Friend WithEvents Game_Fixer_Tab_TabControl_GameLauncher_Label As Label
+    Friend WithEvents Label92 As Label
+    Friend WithEvents Booster_Tab_Show_GB_Bar_CheckBox As CheckBox
+    Friend WithEvents Settings_GL2_Enable_Game_Booster_CheckBox As CheckBox
+    Friend WithEvents Label94 As Label
+    Friend WithEvents Game_Booster_Timer As Timer
+    Friend WithEvents Label95 As Label
+    Friend WithEvents Booster_Tab_Game_Booster_All_Time_Label As Label
+    Friend WithEvents Label96 As Label
+    Friend WithEvents LaunchTab_Game_launching2_Tab_ListView_ContextMenuStrip As ContextMenuStrip
+    Friend WithEvents ClearGameCacheToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Label97 As Label
+    Friend WithEvents Label99 As Label
+    Friend WithEvents Label98 As Label
+    Friend WithEvents Label100 As Label
+    Friend WithEvents Main_Notification_PictureBox As PictureBox
+    Friend WithEvents Main_Notification_Panel As Panel
+    Friend WithEvents Main_Notification_Close_Label As Label
+    Friend WithEvents Main_Notification_RichTextBox As RichTextBox
+    Friend WithEvents Game_Fixer_Do_Whatever_To_Fix_CheckBox As CheckBox
+    Friend WithEvents Start_EGU_As_Admin_Button As Button
+    Friend WithEvents Label101 As Label
+    Friend WithEvents Label102 As Label
+    Friend WithEvents Main_Notification_PictureBox_Label As Label
+    Friend WithEvents Label103 As Label
+    Friend WithEvents Game_Fixer_Tab_TabControl_Dead_Pixel_Label As Label
+    Friend WithEvents Main_Feedback_PictureBox As PictureBox
+    Friend WithEvents TabPage26 As TabPage
+End Class

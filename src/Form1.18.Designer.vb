@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LaunchTab_Game_launching2_Tab_Roblox_Label As Label
+    Friend WithEvents Settings_GL2_Enable_DesktopGL2RobloxForm_CheckBox As CheckBox
+    Friend WithEvents AddRobloxGameToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GL2_Tab_Custom_Panel As Panel
+    Friend WithEvents Label118 As Label
+    Friend WithEvents Label117 As Label
+    Friend WithEvents GL2_Tab_Custom_Panel_Roblox_ID_TextBox As TextBox
+    Friend WithEvents Label116 As Label
+    Friend WithEvents Label113 As Label
+    Friend WithEvents GL2_Tab_Custom_Panel_Close_Label As Label
+    Friend WithEvents GL2_Tab_Custom_Panel_Roblox_Name_TextBox As TextBox
+    Friend WithEvents GL2_Tab_Custom_Panel_Add_Button As Button
+    Friend WithEvents LaunchTab_Game_launching2_Tab_RobloxListView As ListView
+    Friend WithEvents LaunchTab_Game_launching2_Tab_Roblox__AddGame_Label As Label
+    Friend WithEvents Label115 As Label
+    Friend WithEvents GL2_Tab_Custom_Panel_Roblox_Game_ComboBox As ComboBox
+    Friend WithEvents Tweaks_Enable_Windows_Builtin_Admin_Button As Button
+    Friend WithEvents Settings_Ubisoft_Connect_Path_TextBox As TextBox
+    Friend WithEvents Label119 As Label
+    Friend WithEvents Settings_Ubisoft_Connect_Path_TextBox_Browse_Label As Label
+    Friend WithEvents SaveDataBackup_Backup_Path_Browse_Button_Label As Label
+    Friend WithEvents Label121 As Label
+    Friend WithEvents SaveDataBackup_Backup_Path_TextBox As TextBox
+    Friend WithEvents SaveDataBackup_Backup_Path_Backup_Button As Button
+    Friend WithEvents SaveDataBackup_Games_Backup_CheckedListBox As CheckedListBox
+    Friend WithEvents Label122 As Label
+    Friend WithEvents FolderBrowserDialog As FolderBrowserDialog
+    Friend WithEvents Settings_Tab_Main_TabControl_Panel As Panel
+    Friend WithEvents Settings_Tab_Main_TabControl As TabControl
+    Friend WithEvents TabPage28 As TabPage
+    Friend WithEvents TabPage29 As TabPage
+    Friend WithEvents Settings_Tab_TabControl_Activate_Label As Label
+    Friend WithEvents Settings_Tab_TabControl_Settings_Label As Label
+    Friend WithEvents Label124 As Label
+    Friend WithEvents Label123 As Label
+    Friend WithEvents Game_Launchers_ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Steam_Launcher_ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EA_App_Launcher_ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents UbisoftConnect_Launcher_ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Epic_Games_Launcher_ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BattleNet_Launcher_ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Tweaks_Hibernate_FastStartUp_CheckBox As CheckBox
+    Friend WithEvents Tweaks_Notifications_CheckBox As CheckBox
+    Friend WithEvents Ubisoft_Analyze_Button As Button
+    Friend WithEvents Steam_Analyze_Button As Button
+    Friend WithEvents Epic_Analyze_Button As Button
+    Friend WithEvents EA_Analyze_Button As Button
+End Class

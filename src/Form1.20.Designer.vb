@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tab_Control_Diagnose_Tab_Error_Check_Button As Button
+    Friend WithEvents Tab_Control_Diagnose_Tab_LabelSummary As Label
+    Friend WithEvents Tab_Control_Diagnose_Tab_RichTextBox As RichTextBox
+    Friend WithEvents Tab_Control_Diagnose_Tab_DataGridView As DataGridView
+    Friend WithEvents Tab_Control_Diagnose_Tab_CheckBoxWarnings As CheckBox
+    Friend WithEvents Tab_Control_Diagnose_Tab_CheNumericUpDownDays As NumericUpDown
+    Friend WithEvents Label120 As Label
+    Friend WithEvents Tab_Control_Monitor_Label As Label
+    Friend WithEvents TabPage32 As TabPage
+    Friend WithEvents Price_Monitor_Timer As Timer
+    Friend WithEvents Tab_Control_Monitor_TextBoxAppId As TextBox
+    Friend WithEvents Tab_Control_Monitor_Tab_DataGridView As DataGridView
+    Friend WithEvents Tab_Control_Monitor_TextBoxTargetPrice As TextBox
+    Friend WithEvents Tab_Control_Monitor_Tab_Enable_Price_Monitor_CheckBox As CheckBox
+    Friend WithEvents Tab_Control_Monitor_TextBoxPriceAlertName As TextBox
+    Friend WithEvents Tab_Control_Monitor_Tab_DataGridView_Add_Button As Button
+    Friend WithEvents Tab_Control_Monitor_Tab_DataGridView_Remove_Button As Button
+    Friend WithEvents Label139 As Label
+    Friend WithEvents Label145 As Label
+    Friend WithEvents Settings_Resource_Monitor_Alerts_CheckBox As CheckBox
+    Friend WithEvents Resource_Monitor_Alerts_Timer As Timer
+    Friend WithEvents TabPage33 As TabPage
+    Friend WithEvents Resource_Monitor_Log_RichTextBox As RichTextBox
+    Friend WithEvents Settings_Tab_TabControl_Resource_Monitor_Alerts_Label As Label
+    Friend WithEvents Label146 As Label
+    Friend WithEvents ComputerSluggish_Label As Label
+    Friend WithEvents Network_Tab_TabControl_Ping_Tool_Label As Label
+    Friend WithEvents TabPage34 As TabPage
+    Friend WithEvents Ping_Tool_CheckedListBox As CheckedListBox
+    Friend WithEvents Ping_Tool_DataGridView As DataGridView
+    Friend WithEvents Ping_Tool_Start_Button As Button
+    Friend WithEvents Label147 As Label
+    Friend WithEvents Tab_Control_Diagnose_Resource_Monitor_Check_Button As Button
+    Friend WithEvents Main_Upgrade_Pro_Button As Button
+    Friend WithEvents TabPage35 As TabPage
+    Friend WithEvents Tab_Control_Storage_Tab_Analyze_Button As Button
+    Friend WithEvents Tab_Control_Storage_Tab_DataGridView As DataGridView
+    Friend WithEvents Tab_Control_Storage_Tab_ProgressBar As ProgressBar
+    Friend WithEvents Tab_Control_Storage_Tab_Status_Label As Label
+    Friend WithEvents Tab_Control_Storage_Tab_Cancel_Button As Button
+    Friend WithEvents Tab_Control_Storage_Tab_Show_Folder_Path_CheckBox As CheckBox
+    Friend WithEvents Label148 As Label
+    Friend WithEvents Tab_Control_Game_Data_Label As Label
+    Friend WithEvents Clean_Tab_TabControl_Cleaner_Label As Label
+    Friend WithEvents TabPage36 As TabPage
+    Friend WithEvents CleanerTab_Analyze_Button As Button
+End Class
