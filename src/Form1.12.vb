@@ -18,7 +18,7 @@ Partial Public Class Form1
     ''' licence check, config.txt, the offers, the command-line switches, the cache-folder probes
     ''' and the progress file. Later steps read labels and flags that earlier steps set.
     ''' </summary>
-    Private Async Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Async Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         EGUFirstLoadDontSave = True
         ValdaNix_Label.Text = "© " + Date.Now.Year.ToString + " ValdaNix"
         Easy_Gamer_Utility_Title_Label.ForeColor = Color.FromArgb(13, 215, 248)

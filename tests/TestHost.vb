@@ -1,0 +1,79 @@
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's forms on one UI thread with its own message loop, as the running program does,
+''' and points the local application data folder and PATH at test places before any program code runs.
+''' </summary>
+Public Module TestHost
+
+    Public ReadOnly DataHome As String = MakeDataHome()
+    Public ReadOnly AppFolder As String = Path.Combine(DataHome, "ValdaNix", "Easy Gamer Utility")
+    Private uiControl As Control
+
+    Private Function MakeDataHome() As String
+        Dim home = Path.Combine(Path.GetTempPath(), "egu-tests-" & Process.GetCurrentProcess().Id)
+        Directory.CreateDirectory(Path.Combine(home, "share"))
+        Environment.SetEnvironmentVariable("HOME", home)
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(home, "share"))
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(home, "config"))
+        Dim stubs = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs"))
+        Environment.SetEnvironmentVariable("PATH", stubs & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("EGU_STUB_LOG", Path.Combine(home, "share", "stubs.log"))
+        Return Path.Combine(home, "share")
+    End Function
+
+    Private Sub EnsureUiThread()
+        If uiControl IsNot Nothing Then Return
+        Dim ready As New ManualResetEventSlim()
+        Dim t As New Thread(Sub()
+                                uiControl = New Control()
+                                uiControl.CreateControl()
+                                Dim handle = uiControl.Handle
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        ready.Wait()
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread and rethrows what it throws.</summary>
+    Public Sub Ui(action As Action)
+        EnsureUiThread()
+        Dim failure As Exception = Nothing
+        uiControl.Invoke(Sub()
+                             Try
+                                 action()
+                             Catch ex As Exception
+                                 failure = ex
+                             End Try
+                         End Sub)
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    Public Function Ui(Of T)(getter As Func(Of T)) As T
+        Dim result As T
+        Ui(Sub() result = getter())
+        Return result
+    End Function
+
+    ''' <summary>Waits, letting the UI thread run, until the condition (read on the UI thread) holds.</summary>
+    Public Function WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 20) As Boolean
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        While DateTime.Now < until
+            If Ui(condition) Then Return True
+            Thread.Sleep(50)
+        End While
+        Return False
+    End Function
+
+XX, loaded once as the program loads it.</summary>
+    Public Function MainForm() As Form1
+        Ui(Sub()
+               If Not Easy_Gamer_Utility.My.MyProject.Forms.Form1.Visible Then Easy_Gamer_Utility.My.MyProject.Forms.Form1.Show()
+           End Sub)
+        Return Ui(Function() Easy_Gamer_Utility.My.MyProject.Forms.Form1)
+    End Function
+
+End Module
