@@ -47,6 +47,7 @@ Partial Class Form1
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents AMD_Driver_Open_Folder_Label As System.Windows.Forms.Label
     Friend WithEvents egu_version As System.Windows.Forms.Label
+    Friend WithEvents ValdaNix_Label As System.Windows.Forms.Label
     Friend WithEvents Mods_Button As System.Windows.Forms.Button
     Friend WithEvents TabPage4 As TabPage
     Friend WithEvents Internet_Connection_Label As Label

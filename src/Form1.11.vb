@@ -147,7 +147,7 @@ Partial Public Class Form1
 	''' Cleaning is gated on Activate_Label being visible, the same check that adds the PRO hint to
 	''' the storage scan; while it shows, the pricing form opens and nothing is cleaned.
 	''' </summary>
-	Private Async Sub CleanerTab_Clean_Button_Click(sender As Object, e As EventArgs)
+	Private Async Sub CleanerTab_Clean_Button_Click(sender As Object, e As EventArgs) Handles CleanerTab_Clean_Button.Click
 
 		Analytics.SendEvent("Advanced Cleaner - Clean Button")
 
@@ -240,7 +240,7 @@ Partial Public Class Form1
 	' GRID CELL -> PREVIEW CLICK HANDLER
 	' ================================
 
-	Private Async Sub CleanerTab_DataGridView_CellClick(sender As Object, e As DataGridViewCellEventArgs)
+	Private Async Sub CleanerTab_DataGridView_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles CleanerTab_DataGridView.CellClick
 
 		' Ignore header click
 		If e.RowIndex < 0 Then Exit Sub
@@ -291,7 +291,7 @@ Partial Public Class Form1
 	'-----THE PERFORMANCE ADVISOR CODE STARTS HERE-----
 	'----------------------------------------------
 
-	Private Async Sub Tab_Control_Performance_Advisor_Tab_Run_Scan_Button_Click(sender As Object, e As EventArgs)
+	Private Async Sub Tab_Control_Performance_Advisor_Tab_Run_Scan_Button_Click(sender As Object, e As EventArgs) Handles Tab_Control_Performance_Advisor_Tab_Run_Scan_Button.Click
 
 		Analytics.SendEvent("Performance Advisor - Run Scan Button Started")
 

@@ -549,7 +549,7 @@ SkipActivation:
             Dim productKeyFilePath As String = System.IO.Path.Combine(localappdata, "ValdaNix", "Easy Gamer Utility", "productkey.txt")
 
             If GlobalActivatePro = "False" AndAlso System.IO.File.Exists(productKeyFilePath) Then
-                ActivateProForm.Show()
+                ActivateWindow.Show()
                 Settings_Tab_Activate_PRO_TextBox.Visible = False
                 Settings_Tab_Activate_PRO_TextBox_Label.Visible = False
                 Settings_Tab_Activate_PRO_Email_TextBox.Location = New Point(150, 92)

@@ -747,6 +747,7 @@ Partial Class Form1
         Me.TabPage28.Controls.Add(Me.Settings_Ubisoft_Connect_Path_TextBox_Browse_Label)
         Me.TabPage28.Controls.Add(Me.Label98)
         Me.TabPage28.Controls.Add(Me.egu_version)
+        Me.TabPage28.Controls.Add(Me.ValdaNix_Label)
         Me.TabPage28.Controls.Add(Me.ComputerSluggish_Label)
         Me.TabPage28.Controls.Add(Me.Label119)
         Me.TabPage28.Controls.Add(Me.Check_For_Updates_Label)

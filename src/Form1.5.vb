@@ -161,7 +161,7 @@ Partial Public Class Form1
         Launch_Games_ListBox.Items.Remove(Launch_Games_ListBox.SelectedItem)
     End Sub
 
-    Private Sub Launch_Start_Game_Windows_CheckBox_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub Launch_Start_Game_Windows_CheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles Launch_Start_Game_Windows_CheckBox.CheckedChanged
         Launch_Game_Selected_Label.Text = ""
     End Sub
 

@@ -167,7 +167,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Open_ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub Open_ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Open_ToolStripMenuItem.Click
 
     End Sub
 

@@ -26,16 +26,16 @@ Partial Public Class Form1
 
         ' Settings are written on every fifth tick rather than every tick. At one tick a minute,
         ' closing between saves loses at most four minutes of the all-time total.
-        AmountGameBoosterTimerRuns += 1
+        FreeMemoryTimerRuns += 1
 
-        If AmountGameBoosterTimerRuns = CDbl("5") Then
-            AmountGameBoosterTimerRuns = CInt("0")
+        If FreeMemoryTimerRuns = CDbl("5") Then
+            FreeMemoryTimerRuns = CInt("0")
             SaveSettingsSub()
         End If
 
     End Sub
 
-    Private Sub Booster_Tab_Disable_Secondary_Monitors_CheckBox_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub Booster_Tab_Disable_Secondary_Monitors_CheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles Booster_Tab_Disable_Secondary_Monitors_CheckBox.CheckedChanged
 
         ' While EGUFirstLoadDontSave is "True" the handler does nothing, so a checkbox set from
         ' code under that flag never opens the upgrade prompt.
@@ -79,7 +79,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Booster_Tab_Close_Overlays_CheckBox_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub Booster_Tab_Close_Overlays_CheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles Booster_Tab_Close_Overlays_CheckBox.CheckedChanged
 
         If EGUFirstLoadDontSave = "True" Then
             Exit Sub

@@ -421,6 +421,7 @@ Partial Class Form1
         Me.Settings_Ubisoft_Connect_Path_TextBox_Browse_Label = New System.Windows.Forms.Label()
         Me.Label98 = New System.Windows.Forms.Label()
         Me.egu_version = New System.Windows.Forms.Label()
+        Me.ValdaNix_Label = New System.Windows.Forms.Label()
         Me.ComputerSluggish_Label = New System.Windows.Forms.Label()
         Me.Label119 = New System.Windows.Forms.Label()
         Me.Check_For_Updates_Label = New System.Windows.Forms.Label()

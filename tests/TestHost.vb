@@ -1,5 +1,8 @@
 Imports System.Threading
 
+' All tests drive the one main window on one UI thread, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs the program's forms on one UI thread with its own message loop, as the running program does,
 ''' and points the local application data folder and PATH at test places before any program code runs.
@@ -16,10 +19,14 @@ Public Module TestHost
         Environment.SetEnvironmentVariable("HOME", home)
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(home, "share"))
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(home, "config"))
-        Dim stubs = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs"))
+        Dim stubs = Path.Combine(TestSourceFolder(), "..", "stubs")
         Environment.SetEnvironmentVariable("PATH", stubs & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
         Environment.SetEnvironmentVariable("EGU_STUB_LOG", Path.Combine(home, "share", "stubs.log"))
         Return Path.Combine(home, "share")
+    End Function
+
+    Private Function TestSourceFolder(<Runtime.CompilerServices.CallerFilePath> Optional here As String = "") As String
+        Return Path.GetDirectoryName(here)
     End Function
 
     Private Sub EnsureUiThread()
@@ -68,7 +75,18 @@ Public Module TestHost
         Return False
     End Function
 
-XX, loaded once as the program loads it.</summary>
+    ''' <summary>Clicks a control as the user does (labels and picture boxes have no PerformClick); call on the UI thread.</summary>
+    Public Sub ClickOn(target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The stand-ins' log lines (explorer.exe, cmd.exe, taskmgr.exe calls).</summary>
+    Public Function StubLog() As String
+        Dim logPath = Environment.GetEnvironmentVariable("EGU_STUB_LOG")
+        Return If(File.Exists(logPath), File.ReadAllText(logPath), "")
+    End Function
+
+    ''' <summary>The main window, loaded once as the program loads it.</summary>
     Public Function MainForm() As Form1
         Ui(Sub()
                If Not Easy_Gamer_Utility.My.MyProject.Forms.Form1.Visible Then Easy_Gamer_Utility.My.MyProject.Forms.Form1.Show()

@@ -1,0 +1,59 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class DesktopGL2RobloxForm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Roblox_ListView = New System.Windows.Forms.ListView()
+        Me.SuspendLayout()
+        '
+        'Roblox_ListView
+        '
+        Me.Roblox_ListView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Roblox_ListView.ForeColor = System.Drawing.Color.White
+        Me.Roblox_ListView.HideSelection = False
+        Me.Roblox_ListView.Location = New System.Drawing.Point(0, 0)
+        Me.Roblox_ListView.MultiSelect = False
+        Me.Roblox_ListView.Name = "Roblox_ListView"
+        Me.Roblox_ListView.Size = New System.Drawing.Size(334, 361)
+        Me.Roblox_ListView.TabIndex = 0
+        Me.Roblox_ListView.UseCompatibleStateImageBehavior = False
+        '
+        'DesktopGL2RobloxForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(334, 361)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.Roblox_ListView)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.SizableToolWindow
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "DesktopGL2RobloxForm"
+        Me.ShowIcon = False
+        Me.ShowInTaskbar = False
+        Me.Text = "Roblox Games"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents Roblox_ListView As ListView
+End Class

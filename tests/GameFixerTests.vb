@@ -1,0 +1,86 @@
+Public Class GameFixerTests
+
+    Private Shared Function LayOut(name As String, ParamArray folder As String()) As String
+        Dim dir = Path.Combine(DataHome, Path.Combine(folder))
+        Directory.CreateDirectory(dir)
+        Dim file = Path.Combine(dir, name)
+        IO.File.WriteAllText(file, name)
+        Return file
+    End Function
+
+    Private Shared Function BackedUp(name As String) As Boolean
+        Dim backups = Path.Combine(AppFolder, "Backups")
+        Return Directory.Exists(backups) AndAlso Directory.GetFiles(backups, name, SearchOption.AllDirectories).Any(Function(f) File.ReadAllText(f) = name)
+    End Function
+
+    ''' <summary>
+    ''' Opens the fixer's page and presses it in the free edition with the given attempts left.
+    ''' Returns the attempts shown afterwards; the count and the info box are then put back.
+    ''' </summary>
+    Private Shared Function PressFixer(form As Form1, page As Label, fixer As Button, attempts As String) As String
+        ClickOn(form.Tab_Control_Game_Fixer_Label)
+        ClickOn(page)
+        Return Ui(Function()
+                      Dim before = form.Game_Fixer_Label_Trial.Text
+                      form.Game_Fixer_Label_Trial.Text = attempts
+                      fixer.PerformClick()
+                      Dim after = form.Game_Fixer_Label_Trial.Text
+                      form.Game_Fixer_Label_Trial.Text = before
+                      form.Game_Fixer_Label_Trial3.Text = before
+                      form.SaveSettingsSub()
+                      form.Info_Textbox.Visible = False
+                      form.Info_Textbox_Label.Visible = False
+                      Return after
+                  End Function)
+    End Function
+
+    <Fact>
+    Public Sub Game_fixer_backs_up_and_clears_Fortnite_then_launches_it()
+        Dim form = MainForm()
+        Dim log = LayOut("fixer-fortnite.log", "FortniteGame", "Saved", "Logs")
+        Dim settings = LayOut("GameUserSettings.ini", "FortniteGame", "Saved", "Config", "WindowsClient")
+        Dim config = Path.Combine(AppFolder, "config.txt")
+        Dim left = PressFixer(form, form.Game_Fixer_Tab_TabControl_Games_Label, form.Game_Fixer_Fortnite_Button, "5")
+        Assert.False(File.Exists(log))
+        Assert.False(File.Exists(settings))
+        Assert.True(Directory.Exists(Path.GetDirectoryName(log)))
+        Assert.True(BackedUp("fixer-fortnite.log"))
+        Assert.True(BackedUp("GameUserSettings.ini"))
+        ' One free attempt was used and saved before the count was put back.
+        Assert.Equal("4", left)
+        Assert.Equal("All Done, Launching Fortnite :)", Ui(Function() form.Game_Fixer_Fortnite_Label.Text))
+        Assert.Contains("explorer.exe com.epicgames.launcher://apps/Fortnite", StubLog())
+    End Sub
+
+    <Fact>
+    Public Sub Launcher_fixer_backs_up_and_clears_the_Riot_Client_logs()
+        Dim form = MainForm()
+        Dim log = LayOut("fixer-riotclient.log", "Riot Games", "Riot Client", "Logs")
+        PressFixer(form, form.Game_Fixer_Tab_TabControl_GameLauncher_Label, form.GameLauncher_Fixer_RiotClient_Button, "5")
+        Assert.False(File.Exists(log))
+        Assert.True(BackedUp("fixer-riotclient.log"))
+        Assert.StartsWith("Cleared", Ui(Function() form.GameLauncher_Fixer_RiotClient_Label.Text))
+    End Sub
+
+    <Fact>
+    Public Sub Emulator_fixer_backs_up_and_clears_the_BlueStacks_X_cache()
+        Dim form = MainForm()
+        Dim cache = LayOut("fixer-bluestacks.dat", "BlueStacks X", "Cache")
+        PressFixer(form, form.Game_Fixer_Tab_TabControl_Emulators_Label, form.Emulator_Fixer_BlueStacksX_Button, "5")
+        Assert.False(File.Exists(cache))
+        Assert.True(BackedUp("fixer-bluestacks.dat"))
+    End Sub
+
+    <Fact>
+    Public Sub With_no_free_attempts_left_the_fixer_does_not_run()
+        Dim form = MainForm()
+        Dim log = LayOut("fixer-trial.log", "FortniteGame", "Saved", "Logs")
+        Dim left = PressFixer(form, form.Game_Fixer_Tab_TabControl_Games_Label, form.Game_Fixer_Fortnite_Button, "0")
+        Assert.True(File.Exists(log))
+        Assert.False(BackedUp("fixer-trial.log"))
+        Assert.Equal("0", left)
+        Assert.True(Ui(Function() form.Game_Fixer_Upgrade_PRO_Label.Visible))
+        File.Delete(log)
+    End Sub
+
+End Class

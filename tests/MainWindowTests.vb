@@ -1,0 +1,59 @@
+Imports Easy_Gamer_Utility.My
+
+Public Class MainWindowTests
+
+    <Fact>
+    Public Sub Upgrade_button_opens_Pricing_on_its_first_tab()
+        Dim form = MainForm()
+        Dim opened = Ui(Function()
+                            ' Form1_Load may already have shown it for a first start.
+                            MyProject.Forms.Pricing.Close()
+                            form.Main_Upgrade_Pro_Button.PerformClick()
+                            Dim pricing = MyProject.Forms.Pricing
+                            Dim result = pricing.Visible AndAlso pricing.TabControl1.SelectedIndex = 0
+                            pricing.Close()
+                            Return result
+                        End Function)
+        Assert.True(opened)
+    End Sub
+
+    <Fact>
+    Public Sub Notification_bell_opens_the_panel_and_its_X_closes_it()
+        Dim form = MainForm()
+        Ui(Sub() ClickOn(form.Main_Notification_PictureBox))
+        Assert.True(Ui(Function() form.Main_Notification_Panel.Visible))
+        Ui(Sub() ClickOn(form.Main_Notification_Close_Label))
+        Assert.False(Ui(Function() form.Main_Notification_Panel.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub Chosen_Ubisoft_Connect_moves_its_cache_path_and_is_saved()
+        Dim form = MainForm()
+        Dim before = Ui(Function() form.Settings_Ubisoft_Connect_Path_TextBox.Text)
+        Try
+            Ui(Sub() form.SetUbisoftConnectPath("D:\Games\Ubisoft\UbisoftConnect.exe"))
+            Assert.Equal("D:\Games\Ubisoft\cache\", globalvariables.ubisoftconnectpath)
+            ' The saved line is the one Form1_Load reads back on the next start.
+            Assert.Contains("SettingsUbisoftConnectPath=D:\Games\Ubisoft\UbisoftConnect.exe", File.ReadAllLines(Path.Combine(AppFolder, "config.txt")))
+        Finally
+            Ui(Sub() form.SetUbisoftConnectPath(before))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Selecting_a_game_opens_the_Steam_ID3_box_only_for_games_that_need_it()
+        Dim form = MainForm()
+        Try
+            Ui(Sub() form.Game_ListBox.SelectedItem = "Elden Ring")
+            Assert.True(Ui(Function() form.SteamID_TextBox.Enabled))
+            Ui(Sub() form.Game_ListBox.SelectedItem = "GTA V")
+            Assert.False(Ui(Function() form.SteamID_TextBox.Enabled))
+        Finally
+            Ui(Sub()
+                   form.Game_ListBox.SelectedIndex = -1
+                   form.SteamID_TextBox.Enabled = True
+               End Sub)
+        End Try
+    End Sub
+
+End Class
