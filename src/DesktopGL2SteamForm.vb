@@ -31,24 +31,7 @@ Public Class DesktopGL2SteamForm
     End Sub
 
     Private Sub Steam_ListView_ItemActivate(sender As Object, e As EventArgs) Handles Steam_ListView.ItemActivate
-        ' The main window is shown only when Activate_Label is hidden and the booster is enabled.
-        If Form1.Activate_Label.Visible = False Then
-            If Form1.Settings_GL2_Enable_Game_Booster_CheckBox.Checked = True Then
-                Form1.Show()
-                Form1.WindowState = FormWindowState.Normal
-                Form1.ShowInTaskbar = True
-            End If
-        End If
-        ' MultiSelect is off, so item 0 is the activated entry.
-        GameLaunchingForm.Game_Launching_Message_Label.Text = "Launching " & Steam_ListView.SelectedItems.Item(0).Text
-        GameLaunchingForm.Show()
-        Dim selectedItemX = Steam_ListView.SelectedItems.Item(0)
-        Try
-            Process.Start(selectedItemX.Tag)
-        Catch ex As Exception
-            MsgBox("Sorry for some reason " & selectedItemX.Tag & " could not be launched.")
-        End Try
-        Steam_ListView.SelectedItems.Clear()
+        LaunchSelectedGame(Steam_ListView)
         Me.SendToBack()
     End Sub
 

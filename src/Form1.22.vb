@@ -282,16 +282,10 @@ Public Class PerformanceAdvisorCheck
 		End If
 
 		' a1841308-... is Windows' own Power saver scheme, the same GUID in every language.
-		Dim commandstart As New ProcessStartInfo("cmd.exe", " /c powercfg /getactivescheme")
-		commandstart.UseShellExecute = False
-		commandstart.RedirectStandardOutput = True
-		commandstart.CreateNoWindow = True
-		Using command = Process.Start(commandstart)
-			If command.StandardOutput.ReadToEnd().Contains("a1841308-3541-4fab-bc81-f71556f20b4a") Then
-				issues.Add(New PerformanceIssue With {.Title = "Power saver plan", .Severity = "Medium",
-					.Description = "Windows is on the Power saver plan, which slows the CPU.", .Fix = "Switch to the Balanced or High performance power plan."})
-			End If
-		End Using
+		If Form1.RunWindowsCommand("powercfg /getactivescheme").Contains("a1841308-3541-4fab-bc81-f71556f20b4a") Then
+			issues.Add(New PerformanceIssue With {.Title = "Power saver plan", .Severity = "Medium",
+				.Description = "Windows is on the Power saver plan, which slows the CPU.", .Fix = "Switch to the Balanced or High performance power plan."})
+		End If
 
 		Return issues
 	End Function

@@ -108,12 +108,7 @@ Partial Public Class Form1
     ''' opens the Store.
     ''' </summary>
     Private Sub MSStore_Clean_Button_Click(sender As Object, e As EventArgs) Handles MSStore_Clean_Button.Click
-        Dim command As New Process()
-        Dim commandstart As New ProcessStartInfo("cmd.exe", " /c wsreset")
-        commandstart.UseShellExecute = False
-        commandstart.CreateNoWindow = True
-        command.StartInfo = commandstart
-        command.Start()
+        RunWindowsCommand("wsreset")
     End Sub
 
     'Graphics. Form1_Load enables these clean buttons only when their folder has content, and

@@ -57,17 +57,6 @@ Partial Public Class Form1
         Return True
     End Function
 
-    ''' <summary>Runs a Windows command through cmd.exe, hidden, and waits for it.</summary>
-    Private Sub RunGameFixerCommand(commandline As String)
-        Dim command As New Process()
-        Dim commandstart As New ProcessStartInfo("cmd.exe", " /c " & commandline)
-        commandstart.UseShellExecute = False
-        commandstart.CreateNoWindow = True
-        command.StartInfo = commandstart
-        command.Start()
-        command.WaitForExit()
-    End Sub
-
     '---------------------------------------------------------------------------------------------
     'Games
     ' The "All Done, Launching ... :)" texts are the ones Timer1 watches to raise the game's
@@ -125,7 +114,7 @@ Partial Public Class Form1
             "C:\Program Files\Riot Vanguard\Logs",
             localappdata & "\VALORANT\Saved\Logs"
         }) Then
-            RunGameFixerCommand("sc config vgc start= demand & sc config vgk start= system & net start vgc")
+            RunWindowsCommand("sc config vgc start= demand & sc config vgk start= system & net start vgc")
             Game_Fixer_Riot_Vanguard_Label.Text = "All Done, restart your PC before launching Valorant :)"
         End If
     End Sub
@@ -210,11 +199,11 @@ Partial Public Class Form1
             Exit Sub
         End If
         If Game_Fixer_Launcher_Client_ComboBox.Text = "Xbox App/Microsoft Store" Then
-            RunGameFixerCommand("wsreset.exe")
+            RunWindowsCommand("wsreset.exe")
             Info_Textbox.Text &= "Microsoft Store cache reset" & vbNewLine
         End If
         If Game_Fixer_Do_Whatever_To_Fix_CheckBox.Checked = True Then
-            RunGameFixerCommand("taskkill /f /im explorer.exe")
+            RunWindowsCommand("taskkill /f /im explorer.exe")
             Custom_Game_Fixer_ProgressBar.Maximum += 1
             Game_Fixer_All_Games_Label.Text = "Game will start in 20 seconds, try launching it manually if it fails :)"
             Timer_Task.Interval = "20000"

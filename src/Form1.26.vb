@@ -7,34 +7,20 @@ Partial Public Class Form1
     '-----NETWORK TAB: TROUBLESHOOT AND PING TOOL----
     '----------------------------------------------
 
-    ''' <summary>
-    ''' Runs a Windows command line through cmd.exe as Form1.5.vb does and waits for it, so the
-    ''' "Complete" label beside each button shows only once the command has finished.
-    ''' </summary>
-    Private Sub RunNetworkCommand(commandline As String)
-        Dim command As New Process()
-        Dim commandstart As New ProcessStartInfo("cmd.exe", " /c " & commandline)
-        commandstart.UseShellExecute = False
-        commandstart.CreateNoWindow = True
-        command.StartInfo = commandstart
-        command.Start()
-        command.WaitForExit()
-    End Sub
-
     Private Sub DNS_Clean_Button_Click(sender As Object, e As EventArgs) Handles DNS_Clean_Button.Click
-        RunNetworkCommand("ipconfig /flushdns")
+        RunWindowsCommand("ipconfig /flushdns")
         DNS_Clean_Label.Visible = True
     End Sub
 
     Private Sub Change_IP_Button_Click(sender As Object, e As EventArgs) Handles Change_IP_Button.Click
         ' Releasing then renewing the lease asks the router for a new address.
-        RunNetworkCommand("ipconfig /release & ipconfig /renew")
+        RunWindowsCommand("ipconfig /release & ipconfig /renew")
         Change_IP_Label.Visible = True
     End Sub
 
     Private Sub Reset_Network_Adapter_Button_Click(sender As Object, e As EventArgs) Handles Reset_Network_Adapter_Button.Click
         ' Both resets take effect after a restart, which the label asks for.
-        RunNetworkCommand("netsh winsock reset & netsh int ip reset")
+        RunWindowsCommand("netsh winsock reset & netsh int ip reset")
         Reset_Network_Adapter_Label.Visible = True
     End Sub
 
@@ -55,17 +41,7 @@ Partial Public Class Form1
                 Case "OpenDNS (Cisco)" : address = "208.67.222.222"
                 Case "Quad9 (DNS)" : address = "9.9.9.9"
             End Select
-            Dim command As New Process()
-            Dim commandstart As New ProcessStartInfo("cmd.exe", " /c ping -n 4 """ & address.Replace("""", "") & """")
-            commandstart.UseShellExecute = False
-            commandstart.RedirectStandardOutput = True
-            commandstart.CreateNoWindow = True
-            command.StartInfo = commandstart
-            command.Start()
-            Dim thought As String
-            Using reader As StreamReader = command.StandardOutput
-                thought = reader.ReadToEnd
-            End Using
+            Dim thought As String = RunWindowsCommand("ping -n 4 """ & address.Replace("""", "") & """")
             Ping_Tool_DataGridView.Rows.Add(server.ToString, address, PingToolValue(thought, "Lost ="), PingToolValue(thought, "Minimum ="), PingToolValue(thought, "Maximum ="), PingToolValue(thought, "Average ="))
         Next
     End Sub
@@ -184,24 +160,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LaunchTab_Game_launching2_Tab_ListView_ItemActivate(sender As Object, e As EventArgs) Handles LaunchTab_Game_launching2_Tab_ListView.ItemActivate
-        ' As the desktop widgets do: the window is shown only when Activate_Label is hidden and the
-        ' booster is enabled.
-        If Activate_Label.Visible = False Then
-            If Settings_GL2_Enable_Game_Booster_CheckBox.Checked = True Then
-                Me.Show()
-                Me.WindowState = FormWindowState.Normal
-                Me.ShowInTaskbar = True
-            End If
-        End If
-        GameLaunchingForm.Game_Launching_Message_Label.Text = "Launching " & LaunchTab_Game_launching2_Tab_ListView.SelectedItems.Item(0).Text
-        GameLaunchingForm.Show()
-        Dim selectedItemX = LaunchTab_Game_launching2_Tab_ListView.SelectedItems.Item(0)
-        Try
-            Process.Start(selectedItemX.Tag)
-        Catch ex As Exception
-            MsgBox("Sorry for some reason " & selectedItemX.Tag & " could not be launched.")
-        End Try
-        LaunchTab_Game_launching2_Tab_ListView.SelectedItems.Clear()
+        LaunchSelectedGame(LaunchTab_Game_launching2_Tab_ListView)
     End Sub
 
     Private Sub LaunchTab_Game_launching2_Tab_Roblox__AddGame_Label_Click(sender As Object, e As EventArgs) Handles LaunchTab_Game_launching2_Tab_Roblox__AddGame_Label.Click, AddRobloxGameToolStripMenuItem.Click

@@ -58,9 +58,9 @@ Partial Public Class Form1
         If Booster_Tab_Stop_Windows_Explorer_CheckBox.Checked = True Then
             ' The taskbar is part of explorer.exe, so it goes and comes back with it.
             If turnOn Then
-                RunBoosterCommand("taskkill /f /im explorer.exe")
+                RunWindowsCommand("taskkill /f /im explorer.exe")
             Else
-                RunBoosterCommand("start C:\Windows\explorer.exe")
+                RunWindowsCommand("start C:\Windows\explorer.exe")
             End If
         End If
 
@@ -113,13 +113,13 @@ Partial Public Class Form1
         If Booster_Tab_Change_Power_Plan_CheckBox.Checked = True Then
             If turnOn Then
                 ' "Power Scheme GUID: 381b4222-... (Balanced)" gives the GUID to go back to.
-                Dim thought As String = RunBoosterCommand("powercfg /getactivescheme")
+                Dim thought As String = RunWindowsCommand("powercfg /getactivescheme")
                 Dim found = System.Text.RegularExpressions.Regex.Match(thought, "[0-9a-fA-F]{8}(-[0-9a-fA-F]{4}){3}-[0-9a-fA-F]{12}")
                 currentpowerplanguid = found.Value
                 ' 8c5e7fda-... is Windows' own High performance scheme.
-                RunBoosterCommand("powercfg /setactive 8c5e7fda-e8bf-4a96-9a85-a6e23a8c635c")
+                RunWindowsCommand("powercfg /setactive 8c5e7fda-e8bf-4a96-9a85-a6e23a8c635c")
             ElseIf currentpowerplanguid <> "" Then
-                RunBoosterCommand("powercfg /setactive " & currentpowerplanguid)
+                RunWindowsCommand("powercfg /setactive " & currentpowerplanguid)
             End If
         End If
 
@@ -127,9 +127,9 @@ Partial Public Class Form1
             If turnOn Then
                 ' Windows treats a missing value as Game Mode on.
                 CurrentGameModeOption = CStr(If(Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\GameBar", "AutoGameModeEnabled", Nothing), 1))
-                RunBoosterCommand("reg add HKCU\Software\Microsoft\GameBar /v AutoGameModeEnabled /t REG_DWORD /d 1 /f")
+                RunWindowsCommand("reg add HKCU\Software\Microsoft\GameBar /v AutoGameModeEnabled /t REG_DWORD /d 1 /f")
             ElseIf CurrentGameModeOption <> "" Then
-                RunBoosterCommand("reg add HKCU\Software\Microsoft\GameBar /v AutoGameModeEnabled /t REG_DWORD /d " & CurrentGameModeOption & " /f")
+                RunWindowsCommand("reg add HKCU\Software\Microsoft\GameBar /v AutoGameModeEnabled /t REG_DWORD /d " & CurrentGameModeOption & " /f")
             End If
         End If
 
@@ -138,7 +138,7 @@ Partial Public Class Form1
         End If
 
         If Booster_Tab_Disable_Secondary_Monitors_CheckBox.Checked = True AndAlso Activate_Label.Visible = False Then
-            RunBoosterCommand(If(turnOn, "DisplaySwitch.exe /internal", "DisplaySwitch.exe /extend"))
+            RunWindowsCommand(If(turnOn, "DisplaySwitch.exe /internal", "DisplaySwitch.exe /extend"))
         End If
 
         If Booster_Tab_Reduce_Priority_CheckBox.Checked = True AndAlso Activate_Label.Visible = False Then
@@ -184,7 +184,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs a Windows command line through cmd.exe as Form1.5.vb does and returns what it printed.
     ''' </summary>
-    Private Function RunBoosterCommand(commandline As String) As String
+    Friend Shared Function RunWindowsCommand(commandline As String) As String
         Dim command As New Process()
         Dim commandstart As New ProcessStartInfo("cmd.exe", " /c " & commandline)
         commandstart.UseShellExecute = False
@@ -202,7 +202,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub SetBoostServices(services As String(), turnOn As Boolean)
         For Each service As String In services
-            RunBoosterCommand(If(turnOn, "net stop ", "net start ") & service)
+            RunWindowsCommand(If(turnOn, "net stop ", "net start ") & service)
         Next
     End Sub
 
@@ -243,24 +243,24 @@ Partial Public Class Form1
         If TweaksRunAsAdmin() = False Then Exit Sub
         If Tweaks_Ultimate_Power_Plan_CheckBox.Checked = True Then
             ' e9a42b02-... is Windows' hidden Ultimate Performance scheme; duplicating it adds it.
-            RunBoosterCommand("powercfg -duplicatescheme e9a42b02-d5df-448d-aa00-03f14749eb61")
+            RunWindowsCommand("powercfg -duplicatescheme e9a42b02-d5df-448d-aa00-03f14749eb61")
         End If
         If Tweaks_Xbox_Game_Bar_CheckBox.Checked = True Then
-            RunBoosterCommand("reg add HKCU\Software\Microsoft\Windows\CurrentVersion\GameDVR /v AppCaptureEnabled /t REG_DWORD /d 0 /f")
-            RunBoosterCommand("reg add HKCU\System\GameConfigStore /v GameDVR_Enabled /t REG_DWORD /d 0 /f")
+            RunWindowsCommand("reg add HKCU\Software\Microsoft\Windows\CurrentVersion\GameDVR /v AppCaptureEnabled /t REG_DWORD /d 0 /f")
+            RunWindowsCommand("reg add HKCU\System\GameConfigStore /v GameDVR_Enabled /t REG_DWORD /d 0 /f")
         End If
         If Tweaks_MPO_CheckBox.Checked = True Then
-            RunBoosterCommand("reg add HKLM\SOFTWARE\Microsoft\Windows\Dwm /v OverlayTestMode /t REG_DWORD /d 5 /f")
+            RunWindowsCommand("reg add HKLM\SOFTWARE\Microsoft\Windows\Dwm /v OverlayTestMode /t REG_DWORD /d 5 /f")
         End If
         If Tweaks_AVX_CheckBox.Checked = True Then
-            RunBoosterCommand("bcdedit /set xsavedisable 0")
+            RunWindowsCommand("bcdedit /set xsavedisable 0")
         End If
         If Tweaks_Hibernate_FastStartUp_CheckBox.Checked = True Then
             ' Fast start up is a kind of hibernation, so this turns off both.
-            RunBoosterCommand("powercfg /hibernate off")
+            RunWindowsCommand("powercfg /hibernate off")
         End If
         If Tweaks_Notifications_CheckBox.Checked = True Then
-            RunBoosterCommand("reg add HKCU\Software\Microsoft\Windows\CurrentVersion\PushNotifications /v ToastEnabled /t REG_DWORD /d 0 /f")
+            RunWindowsCommand("reg add HKCU\Software\Microsoft\Windows\CurrentVersion\PushNotifications /v ToastEnabled /t REG_DWORD /d 0 /f")
         End If
         MsgBox("Tweaks applied. Restart your PC for every tweak to take effect.")
 
@@ -289,7 +289,7 @@ Partial Public Class Form1
     Private Sub Tweaks_Create_Restore_Point_Button_Click(sender As Object, e As EventArgs) Handles Tweaks_Create_Restore_Point_Button.Click
 
         If TweaksRunAsAdmin() = False Then Exit Sub
-        RunBoosterCommand("powershell -Command ""Checkpoint-Computer -Description 'Easy Gamer Utility' -RestorePointType MODIFY_SETTINGS""")
+        RunWindowsCommand("powershell -Command ""Checkpoint-Computer -Description 'Easy Gamer Utility' -RestorePointType MODIFY_SETTINGS""")
         MsgBox("Restore point created.")
 
     End Sub
@@ -297,7 +297,7 @@ Partial Public Class Form1
     Private Sub Tweaks_Enable_Windows_Builtin_Admin_Button_Click(sender As Object, e As EventArgs) Handles Tweaks_Enable_Windows_Builtin_Admin_Button.Click
 
         If TweaksRunAsAdmin() = False Then Exit Sub
-        RunBoosterCommand("net user administrator /active:yes")
+        RunWindowsCommand("net user administrator /active:yes")
         MsgBox("The built-in Administrator account is enabled. It shows on the sign-in screen after you sign out.")
 
     End Sub
@@ -325,7 +325,7 @@ Partial Public Class Form1
                     If entry.TimeGenerated < since Then Exit For
                     Tab_Control_Diagnose_Tab_DataGridView_ProgressBar.Value += 1
                     If entry.EntryType = EventLogEntryType.Error OrElse (entry.EntryType = EventLogEntryType.Warning AndAlso Tab_Control_Diagnose_Tab_CheckBoxWarnings.Checked = True) Then
-                        Tab_Control_Diagnose_Tab_DataGridView.Rows.Add(entry.TimeGenerated, entry.Source, entry.EntryType.ToString, entry.Message)
+                        AddDiagnoseRow(entry.TimeGenerated, entry.Source, entry.EntryType.ToString, entry.Message)
                     End If
                 Next
                 Tab_Control_Diagnose_Tab_DataGridView_ProgressBar.Value = Tab_Control_Diagnose_Tab_DataGridView_ProgressBar.Maximum
@@ -356,7 +356,7 @@ Partial Public Class Form1
             Tab_Control_Diagnose_Tab_DataGridView_ProgressBar.Value += 1
             If File.GetLastWriteTime(report) >= since Then
                 ' The report's folder is named after the crash, e.g. AppCrash_game.exe_....
-                Tab_Control_Diagnose_Tab_DataGridView.Rows.Add(File.GetLastWriteTime(report), Path.GetFileName(Path.GetDirectoryName(report)), "WER Crash", report)
+                AddDiagnoseRow(File.GetLastWriteTime(report), Path.GetFileName(Path.GetDirectoryName(report)), "WER Crash", report)
             End If
         Next
         Tab_Control_Diagnose_Tab_LabelSummary.Text = Tab_Control_Diagnose_Tab_DataGridView.Rows.Count & " crash report(s) in the last " & Tab_Control_Diagnose_Tab_CheNumericUpDownDays.Value & " day(s)"
@@ -383,6 +383,14 @@ Partial Public Class Form1
             .ReadOnly = True
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect
         End With
+    End Sub
+
+    Private Sub AddDiagnoseRow(ParamArray values As Object())
+        ' The cells are filled before the row goes in: adding the first row selects it, and
+        ' DataGridView1_SelectionChanged reads its Type and Message.
+        Dim row As New DataGridViewRow()
+        row.CreateCells(Tab_Control_Diagnose_Tab_DataGridView, values)
+        Tab_Control_Diagnose_Tab_DataGridView.Rows.Add(row)
     End Sub
 
     '----------------------------------------------

@@ -27,16 +27,26 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub Chosen_Ubisoft_Connect_moves_its_cache_path_and_is_saved()
+    Public Sub Chosen_Ubisoft_Connect_moves_its_cache_path_and_comes_back_after_a_restart()
         Dim form = MainForm()
         Dim before = Ui(Function() form.Settings_Ubisoft_Connect_Path_TextBox.Text)
+        Dim fresh As Form1 = Nothing
         Try
             Ui(Sub() form.SetUbisoftConnectPath("D:\Games\Ubisoft\UbisoftConnect.exe"))
             Assert.Equal("D:\Games\Ubisoft\cache\", globalvariables.ubisoftconnectpath)
-            ' The saved line is the one Form1_Load reads back on the next start.
-            Assert.Contains("SettingsUbisoftConnectPath=D:\Games\Ubisoft\UbisoftConnect.exe", File.ReadAllLines(Path.Combine(AppFolder, "config.txt")))
+            ' A second main window runs the same start-up and reads config.txt back.
+            Dim reloaded = Ui(Function()
+                                  globalvariables.ubisoftconnectpath = ""
+                                  fresh = New Form1()
+                                  fresh.Show()
+                                  Return {fresh.Settings_Ubisoft_Connect_Path_TextBox.Text, globalvariables.ubisoftconnectpath}
+                              End Function)
+            Assert.Equal({"D:\Games\Ubisoft\UbisoftConnect.exe", "D:\Games\Ubisoft\cache\"}, reloaded)
         Finally
-            Ui(Sub() form.SetUbisoftConnectPath(before))
+            Ui(Sub()
+                   If fresh IsNot Nothing Then fresh.Dispose()
+                   form.SetUbisoftConnectPath(before)
+               End Sub)
         End Try
     End Sub
 
