@@ -37,7 +37,7 @@ Partial Public Class Form1
             ' Each path suffix begins with a backslash and is joined directly onto the base value.
             ' For example, if userprofile holds C:\Users\Player, Explorer receives
             ' C:\Users\Player\Documents\Call of Duty\players\.
-            Process.Start("explorer.exe", userprofile + "\Documents\Call of Duty\players\")
+            OpenFolderInExplorer(userprofile + "\Documents\Call of Duty\players\")
         End If
         If Game_ListBox.Text = "Diablo 4" Then
             Save_Data_Button.Text = "No save data found"
@@ -51,32 +51,32 @@ Partial Public Class Form1
 
         If Game_ListBox.Text = "FIFA 23" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\FIFA 23\")
+            OpenFolderInExplorer(userprofile + "\Documents\FIFA 23\")
         End If
 
         If Game_ListBox.Text = "GTA V" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\Rockstar Games\GTA V\Profiles\")
+            OpenFolderInExplorer(userprofile + "\Documents\Rockstar Games\GTA V\Profiles\")
         End If
 
         If Game_ListBox.Text = "Hogwarts Legacy" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\Hogwarts Legacy\Saved\SaveGames\")
+            OpenFolderInExplorer(localappdata + "\Hogwarts Legacy\Saved\SaveGames\")
         End If
 
         If Game_ListBox.Text = "Lego 2K Drive" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\My Games\Artemis\Saved\SaveGames\")
+            OpenFolderInExplorer(userprofile + "\My Games\Artemis\Saved\SaveGames\")
         End If
 
         If Game_ListBox.Text = "Redfall" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Saved Games\Arkane Studios\Redfall\")
+            OpenFolderInExplorer(userprofile + "\Saved Games\Arkane Studios\Redfall\")
         End If
 
         If Game_ListBox.Text = "Star Wars Jedi Survivor" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Saved Games\Respawn\JediSurvivor\")
+            OpenFolderInExplorer(userprofile + "\Saved Games\Respawn\JediSurvivor\")
         End If
 
         If Game_ListBox.Text = "Valorant" Then
@@ -85,7 +85,7 @@ Partial Public Class Form1
 
         If Game_ListBox.Text = "The Sims 4" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Electronic Arts\Sims 4\Saves\")
+            OpenFolderInExplorer(userprofile + "\Electronic Arts\Sims 4\Saves\")
         End If
 
         If Game_ListBox.Text = "BattleBit Remastered" Then
@@ -94,7 +94,7 @@ Partial Public Class Form1
 
         If Game_ListBox.Text = "Madden 24" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\Madden NFL 24\saves\")
+            OpenFolderInExplorer(userprofile + "\Documents\Madden NFL 24\saves\")
         End If
 
         If Game_ListBox.Text = "ARMORED CORE VI FIRES OF RUBICON" Then
@@ -108,11 +108,11 @@ Partial Public Class Form1
             End If
             ' The box text is used as the folder name directly under ArmoredCore6, with nothing
             ' appended after it.
-            Process.Start("explorer.exe", userappdataroaming + "\ArmoredCore6\" + SteamID_TextBox.Text)
+            OpenFolderInExplorer(userappdataroaming + "\ArmoredCore6\" + SteamID_TextBox.Text)
         End If
         If Game_ListBox.Text = "Starfield" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\My Games\Starfield\Saves\")
+            OpenFolderInExplorer(userprofile + "\Documents\My Games\Starfield\Saves\")
         End If
 
         If Game_ListBox.Text = "Starfield Xbox Version" Then
@@ -120,26 +120,26 @@ Partial Public Class Form1
             ' The package folder name is fixed text, so this only reaches the folder when the
             ' installed package has exactly that name. Sniper Elite 5 Xbox Version below uses the
             ' same scheme.
-            Process.Start("explorer.exe", localappdata + "\Packages\BethesdaSoftworks.ProjectGold_3275kfvn8vcwc\SystemAppData\wgs\")
+            OpenFolderInExplorer(localappdata + "\Packages\BethesdaSoftworks.ProjectGold_3275kfvn8vcwc\SystemAppData\wgs\")
         End If
         If Game_ListBox.Text = "The Crew Motorfest" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\TheCrewMotorfest\")
+            OpenFolderInExplorer(userprofile + "\Documents\TheCrewMotorfest\")
         End If
         If Game_ListBox.Text = "FC 24" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\FC 24\settings\")
+            OpenFolderInExplorer(userprofile + "\Documents\FC 24\settings\")
         End If
         If Game_ListBox.Text = "Back 4 Blood" Then
             Save_Data_Button.Text = "No save data found"
         End If
         If Game_ListBox.Text = "Battlefield V" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\Battlefield V\")
+            OpenFolderInExplorer(userprofile + "\Documents\Battlefield V\")
         End If
         If Game_ListBox.Text = "Battlefield 4" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\Battlefield 4\")
+            OpenFolderInExplorer(userprofile + "\Documents\Battlefield 4\")
         End If
         If Game_ListBox.Text = "Elden Ring" Then
             Save_Data_Button.Text = "Saved data"
@@ -149,34 +149,34 @@ Partial Public Class Form1
                 MessageBox.Show("Fill in Steam ID3 Textbox.", "Easy Game Utility", MessageBoxButtons.OK)
                 Exit Sub
             End If
-            Process.Start("explorer.exe", userappdataroaming + "\EldenRing\" + SteamID_TextBox.Text)
+            OpenFolderInExplorer(userappdataroaming + "\EldenRing\" + SteamID_TextBox.Text)
         End If
         If Game_ListBox.Text = "The Finals" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\Discovery\Saved\SaveGames\")
+            OpenFolderInExplorer(localappdata + "\Discovery\Saved\SaveGames\")
         End If
 
         ' The Steam and Xbox list entries share one save folder, so one block serves both.
         If Game_ListBox.Text = "PalWorld Steam" OrElse Game_ListBox.Text = "PalWorld Xbox Version" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\Pal\Saved\SaveGames\")
+            OpenFolderInExplorer(localappdata + "\Pal\Saved\SaveGames\")
         End If
 
 
         If Game_ListBox.Text = "Cyberpunk 2077" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Saved Games\CD Projekt Red\Cyberpunk 2077\")
+            OpenFolderInExplorer(userprofile + "\Saved Games\CD Projekt Red\Cyberpunk 2077\")
         End If
         If Game_ListBox.Text = "Hades II" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Saved Games\Hades II\")
+            OpenFolderInExplorer(userprofile + "\Saved Games\Hades II\")
         End If
         If Game_ListBox.Text = "Dota 2" Then
             Save_Data_Button.Text = "Saved data"
             ' This is an absolute path under the default Steam install location, not a per-user
             ' base. A game installed in another Steam library is not opened here. Echoes of the
             ' End below uses the same fixed location.
-            Process.Start("explorer.exe", "C:\Program Files (x86)\Steam\steamapps\common\dota 2 beta\game\dota\replays\")
+            OpenFolderInExplorer("C:\Program Files (x86)\Steam\steamapps\common\dota 2 beta\game\dota\replays\")
         End If
         If Game_ListBox.Text = "PUBG" Then
             Save_Data_Button.Text = "No save data found"
@@ -186,57 +186,57 @@ Partial Public Class Form1
         End If
         If Game_ListBox.Text = "XDefiant" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\My Games\XDefiant\Data\")
+            OpenFolderInExplorer(userprofile + "\Documents\My Games\XDefiant\Data\")
         End If
         If Game_ListBox.Text = "EA SPORTS FC 25" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\EA SPORTS FC 25\")
+            OpenFolderInExplorer(localappdata + "\EA SPORTS FC 25\")
         End If
         If Game_ListBox.Text = "Satisfactory" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\FactoryGame\Saved\SaveGames\")
+            OpenFolderInExplorer(localappdata + "\FactoryGame\Saved\SaveGames\")
         End If
         If Game_ListBox.Text = "Black Myth Wukong" Then
             Save_Data_Button.Text = "Saved data"
             ' This is a fixed absolute path with no base value, so it only matches an install at
             ' exactly this location.
-            Process.Start("explorer.exe", "c:\Steam\steamapps\common\BlackMythWukong\b1\Saved\")
+            OpenFolderInExplorer("c:\Steam\steamapps\common\BlackMythWukong\b1\Saved\")
         End If
         If Game_ListBox.Text = "Eternal Strands" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\EternalStrands\Saved\SaveGames\")
+            OpenFolderInExplorer(localappdata + "\EternalStrands\Saved\SaveGames\")
         End If
         If Game_ListBox.Text = "Final Fantasy VII Rebirth" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\My Games\FINAL FANTASY VII REBIRTH\Steam\")
+            OpenFolderInExplorer(userprofile + "\Documents\My Games\FINAL FANTASY VII REBIRTH\Steam\")
         End If
         If Game_ListBox.Text = "Ninja Gaiden 2 Black" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\NINJAGAIDEN2BLACK\Saved\SaveGames\")
+            OpenFolderInExplorer(localappdata + "\NINJAGAIDEN2BLACK\Saved\SaveGames\")
         End If
         If Game_ListBox.Text = "Dynasty Warriors: Origins" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\KoeiTecmo\DYNASTY WARRIORS ORIGINS\Saved\SaveGames\")
+            OpenFolderInExplorer(userprofile + "\Documents\KoeiTecmo\DYNASTY WARRIORS ORIGINS\Saved\SaveGames\")
         End If
         If Game_ListBox.Text = "Age of Darkness: Final Stand" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\My Games\AgeOfDarkness\Saves\")
+            OpenFolderInExplorer(userprofile + "\Documents\My Games\AgeOfDarkness\Saves\")
         End If
         If Game_ListBox.Text = "Atomic Heart" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\AtomicHeart\Saved\SaveGames\")
+            OpenFolderInExplorer(localappdata + "\AtomicHeart\Saved\SaveGames\")
         End If
         If Game_ListBox.Text = "Ender Magnolia: Bloom in the Mist" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\EnderMagnolia\Saved\SaveGames\")
+            OpenFolderInExplorer(localappdata + "\EnderMagnolia\Saved\SaveGames\")
         End If
         If Game_ListBox.Text = "Sid Meier's Civilization VII" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\My Games\Sid Meier's Civilization VII\Saves\")
+            OpenFolderInExplorer(userprofile + "\Documents\My Games\Sid Meier's Civilization VII\Saves\")
         End If
         If Game_ListBox.Text = "Sniper Elite Resistance" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\Sniper Elite Resistance\PC_ProfileSaves\")
+            OpenFolderInExplorer(localappdata + "\Sniper Elite Resistance\PC_ProfileSaves\")
         End If
         If Game_ListBox.Text = "Marvel Spider-Man 2" Then
             Save_Data_Button.Text = "Saved data"
@@ -246,81 +246,81 @@ Partial Public Class Form1
                 MessageBox.Show("Fill in Steam ID3 Textbox.", "Easy Game Utility", MessageBoxButtons.OK)
                 Exit Sub
             End If
-            Process.Start("explorer.exe", userprofile + "\Documents\Marvel's Spider-Man 2\" + SteamID_TextBox.Text)
+            OpenFolderInExplorer(userprofile + "\Documents\Marvel's Spider-Man 2\" + SteamID_TextBox.Text)
         End If
         If Game_ListBox.Text = "Kingdom Come: Deliverance II" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Saved Games\kingdomcome2\saves\")
+            OpenFolderInExplorer(userprofile + "\Saved Games\kingdomcome2\saves\")
         End If
         If Game_ListBox.Text = "Split Fiction" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\SplitFiction\")
+            OpenFolderInExplorer(localappdata + "\SplitFiction\")
         End If
         If Game_ListBox.Text = "Rise of the Ronin" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\KoeiTecmo\Ronin\Savedata\")
+            OpenFolderInExplorer(userprofile + "\Documents\KoeiTecmo\Ronin\Savedata\")
         End If
         If Game_ListBox.Text = "Sniper Elite 5" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\Sniper Elite 5\PC_ProfileSaves\")
+            OpenFolderInExplorer(localappdata + "\Sniper Elite 5\PC_ProfileSaves\")
         End If
         If Game_ListBox.Text = "Sniper Elite 5 Xbox Version" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\Packages\Rebellion.52602B995C00E_2vbwqmt31j4mr\SystemAppData\wgs\")
+            OpenFolderInExplorer(localappdata + "\Packages\Rebellion.52602B995C00E_2vbwqmt31j4mr\SystemAppData\wgs\")
         End If
         If Game_ListBox.Text = "InZOI" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\My Documents\inZOI\SaveGames\")
+            OpenFolderInExplorer(userprofile + "\My Documents\inZOI\SaveGames\")
         End If
         If Game_ListBox.Text = "Atomfall" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\Atomfall\PC_ProfileSaves\")
+            OpenFolderInExplorer(localappdata + "\Atomfall\PC_ProfileSaves\")
         End If
         If Game_ListBox.Text = "RuneScape: Dragonwilds" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\RSDragonwilds\Saved\")
+            OpenFolderInExplorer(localappdata + "\RSDragonwilds\Saved\")
         End If
         If Game_ListBox.Text = "The Elder Scrolls IV: Oblivion Remastered" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\My Games\Oblivion Remastered\Saved\SaveGames\")
+            OpenFolderInExplorer(userprofile + "\Documents\My Games\Oblivion Remastered\Saved\SaveGames\")
         End If
         If Game_ListBox.Text = "Dune: Awakening" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\DuneSandbox\Saved\Cloud\")
+            OpenFolderInExplorer(localappdata + "\DuneSandbox\Saved\Cloud\")
         End If
         If Game_ListBox.Text = "Elden Ring Nightreign" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\Nightreign\")
+            OpenFolderInExplorer(localappdata + "\Nightreign\")
         End If
         If Game_ListBox.Text = "Battlefield 6" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Documents\Battlefield 6\settings\")
+            OpenFolderInExplorer(userprofile + "\Documents\Battlefield 6\settings\")
         End If
         If Game_ListBox.Text = "Mafia The Old Country" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\Hangar 13 Games\Mafia The Old Country\SaveGames\")
+            OpenFolderInExplorer(localappdata + "\Hangar 13 Games\Mafia The Old Country\SaveGames\")
         End If
         If Game_ListBox.Text = "Grounded 2" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userprofile + "\Saved Games\Grounded2\")
+            OpenFolderInExplorer(userprofile + "\Saved Games\Grounded2\")
         End If
         If Game_ListBox.Text = "NINJA GAIDEN Ragebound" Then
             Save_Data_Button.Text = "Saved data"
             ' LocalLow has no base value of its own in this handler, so its path is built from
             ' userprofile plus "\AppData\LocalLow".
-            Process.Start("explorer.exe", userprofile + "\AppData\LocalLow\The Game Kitchen\NINJA GAIDEN Ragebound\")
+            OpenFolderInExplorer(userprofile + "\AppData\LocalLow\The Game Kitchen\NINJA GAIDEN Ragebound\")
         End If
         If Game_ListBox.Text = "Killing Floor 3" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", localappdata + "\Nightfall\Saved\SaveGames\")
+            OpenFolderInExplorer(localappdata + "\Nightfall\Saved\SaveGames\")
         End If
         If Game_ListBox.Text = "Echoes of the End" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", "C:\Program Files (x86)\Steam\steamapps\common\Echoes_of_the_End\TheDarken\Saved\SaveGames")
+            OpenFolderInExplorer("C:\Program Files (x86)\Steam\steamapps\common\Echoes_of_the_End\TheDarken\Saved\SaveGames")
         End If
         If Game_ListBox.Text = "Warhammer 40,000: Dawn of War - Definitive Edition" Then
             Save_Data_Button.Text = "Saved data"
-            Process.Start("explorer.exe", userappdataroaming + "\Relic Entertainment\Dawn of War\Profiles\")
+            OpenFolderInExplorer(userappdataroaming + "\Relic Entertainment\Dawn of War\Profiles\")
         End If
     End Sub
 

@@ -29,7 +29,7 @@ Partial Public Class Form1
             ' Each suffix begins with a backslash. The base value is therefore joined without a
             ' trailing separator, and a base ending in "\" would produce a doubled separator in
             ' every path below.
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\Battlefield 2042\settings\")
+            OpenFolderInExplorer(userprofile + "\Documents\Battlefield 2042\settings\")
 
         End If
 
@@ -47,7 +47,7 @@ Partial Public Class Form1
                 ' Only an empty box is rejected. Spaces or a non-numeric entry still pass the
                 ' check and are inserted as typed between "userdata\" and the next segment, so
                 ' Explorer receives whatever the user entered.
-                System.Diagnostics.Process.Start("explorer.exe", "C:\Program Files (x86)\Steam\userdata\" + SteamID_TextBox.Text + "\730\local\cfg\")
+                OpenFolderInExplorer("C:\Program Files (x86)\Steam\userdata\" + SteamID_TextBox.Text + "\730\local\cfg\")
 
             End If
 
@@ -56,77 +56,77 @@ Partial Public Class Form1
         If Game_ListBox.Text = "Call Of Duty MW2 / MW3 / Warzone" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\Call of Duty\players\")
+            OpenFolderInExplorer(userprofile + "\Documents\Call of Duty\players\")
 
         End If
 
         If Game_ListBox.Text = "Diablo 4" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\Diablo IV\")
+            OpenFolderInExplorer(userprofile + "\Documents\Diablo IV\")
 
         End If
 
         If Game_ListBox.Text = "Fortnite" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\FortniteGame\Saved\Config\")
+            OpenFolderInExplorer(localappdata + "\FortniteGame\Saved\Config\")
 
         End If
 
         If Game_ListBox.Text = "FIFA 23" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\FIFA 23\")
+            OpenFolderInExplorer(userprofile + "\Documents\FIFA 23\")
 
         End If
 
         If Game_ListBox.Text = "GTA V" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\Rockstar Games\GTA V\")
+            OpenFolderInExplorer(userprofile + "\Documents\Rockstar Games\GTA V\")
 
         End If
 
         If Game_ListBox.Text = "Hogwarts Legacy" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\Hogwarts Legacy\Saved\Config\WindowsNoEditor\")
+            OpenFolderInExplorer(localappdata + "\Hogwarts Legacy\Saved\Config\WindowsNoEditor\")
 
         End If
 
         If Game_ListBox.Text = "Lego 2K Drive" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\My Games\Artemis\Saved\Config\WindowsClient\")
+            OpenFolderInExplorer(userprofile + "\Documents\My Games\Artemis\Saved\Config\WindowsClient\")
 
         End If
 
         If Game_ListBox.Text = "Redfall" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Saved Games\Arkane Studios\Redfall\")
+            OpenFolderInExplorer(userprofile + "\Saved Games\Arkane Studios\Redfall\")
 
         End If
 
         If Game_ListBox.Text = "Star Wars Jedi Survivor" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\SwGame\Saved\Config\WindowsNoEditor\")
+            OpenFolderInExplorer(localappdata + "\SwGame\Saved\Config\WindowsNoEditor\")
 
         End If
 
         If Game_ListBox.Text = "Valorant" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\VALORANT\Saved\Config\")
+            OpenFolderInExplorer(localappdata + "\VALORANT\Saved\Config\")
 
         End If
 
         If Game_ListBox.Text = "The Sims 4" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Electronic Arts\Sims 4\")
+            OpenFolderInExplorer(userprofile + "\Electronic Arts\Sims 4\")
 
         End If
 
@@ -134,42 +134,42 @@ Partial Public Class Form1
 
             Config_Button.Text = "Config files"
             ' Unlike most entries, this argument names a single file rather than a folder.
-            System.Diagnostics.Process.Start("explorer.exe", userappdataroaming + "\BattleBitConfig.ini")
+            OpenFolderInExplorer(userappdataroaming + "\BattleBitConfig.ini")
 
         End If
 
         If Game_ListBox.Text = "Madden 24" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\Madden NFL 24\")
+            OpenFolderInExplorer(userprofile + "\Documents\Madden NFL 24\")
 
         End If
 
         If Game_ListBox.Text = "ARMORED CORE VI FIRES OF RUBICON" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userappdataroaming + "\ArmoredCore6\")
+            OpenFolderInExplorer(userappdataroaming + "\ArmoredCore6\")
 
         End If
 
         If Game_ListBox.Text = "Starfield" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\My Games\Starfield\")
+            OpenFolderInExplorer(userprofile + "\Documents\My Games\Starfield\")
 
         End If
 
         If Game_ListBox.Text = "The Crew Motorfest" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\TheCrewMotorfest\")
+            OpenFolderInExplorer(userprofile + "\Documents\TheCrewMotorfest\")
 
         End If
 
         If Game_ListBox.Text = "Payday 3" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\PAYDAY3\Saved\Config\WinGDK\")
+            OpenFolderInExplorer(localappdata + "\PAYDAY3\Saved\Config\WinGDK\")
 
         End If
 
@@ -177,42 +177,42 @@ Partial Public Class Form1
 
             Config_Button.Text = "Config files"
             ' This argument is also a file path, not a folder.
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\FC 24\fcsetup.ini")
+            OpenFolderInExplorer(userprofile + "\Documents\FC 24\fcsetup.ini")
 
         End If
 
         If Game_ListBox.Text = "Back 4 Blood" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\Back4Blood\WinGDK\Saved\Config\WinGDK\")
+            OpenFolderInExplorer(localappdata + "\Back4Blood\WinGDK\Saved\Config\WinGDK\")
 
         End If
 
         If Game_ListBox.Text = "Battlefield V" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\Battlefield V\settings\")
+            OpenFolderInExplorer(userprofile + "\Documents\Battlefield V\settings\")
 
         End If
 
         If Game_ListBox.Text = "Battlefield 4" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\Battlefield 4\settings\")
+            OpenFolderInExplorer(userprofile + "\Documents\Battlefield 4\settings\")
 
         End If
 
         If Game_ListBox.Text = "Elden Ring" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userappdataroaming + "\EldenRing\")
+            OpenFolderInExplorer(userappdataroaming + "\EldenRing\")
 
         End If
 
         If Game_ListBox.Text = "The Finals" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\Discovery\Saved\Config\WindowsClient\")
+            OpenFolderInExplorer(localappdata + "\Discovery\Saved\Config\WindowsClient\")
 
         End If
 
@@ -221,21 +221,21 @@ Partial Public Class Form1
         If Game_ListBox.Text = "PalWorld Steam" OrElse Game_ListBox.Text = "PalWorld Xbox Version" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\Pal\Saved\Config\Windows\")
+            OpenFolderInExplorer(localappdata + "\Pal\Saved\Config\Windows\")
 
         End If
 
         If Game_ListBox.Text = "Cyberpunk 2077" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\CD Projekt Red\Cyberpunk 2077\")
+            OpenFolderInExplorer(localappdata + "\CD Projekt Red\Cyberpunk 2077\")
 
         End If
 
         If Game_ListBox.Text = "Hades II" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Saved Games\Hades II\")
+            OpenFolderInExplorer(userprofile + "\Saved Games\Hades II\")
 
         End If
 
@@ -244,133 +244,133 @@ Partial Public Class Form1
             Config_Button.Text = "Config files"
             ' This folder is under a fixed Steam install location. It only matches when Steam uses
             ' that default path and drive.
-            System.Diagnostics.Process.Start("explorer.exe", "C:\Program Files (x86)\Steam\steamapps\common\dota 2 beta\game\dota\cfg\")
+            OpenFolderInExplorer("C:\Program Files (x86)\Steam\steamapps\common\dota 2 beta\game\dota\cfg\")
 
         End If
 
         If Game_ListBox.Text = "PUBG" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\TslGame\Saved\Config\WindowsNoEditor\")
+            OpenFolderInExplorer(localappdata + "\TslGame\Saved\Config\WindowsNoEditor\")
 
         End If
 
         If Game_ListBox.Text = "Naraka: Bladepoint" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\LocalLow\24Entertainment\Naraka\")
+            OpenFolderInExplorer(localappdata + "\LocalLow\24Entertainment\Naraka\")
 
         End If
 
         If Game_ListBox.Text = "XDefiant" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\My Games\XDefiant\")
+            OpenFolderInExplorer(userprofile + "\Documents\My Games\XDefiant\")
 
         End If
 
         If Game_ListBox.Text = "EA SPORTS FC 25" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\EA SPORTS FC 25\")
+            OpenFolderInExplorer(localappdata + "\EA SPORTS FC 25\")
 
         End If
 
         If Game_ListBox.Text = "Satisfactory" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\FactoryGame\Saved\Config\")
+            OpenFolderInExplorer(localappdata + "\FactoryGame\Saved\Config\")
 
         End If
 
         If Game_ListBox.Text = "Eternal Strands" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\EternalStrands\Saved\Config\Windows\")
+            OpenFolderInExplorer(localappdata + "\EternalStrands\Saved\Config\Windows\")
 
         End If
 
         If Game_ListBox.Text = "Final Fantasy VII Rebirth" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\My Games\FINAL FANTASY VII REBIRTH\Saved\Config\WindowsNoEditor\")
+            OpenFolderInExplorer(userprofile + "\Documents\My Games\FINAL FANTASY VII REBIRTH\Saved\Config\WindowsNoEditor\")
 
         End If
 
         If Game_ListBox.Text = "Ninja Gaiden 2 Black" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\NINJAGAIDEN2BLACK\Saved\Config\Windows\")
+            OpenFolderInExplorer(localappdata + "\NINJAGAIDEN2BLACK\Saved\Config\Windows\")
 
         End If
 
         If Game_ListBox.Text = "Dynasty Warriors: Origins" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\KoeiTecmo\DYNASTY WARRIORS ORIGINS\Ini\")
+            OpenFolderInExplorer(userprofile + "\Documents\KoeiTecmo\DYNASTY WARRIORS ORIGINS\Ini\")
 
         End If
 
         If Game_ListBox.Text = "Age of Darkness: Final Stand" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\Achilles\Saved\Config\WindowsNoEditor\")
+            OpenFolderInExplorer(localappdata + "\Achilles\Saved\Config\WindowsNoEditor\")
 
         End If
 
         If Game_ListBox.Text = "Atomic Heart" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\AtomicHeart\Saved\Config\")
+            OpenFolderInExplorer(localappdata + "\AtomicHeart\Saved\Config\")
 
         End If
 
         If Game_ListBox.Text = "Ender Magnolia: Bloom in the Mist" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\EnderMagnolia\Saved\Config\Windows\")
+            OpenFolderInExplorer(localappdata + "\EnderMagnolia\Saved\Config\Windows\")
 
         End If
 
         If Game_ListBox.Text = "Sid Meier's Civilization VII" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\Firaxis Games\Sid Meier's Civilization VII\")
+            OpenFolderInExplorer(localappdata + "\Firaxis Games\Sid Meier's Civilization VII\")
 
         End If
 
         If Game_ListBox.Text = "Sniper Elite Resistance" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\Sniper Elite Resistance\")
+            OpenFolderInExplorer(localappdata + "\Sniper Elite Resistance\")
 
         End If
 
         If Game_ListBox.Text = "Kingdom Come: Deliverance II" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Saved Games\kingdomcome\profiles\default\")
+            OpenFolderInExplorer(userprofile + "\Saved Games\kingdomcome\profiles\default\")
 
         End If
 
         If Game_ListBox.Text = "Split Fiction" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\SplitFiction\")
+            OpenFolderInExplorer(localappdata + "\SplitFiction\")
 
         End If
 
         If Game_ListBox.Text = "Rise of the Ronin" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\KoeiTecmo\Ronin\")
+            OpenFolderInExplorer(userprofile + "\Documents\KoeiTecmo\Ronin\")
 
         End If
 
         If Game_ListBox.Text = "Sniper Elite 5" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\Sniper Elite 5\")
+            OpenFolderInExplorer(localappdata + "\Sniper Elite 5\")
 
         End If
 
@@ -379,35 +379,35 @@ Partial Public Class Form1
         If Game_ListBox.Text = "Sniper Elite 5 Xbox Version" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\Sniper Elite 5\")
+            OpenFolderInExplorer(localappdata + "\Sniper Elite 5\")
 
         End If
 
         If Game_ListBox.Text = "InZOI" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\BlueClient\Saved\Config\Windows\")
+            OpenFolderInExplorer(localappdata + "\BlueClient\Saved\Config\Windows\")
 
         End If
 
         If Game_ListBox.Text = "Atomfall" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\Atomfall\")
+            OpenFolderInExplorer(localappdata + "\Atomfall\")
 
         End If
 
         If Game_ListBox.Text = "RuneScape: Dragonwilds" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\RSDragonwilds\Saved\Config\")
+            OpenFolderInExplorer(localappdata + "\RSDragonwilds\Saved\Config\")
 
         End If
 
         If Game_ListBox.Text = "The Elder Scrolls IV: Oblivion Remastered" Then
 
             Config_Button.Text = "Config files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\My Games\Oblivion Remastered\Saved\Config\")
+            OpenFolderInExplorer(userprofile + "\Documents\My Games\Oblivion Remastered\Saved\Config\")
 
         End If
 
@@ -437,7 +437,7 @@ Partial Public Class Form1
             ' No Steam ID is needed here, because the mod folder is in the shared install
             ' directory rather than under per-user data.
             Mods_Button.Text = "Mod files"
-            System.Diagnostics.Process.Start("explorer.exe", "C:\Program Files (x86)\Steam\steamapps\common\Counter-Strike Global Offensive\csgo\")
+            OpenFolderInExplorer("C:\Program Files (x86)\Steam\steamapps\common\Counter-Strike Global Offensive\csgo\")
 
         End If
 
@@ -462,7 +462,7 @@ Partial Public Class Form1
         If Game_ListBox.Text = "FIFA 23" Then
 
             Mods_Button.Text = "Mod files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Documents\FIFA 23\settings\")
+            OpenFolderInExplorer(userprofile + "\Documents\FIFA 23\settings\")
 
         End If
 
@@ -471,14 +471,14 @@ Partial Public Class Form1
             Mods_Button.Text = "Mod files"
             ' This is a fixed Steam install path. A game installed in another library folder or
             ' drive is not found through this button.
-            System.Diagnostics.Process.Start("explorer.exe", "C:\Program Files (x86)\Steam\steamapps\common\Grand Theft Auto V\mods\")
+            OpenFolderInExplorer("C:\Program Files (x86)\Steam\steamapps\common\Grand Theft Auto V\mods\")
 
         End If
 
         If Game_ListBox.Text = "Hogwarts Legacy" Then
 
             Mods_Button.Text = "Mod files"
-            System.Diagnostics.Process.Start("explorer.exe", "C:\Program Files (x86)\Steam\steamapps\common\Hogwarts Legacy\Phoenix\Content\Paks\")
+            OpenFolderInExplorer("C:\Program Files (x86)\Steam\steamapps\common\Hogwarts Legacy\Phoenix\Content\Paks\")
 
         End If
 
@@ -497,7 +497,7 @@ Partial Public Class Form1
         If Game_ListBox.Text = "Star Wars Jedi Survivor" Then
 
             Mods_Button.Text = "Mod files"
-            System.Diagnostics.Process.Start("explorer.exe", "C:\Program Files (x86)\Steam\steamapps\common\Jedi Survivor\SwGame\Content\Paks\")
+            OpenFolderInExplorer("C:\Program Files (x86)\Steam\steamapps\common\Jedi Survivor\SwGame\Content\Paks\")
 
         End If
 
@@ -510,7 +510,7 @@ Partial Public Class Form1
         If Game_ListBox.Text = "The Sims 4" Then
 
             Mods_Button.Text = "Mod files"
-            System.Diagnostics.Process.Start("explorer.exe", userprofile + "\Electronic Arts\Sims 4\Mods\")
+            OpenFolderInExplorer(userprofile + "\Electronic Arts\Sims 4\Mods\")
 
         End If
 
@@ -541,7 +541,7 @@ Partial Public Class Form1
         If Game_ListBox.Text = "Elden Ring" Then
 
             Mods_Button.Text = "Mod files"
-            System.Diagnostics.Process.Start("explorer.exe", "C:\Program Files (x86)\steam\steamapps\common\Elden Ring\game\mods\")
+            OpenFolderInExplorer("C:\Program Files (x86)\steam\steamapps\common\Elden Ring\game\mods\")
 
         End If
 
@@ -554,7 +554,7 @@ Partial Public Class Form1
         If Game_ListBox.Text = "PalWorld Steam" Then
 
             Mods_Button.Text = "Mod files"
-            System.Diagnostics.Process.Start("explorer.exe", "C:\Program Files (x86)\Steam\steamapps\common\Palworld\Pal\Binaries\Win64\Mods\")
+            OpenFolderInExplorer("C:\Program Files (x86)\Steam\steamapps\common\Palworld\Pal\Binaries\Win64\Mods\")
 
         End If
 
@@ -563,7 +563,7 @@ Partial Public Class Form1
             Mods_Button.Text = "Mod files"
             ' This name is matched only in this handler. A selection must carry exactly this text
             ' to reach this folder.
-            System.Diagnostics.Process.Start("explorer.exe", localappdata + "\Pal\Saved\Config\WinGDK\Mods\")
+            OpenFolderInExplorer(localappdata + "\Pal\Saved\Config\WinGDK\Mods\")
 
         End If
 

@@ -49,7 +49,7 @@ Public Class GameFixerTests
         ' One free attempt was used and saved before the count was put back.
         Assert.Equal("4", left)
         Assert.Equal("All Done, Launching Fortnite :)", Ui(Function() form.Game_Fixer_Fortnite_Label.Text))
-        Assert.Contains("explorer.exe com.epicgames.launcher://apps/Fortnite", StubLog())
+        Assert.True(WaitFor(Function() StubLog().Contains("explorer.exe com.epicgames.launcher://apps/Fortnite")))
     End Sub
 
     <Fact>

@@ -33,9 +33,15 @@ Public Module TestHost
         If uiControl IsNot Nothing Then Return
         Dim ready As New ManualResetEventSlim()
         Dim t As New Thread(Sub()
+                                ' The program's own handler (My.Application) is not running here; report instead of
+                                ' letting WinForms open its modal error dialog, which would stall every later test.
+                                AddHandler Application.ThreadException, Sub(o, ev) Console.Error.WriteLine(ev.Exception)
                                 uiControl = New Control()
                                 uiControl.CreateControl()
                                 Dim handle = uiControl.Handle
+                                ' The program's globals read the main window when first used, and default form
+                                ' instances belong to the thread that asks, so they are made here first.
+                                Dim unused = globalvariables.localappdata
                                 ready.Set()
                                 Application.Run()
                             End Sub)
@@ -75,9 +81,9 @@ Public Module TestHost
         Return False
     End Function
 
-    ''' <summary>Clicks a control as the user does (labels and picture boxes have no PerformClick); call on the UI thread.</summary>
+    ''' <summary>Clicks a control on the UI thread as the user does (labels and picture boxes have no PerformClick).</summary>
     Public Sub ClickOn(target As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+        Ui(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty}))
     End Sub
 
     ''' <summary>The stand-ins' log lines (explorer.exe, cmd.exe, taskmgr.exe calls).</summary>
@@ -91,6 +97,8 @@ Public Module TestHost
         Ui(Sub()
                If Not Easy_Gamer_Utility.My.MyProject.Forms.Form1.Visible Then Easy_Gamer_Utility.My.MyProject.Forms.Form1.Show()
            End Sub)
+        ' Form1_Load runs on after its first Await; it clears EGUFirstLoadDontSave when it is done.
+        WaitFor(Function() EGUFirstLoadDontSave = "False", 60)
         Return Ui(Function() Easy_Gamer_Utility.My.MyProject.Forms.Form1)
     End Function
 
