@@ -22,6 +22,7 @@ Public Module TestHost
         Dim stubs = Path.Combine(TestSourceFolder(), "..", "stubs")
         Environment.SetEnvironmentVariable("PATH", stubs & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
         Environment.SetEnvironmentVariable("EGU_STUB_LOG", Path.Combine(home, "share", "stubs.log"))
+        EnsureUiThread()
         Return Path.Combine(home, "share")
     End Function
 
@@ -31,16 +32,18 @@ Public Module TestHost
 
     Private Sub EnsureUiThread()
         If uiControl IsNot Nothing Then Return
+        ' Only locals are touched on the new thread: this runs while the module itself is being set up.
         Dim ready As New ManualResetEventSlim()
+        Dim made As Control = Nothing
         Dim t As New Thread(Sub()
-                                ' The program's own handler (My.Application) is not running here; report instead of
+                                ' The program's own handler (My.Application) is not running here; log instead of
                                 ' letting WinForms open its modal error dialog, which would stall every later test.
-                                AddHandler Application.ThreadException, Sub(o, ev) Console.Error.WriteLine(ev.Exception)
-                                uiControl = New Control()
-                                uiControl.CreateControl()
-                                Dim handle = uiControl.Handle
-                                ' The program's globals read the main window when first used, and default form
-                                ' instances belong to the thread that asks, so they are made here first.
+                                AddHandler Application.ThreadException, Sub(o, ev) File.AppendAllText(Path.Combine(Path.GetTempPath(), "egu-tests-ui-errors.log"), ev.Exception.ToString() & vbLf)
+                                ' The first control made sets the thread that Await continuations return to, and
+                                ' the program's globals make the main window when first used, so both happen here.
+                                made = New Control()
+                                made.CreateControl()
+                                Dim handle = made.Handle
                                 Dim unused = globalvariables.localappdata
                                 ready.Set()
                                 Application.Run()
@@ -49,6 +52,7 @@ Public Module TestHost
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
         ready.Wait()
+        uiControl = made
     End Sub
 
     ''' <summary>Runs the action on the UI thread and rethrows what it throws.</summary>
