@@ -1109,11 +1109,9 @@ SkipActivation:
                         Tab_Control_Tweaks_Label_Click(Tab_Control_Tweaks_Label, Nothing)
                     End If
                 End If
-                ' EGUStartUp1 and EGUStartUp2 both write the same combo box, so whichever line
-                ' comes later in the file sets its text.
                 If line.Contains("EGUStartUp2=") Then
                     eguconfigfilepath = eguconfigfilepath.Replace("EGUStartUp2=", "")
-                    Settings_Startup_Tab_ComboBox1.Text = eguconfigfilepath
+                    Settings_Startup_Tab_ComboBox2.Text = eguconfigfilepath
                     If eguconfigfilepath = "Game Launchers" Then
                         Clean_Tab_TabControl_Game_Launchers_Label_Click(Clean_Tab_TabControl_Game_Launchers_Label, Nothing)
                     End If
@@ -1604,11 +1602,12 @@ SkipActivation:
                     End If
                     Exit For
                 ElseIf EnvironmentCommand.ToLower() = "-reset" Then
-                    ' Only config.txt is deleted. Values already read from it during this load
-                    ' stay in the form.
+                    ' config.txt is deleted and the program ends, as the tray menu's Exit ends it,
+                    ' before the end of this load could write the values read from it back.
                     File.Delete(localappdata & "\ValdaNix\Easy Gamer Utility\config.txt")
                     MsgBox("Reset complete, Now restart Easy Gamer Utility")
-                    Exit For
+                    NotifyIcon1.Dispose()
+                    End
                 End If
             Next
         End If
@@ -1850,6 +1849,12 @@ SkipActivation:
         If System.IO.File.Exists(startupShortcutPath) Then
             System.IO.File.Delete(startupShortcutPath)
             SaveSettingsSub()
+        End If
+
+        '---------------------------------------------------------------------------------------------------------------------------
+        ' Analytics consent is asked until the user has chosen once
+        If Not File.Exists(localappdata & "\ValdaNix\Easy Gamer Utility\analytics-consent.txt") Then
+            AnalyticsForm.Show()
         End If
 
         '---------------------------------------------------------------------------------------------------------------------------

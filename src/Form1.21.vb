@@ -60,8 +60,7 @@ Partial Public Class Form1
             configwriter.WriteLine("GL2UbisoftAppDesktopPosition=" & DesktopGL2UbisoftAppForm.Left & "," & DesktopGL2UbisoftAppForm.Top)
             configwriter.WriteLine("GL2RobloxDesktopSize=" & DesktopGL2RobloxForm.Width & "," & DesktopGL2RobloxForm.Height)
             configwriter.WriteLine("GL2RobloxDesktopPosition=" & DesktopGL2RobloxForm.Left & "," & DesktopGL2RobloxForm.Top)
-            ' Both startup lines set the first combo box on load, so the sub-tab line goes first and
-            ' the main-tab line, written last, leaves the box with its own text.
+            ' The sub-tab line goes first: the main-tab line, read last, opens its page after it.
             configwriter.WriteLine("EGUStartUp2=" & Settings_Startup_Tab_ComboBox2.Text)
             configwriter.WriteLine("EGUStartUp1=" & Settings_Startup_Tab_ComboBox1.Text)
             configwriter.WriteLine("SettingsUbisoftConnectPath=" & Settings_Ubisoft_Connect_Path_TextBox.Text)

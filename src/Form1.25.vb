@@ -100,6 +100,24 @@ Partial Public Class Form1
     '---------------------------------------------------------------------------------------------------------------------------
     'Settings
 
+    Private Sub Settings_Save_Button_Click(sender As Object, e As EventArgs) Handles Settings_Save_Button.Click
+        SaveSettingsSub()
+        Settings_Saved_Label.Visible = True
+    End Sub
+
+    Private Sub Settings_Resource_Monitor_Alerts_CheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles Settings_Resource_Monitor_Alerts_CheckBox.CheckedChanged
+        ' Form1_Load starts the timer itself for the saved setting.
+        If EGUFirstLoadDontSave = "True" Then
+            Exit Sub
+        End If
+        If Settings_Resource_Monitor_Alerts_CheckBox.Checked = True Then
+            Resource_Monitor_Alerts_Timer.Start()
+            Resource_Monitor_Log_RichTextBox.AppendText("Resource Monitor started..." & Environment.NewLine)
+        Else
+            Resource_Monitor_Alerts_Timer.Stop()
+        End If
+    End Sub
+
     Private Sub Settings_Contact_Us_Label_Click(sender As Object, e As EventArgs) Handles Settings_Contact_Us_Label.Click
         Process.Start("explorer.exe", "https://vendor.example/contact-us/")
     End Sub

@@ -1,34 +1,44 @@
 Public Class Form1MembersTests
 
     <Fact>
-    Public Sub Saved_settings_come_back_in_a_fresh_window()
+    Public Sub Save_Settings_button_saves_what_comes_back_in_a_fresh_window()
         Dim form = MainForm()
         Dim config = Path.Combine(AppFolder, "config.txt")
         Dim savedConfig = If(File.Exists(config), File.ReadAllText(config), Nothing)
         Dim startTabs = Ui(Function() {form.Settings_Startup_Tab_ComboBox1.Text, form.Settings_Startup_Tab_ComboBox2.Text, form.SaveDataBackup_Backup_Path_TextBox.Text})
         Dim fresh As Form1 = Nothing
         Try
+            Dim monitoring = Ui(Function()
+                                    form.Launch_Games_ListBox.Items.Add("C:\Games\Test Game.exe")
+                                    form.Booster_Tab_Custom_Panel_ListBox1.Items.Add("first.exe")
+                                    form.Booster_Tab_Custom_Panel_ListBox1.Items.Add("second.exe")
+                                    form.SaveDataBackup_Backup_Path_TextBox.Text = "D:\Backups"
+                                    form.Settings_Startup_Tab_ComboBox1.Text = "Network Tab"
+                                    form.Settings_Startup_Tab_ComboBox2.Text = "Server Status"
+                                    form.Settings_Resource_Monitor_Alerts_CheckBox.Checked = True
+                                    ClickOn(form.Settings_Save_Button)
+                                    Return form.Resource_Monitor_Alerts_Timer.Enabled
+                                End Function)
+            Assert.True(monitoring)
+            ' A second main window runs the same start-up and reads config.txt back.
             Ui(Sub()
-                   form.Launch_Games_ListBox.Items.Add("C:\Games\Test Game.exe")
-                   form.Booster_Tab_Custom_Panel_ListBox1.Items.Add("first.exe")
-                   form.Booster_Tab_Custom_Panel_ListBox1.Items.Add("second.exe")
-                   form.SaveDataBackup_Backup_Path_TextBox.Text = "D:\Backups"
-                   form.Settings_Startup_Tab_ComboBox1.Text = "Network Tab"
-                   form.Settings_Startup_Tab_ComboBox2.Text = "Server Status"
-                   form.SaveSettingsSub()
-                   ' A second main window runs the same start-up and reads config.txt back.
                    fresh = New Form1()
                    fresh.Show()
                End Sub)
             Dim loaded = Ui(Function() {String.Join("|", fresh.Launch_Games_ListBox.Items.Cast(Of String)),
                                         String.Join("|", fresh.Booster_Tab_Custom_Panel_ListBox1.Items.Cast(Of String)),
                                         fresh.SaveDataBackup_Backup_Path_TextBox.Text,
-                                        fresh.Settings_Startup_Tab_ComboBox1.Text,
-                                        fresh.Main_TabControl.SelectedIndex & "," & fresh.Network_Tab_TabControl.SelectedIndex})
-            Assert.Equal({"C:\Games\Test Game.exe", "first.exe|second.exe", "D:\Backups", "Network Tab", "3,1"}, loaded)
+                                        fresh.Settings_Startup_Tab_ComboBox1.Text & "," & fresh.Settings_Startup_Tab_ComboBox2.Text,
+                                        fresh.Main_TabControl.SelectedIndex & "," & fresh.Network_Tab_TabControl.SelectedIndex,
+                                        fresh.Settings_Resource_Monitor_Alerts_CheckBox.Checked.ToString()})
+            Assert.Equal({"C:\Games\Test Game.exe", "first.exe|second.exe", "D:\Backups", "Network Tab,Server Status", "3,1", "True"}, loaded)
+            Ui(Sub() form.Settings_Resource_Monitor_Alerts_CheckBox.Checked = False)
+            Assert.False(Ui(Function() form.Resource_Monitor_Alerts_Timer.Enabled))
         Finally
             Ui(Sub()
                    If fresh IsNot Nothing Then fresh.Dispose()
+                   form.Settings_Resource_Monitor_Alerts_CheckBox.Checked = False
+                   form.Settings_Saved_Label.Visible = False
                    form.Launch_Games_ListBox.Items.Remove("C:\Games\Test Game.exe")
                    form.Booster_Tab_Custom_Panel_ListBox1.Items.Remove("first.exe")
                    form.Booster_Tab_Custom_Panel_ListBox1.Items.Remove("second.exe")

@@ -17,4 +17,55 @@ Public Class StartupTests
         Assert.True(WaitFor(Function() StubLog().Contains("https://vendor.example/downloads/easy-gamer-utility-pro/")))
     End Sub
 
+    <Fact>
+    Public Sub Consent_window_opens_until_a_choice_is_made_and_the_choice_is_kept()
+        Dim form = MainForm()
+        Dim consentFile = Path.Combine(AppFolder, "analytics-consent.txt")
+        Dim fresh As Form1 = Nothing
+        Try
+            File.Delete(consentFile)
+            Ui(Sub()
+                   Easy_Gamer_Utility.My.MyProject.Forms.AnalyticsForm.Close()
+                   fresh = New Form1()
+                   fresh.Show()
+               End Sub)
+            Assert.True(WaitFor(Function() Easy_Gamer_Utility.My.MyProject.Forms.AnalyticsForm.Visible))
+            Ui(Sub()
+                   Easy_Gamer_Utility.My.MyProject.Forms.AnalyticsForm.Enable_Analytics_Button.PerformClick()
+                   fresh.Dispose()
+                   fresh = New Form1()
+                   fresh.Show()
+               End Sub)
+            Assert.Equal("ENABLED", File.ReadAllText(consentFile))
+            Assert.True(WaitFor(Function() fresh.Settings_Share_Usage_Analytics_CheckBox.Checked))
+            Assert.False(Ui(Function() Easy_Gamer_Utility.My.MyProject.Forms.AnalyticsForm.Visible))
+        Finally
+            Ui(Sub()
+                   If fresh IsNot Nothing Then fresh.Dispose()
+                   form.Settings_Share_Usage_Analytics_CheckBox.Checked = False
+                   form.SaveSettingsSub()
+               End Sub)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Reset_switch_leaves_no_old_setting_behind()
+        ' The program runs on its own display with its own data folder; its reset message is
+        ' answered with Enter while config.txt is gone, until the program has ended.
+        Dim home = Path.Combine(DataHome, "reset-home")
+        Dim folder = Path.Combine(home, "share", "ValdaNix", "Easy Gamer Utility")
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "config.txt"), "EGUStartUp1=Network Tab" & vbLf)
+        File.WriteAllText(Path.Combine(folder, "analytics-consent.txt"), "DISABLED")
+        Dim start As New ProcessStartInfo("xvfb-run", "-a bash -c 'timeout 40 mono ""$EGU_EXE"" -reset & while kill -0 $! 2>/dev/null; do sleep 1; [ -e ""$EGU_CONFIG"" ] || xdotool key Return; done'") With {.UseShellExecute = False}
+        start.EnvironmentVariables("HOME") = home
+        start.EnvironmentVariables("XDG_DATA_HOME") = Path.Combine(home, "share")
+        start.EnvironmentVariables("EGU_EXE") = New Uri(GetType(Form1).Assembly.CodeBase).LocalPath
+        start.EnvironmentVariables("EGU_CONFIG") = Path.Combine(folder, "config.txt")
+        Using program = Process.Start(start)
+            Assert.True(program.WaitForExit(60000))
+        End Using
+        Assert.False(File.Exists(Path.Combine(folder, "config.txt")))
+    End Sub
+
 End Class
