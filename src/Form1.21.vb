@@ -297,7 +297,7 @@ Partial Public Class Form1
     ''' Opening Settings leaves every main label white and starts on its Settings sub-page, the
     ''' steps Tab_Control_Diagnose_Resource_Monitor_Check_Button_Click repeats.
     ''' </summary>
-    Private Sub Tab_Control_Settings_PictureBox_Click(sender As Object, e As EventArgs) Handles Tab_Control_Settings_PictureBox.Click, Tab_Control_Settings_Label.Click
+    Private Sub Tab_Control_Settings_PictureBox_Click(sender As Object, e As EventArgs) Handles Tab_Control_Settings_PictureBox.Click, Tab_Control_Settings_Label.Click, ToolStripMenuItem4.Click
         ShowTab(Main_TabControl, 6, Tab_Control_Settings_PictureBox)
         ShowTab(Settings_Tab_Main_TabControl, 0, Settings_Tab_TabControl_Settings_Label)
     End Sub

@@ -4,12 +4,51 @@ Partial Public Class Form1
     '---------------------------------------------------------------------------------------------------------------------------
     'Main window
 
-    Private Sub Main_Upgrade_Pro_Button_Click(sender As Object, e As EventArgs) Handles Main_Upgrade_Pro_Button.Click, Settings_Upgrade_Button2.Click
+    Private Sub Main_Upgrade_Pro_Button_Click(sender As Object, e As EventArgs) Handles Main_Upgrade_Pro_Button.Click, Settings_Upgrade_Button2.Click, ToolStripMenuItem11.Click
         ' Same prompt as the PRO gates: Pricing on its first tab, never shown in a store build.
         Pricing.TabControl1.SelectedIndex = 0
         If IsMSStoreBuild = False Then
             Pricing.Show()
         End If
+    End Sub
+
+    '---------------------------------------------------------------------------------------------------------------------------
+    'Main menu: Tools pages and the Quick Launch items the GB bar also opens
+
+    Private Sub Advanced_Cleaner_Menu_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem5.Click
+        Tab_Control_Clean_Label_Click(Tab_Control_Clean_Label, Nothing)
+        Clean_Tab_TabControl_Cleaner_Label_Click(Clean_Tab_TabControl_Cleaner_Label, Nothing)
+    End Sub
+
+    Private Sub Ping_Tool_Menu_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem7.Click
+        Tab_Control_Network_Label_Click(Tab_Control_Network_Label, Nothing)
+        Network_Tab_TabControl_Ping_Tool_Label_Click(Network_Tab_TabControl_Ping_Tool_Label, Nothing)
+    End Sub
+
+    Private Sub Game_Launcher_Menu_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem8.Click
+        Tab_Control_Launch_Label_Click(Tab_Control_Launch_Label, Nothing)
+        Launch_Tab_TabControl_Game_Launching2_Label_Click(Launch_Tab_TabControl_Game_Launching2_Label, Nothing)
+    End Sub
+
+    Private Sub Force_Game_Priority_Menu_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem9.Click
+        Tab_Control_Launch_Label_Click(Tab_Control_Launch_Label, Nothing)
+        Launch_Tab_TabControl_Force_Game_Priority_Label_Click(Launch_Tab_TabControl_Force_Game_Priority_Label, Nothing)
+    End Sub
+
+    Private Sub Xbox_App_Menu_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem21.Click
+        Try
+            Process.Start("explorer.exe", "xbox://")
+        Catch
+            MessageBox.Show("Xbox app could not be opened.", "Easy Gamer Utility", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub Task_Manager_Menu_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem19.Click
+        Try
+            Process.Start("taskmgr.exe")
+        Catch
+            MessageBox.Show("Task Manager could not be opened.", "Easy Gamer Utility", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
     End Sub
 
     Private Sub Main_Notification_PictureBox_Click(sender As Object, e As EventArgs) Handles Main_Notification_PictureBox.Click, Main_Notification_PictureBox_Label.Click
@@ -22,7 +61,7 @@ Partial Public Class Form1
         Main_Notification_Panel.Visible = False
     End Sub
 
-    Private Sub Main_Feedback_PictureBox_Click(sender As Object, e As EventArgs) Handles Main_Feedback_PictureBox.Click, Settings_Give_Feedback_Label.Click, Game_Files_Give_Feedback_Label.Click
+    Private Sub Main_Feedback_PictureBox_Click(sender As Object, e As EventArgs) Handles Main_Feedback_PictureBox.Click, Settings_Give_Feedback_Label.Click, Game_Files_Give_Feedback_Label.Click, ToolStripMenuItem14.Click
         ' Feedback, bug reports and game requests all go to the feedback page.
         Process.Start("explorer.exe", "https://vendor.example/feedback/")
     End Sub
@@ -35,7 +74,7 @@ Partial Public Class Form1
         Share_EGU_Custom_Panel.BringToFront()
     End Sub
 
-    Private Sub Start_EGU_As_Admin_Button_Click(sender As Object, e As EventArgs) Handles Start_EGU_As_Admin_Button.Click
+    Private Sub Start_EGU_As_Admin_Button_Click(sender As Object, e As EventArgs) Handles Start_EGU_As_Admin_Button.Click, RunEGUAsAdminToolStripMenuItem.Click
         ' The "runas" verb asks Windows for elevation, which needs UseShellExecute = True. Declining
         ' the prompt makes Start throw, and this copy keeps running.
         Try
@@ -118,7 +157,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Settings_Contact_Us_Label_Click(sender As Object, e As EventArgs) Handles Settings_Contact_Us_Label.Click
+    Private Sub Settings_Contact_Us_Label_Click(sender As Object, e As EventArgs) Handles Settings_Contact_Us_Label.Click, ToolStripMenuItem13.Click
         Process.Start("explorer.exe", "https://vendor.example/contact-us/")
     End Sub
 

@@ -99,7 +99,7 @@ Partial Public Class Form1
         Local_IP_Label.Text = "Your IP: " & localIP
     End Sub
 
-    Private Sub Activate_Label_Click(sender As Object, e As EventArgs) Handles Activate_Label.Click
+    Private Sub Activate_Label_Click(sender As Object, e As EventArgs) Handles Activate_Label.Click, ToolStripMenuItem12.Click
         ActivateWindow.Show()
     End Sub
 

@@ -35,9 +35,9 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        ' This item only opens a submenu. Returning here keeps it from falling into the Else
+        ' These items only open a submenu. Returning here keeps them from falling into the Else
         ' branch and being launched as a game.
-        If ClickedItem = "Game Launchers" Then
+        If ClickedItem = "Game Launchers" Or ClickedItem = "Screenshots" Then
             Exit Sub
         End If
 

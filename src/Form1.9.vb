@@ -240,13 +240,13 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Steam_Launcher_ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Steam_Launcher_ToolStripMenuItem.Click
+    Private Sub Steam_Launcher_ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Steam_Launcher_ToolStripMenuItem.Click, ToolStripMenuItem16.Click
         Try
             Process.Start("C:\Program Files (x86)\Steam\Steam.exe")
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub EA_App_Launcher_ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EA_App_Launcher_ToolStripMenuItem.Click
+    Private Sub EA_App_Launcher_ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EA_App_Launcher_ToolStripMenuItem.Click, ToolStripMenuItem18.Click
         Try
             Process.Start("C:\Program Files\Electronic Arts\EA Desktop\EA Desktop.exe")
         Catch ex As Exception
@@ -260,14 +260,14 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Epic_Games_Launcher_ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Epic_Games_Launcher_ToolStripMenuItem.Click
+    Private Sub Epic_Games_Launcher_ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Epic_Games_Launcher_ToolStripMenuItem.Click, ToolStripMenuItem17.Click
         Try
             Process.Start("C:\Program Files (x86)\Epic Games\Launcher\Engine\Binaries\Win64\EpicGamesLauncher.exe")
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub BattleNet_Launcher_ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BattleNet_Launcher_ToolStripMenuItem.Click
+    Private Sub BattleNet_Launcher_ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BattleNet_Launcher_ToolStripMenuItem.Click, ToolStripMenuItem20.Click
         Try
             Process.Start("C:\Program Files (x86)\Battle.net\Battle.net.exe")
         Catch ex As Exception
@@ -279,7 +279,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub GameFiles_Tab_SaveData_Backup_Button_Click(sender As Object, e As EventArgs) Handles GameFiles_Tab_SaveData_Backup_Button.Click
+    Private Sub GameFiles_Tab_SaveData_Backup_Button_Click(sender As Object, e As EventArgs) Handles GameFiles_Tab_SaveData_Backup_Button.Click, ToolStripMenuItem6.Click
         Analytics.SendEvent("Game Files - Open Save Backup Button")
         Main_TabControl.SelectedIndex = 9
     End Sub
@@ -505,7 +505,7 @@ Partial Public Class Form1
         SaveSettingsSub()
     End Sub
 
-    Private Sub Tab_Control_Diagnose_Resource_Monitor_Check_Button_Click(sender As Object, e As EventArgs) Handles Tab_Control_Diagnose_Resource_Monitor_Check_Button.Click
+    Private Sub Tab_Control_Diagnose_Resource_Monitor_Check_Button_Click(sender As Object, e As EventArgs) Handles Tab_Control_Diagnose_Resource_Monitor_Check_Button.Click, ToolStripMenuItem10.Click
         Tab_Control_Clean_Label.ForeColor = Color.White
         Tab_Control_Game_Files_Label.ForeColor = Color.White
         Tab_Control_Game_Booster_Label.ForeColor = Color.White

@@ -66,4 +66,39 @@ Public Class MainWindowTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Main_menu_items_open_their_page_address_and_program()
+        Dim form = MainForm()
+        Dim page = Ui(Function()
+                          form.ToolStripMenuItem7.PerformClick()
+                          Dim shown = form.Main_TabControl.SelectedIndex & "," & form.Network_Tab_TabControl.SelectedIndex
+                          form.ToolStripMenuItem13.PerformClick()
+                          form.ToolStripMenuItem19.PerformClick()
+                          ClickOn(form.Tab_Control_Clean_Label)
+                          Return shown
+                      End Function)
+        Assert.Equal("3,2", page)
+        Assert.True(WaitFor(Function() StubLog().Contains("https://vendor.example/contact-us/") AndAlso StubLog().Contains("taskmgr.exe")))
+    End Sub
+
+    <Fact>
+    Public Sub Tray_Screenshots_entry_launches_nothing()
+        Dim form = MainForm()
+        Dim marker = Path.Combine(DataHome, "last-game-started")
+        Dim game = Path.Combine(DataHome, "last-game.sh")
+        File.WriteAllText(game, "#!/bin/sh" & vbLf & "touch """ & marker & """" & vbLf)
+        Process.Start("chmod", "+x """ & game & """").WaitForExit()
+        Dim lastGame = Ui(Function() form.Label36.Text)
+        Try
+            Ui(Sub()
+                   form.Label36.Text = game
+                   GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.ContextMenuStrip1, {New ToolStripItemClickedEventArgs(form.Screenshots_ToolStripMenuItem)})
+               End Sub)
+            Threading.Thread.Sleep(2000)
+            Assert.False(File.Exists(marker))
+        Finally
+            Ui(Sub() form.Label36.Text = lastGame)
+        End Try
+    End Sub
+
 End Class
