@@ -4,6 +4,11 @@ Public Class ActivateWindow
         Process.Start("explorer.exe", "https://vendor.example/downloads/easy-gamer-utility-pro/")
     End Sub
 
+    ' The email is the one entered on the main window's Activate PRO page.
+    Private Sub Settings_Tab_Activate_PRO_Button_Click(sender As Object, e As EventArgs) Handles Settings_Tab_Activate_PRO_Button.Click
+        Form1.ActivatePro(Form1.Settings_Tab_Activate_PRO_Email_TextBox.Text, TextBox1.Text)
+    End Sub
+
     Private Sub Activate_Contact_Us_Label_Click(sender As Object, e As EventArgs) Handles Activate_Contact_Us_Label.Click
         Process.Start("explorer.exe", "https://vendor.example/contact-us/")
     End Sub

@@ -22,8 +22,8 @@ Public Class DesktopStatsWidgetForm
 
     'Pressing the Booster Tab Game Boost Mode Button with code
     Private Sub Booster_Tab_Game_Boost_Mode_Button_Click(sender As Object, e As EventArgs) Handles Booster_Tab_Game_Boost_Mode_Button.Click
-        'Click the main form's Game Boost Mode Button
-        Form1.Booster_Tab_Game_Boost_Mode_Button.PerformClick()
+        'Run the main form's Game Boost Mode Button, whatever page or window shows
+        Form1.Booster_Tab_Game_Boost_Mode_Button_Click(Form1.Booster_Tab_Game_Boost_Mode_Button, EventArgs.Empty)
     End Sub
 
     'Pressing the Hide/Show EGU Button

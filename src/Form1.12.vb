@@ -512,35 +512,13 @@ Partial Public Class Form1
                 GoTo SkipActivation
             End If
 
-            ' Clean up any stray quotes or newlines
-            Dim cleanEmail As String = email.Replace("\", "\\").Replace("""", "\""").Replace(vbCr, "").Replace(vbLf, "")
-            Dim cleanProductKey As String = productKey.Replace("\", "\\").Replace("""", "\""").Replace(vbCr, "").Replace(vbLf, "")
-            Dim cleanProduct As String = product.Replace("\", "\\").Replace("""", "\""").Replace(vbCr, "").Replace(vbLf, "")
-
-            ' Build the JSON string
-            Dim jsonBody As String = "{""email"":""" & cleanEmail & """,""product_key"":""" & cleanProductKey & """,""product"":""" & cleanProduct & """}"
-
-
             ' Load is an Async Sub, so it hands control back to WinForms at the first Await here
             ' and the form can appear before the licence reply arrives. The code after the Await
             ' then resumes on the UI thread. The WebClient downloads above and below are
             ' synchronous and hold the UI thread until they finish or fail.
-            Using httpClient As New HttpClient()
-                ' A timeout surfaces as TaskCanceledException, which the Catch below turns into
-                ' free mode.
-                httpClient.Timeout = TimeSpan.FromSeconds(15)
-                Using content As New System.Net.Http.StringContent(jsonBody, System.Text.Encoding.UTF8, "application/json")
-                    Dim response As HttpResponseMessage = Await httpClient.PostAsync("https://vendor.example/wp-json/sr-license-manager/v1/check-license", content)
-                    Dim result As String = Await response.Content.ReadAsStringAsync()
-                    ' Now check for activation
-                    Dim normalized = result.Replace(" ", "").Replace(vbCr, "").Replace(vbLf, "").ToLower()
-                    If response.IsSuccessStatusCode Then
-                        If normalized.Contains("""valid"":true") OrElse normalized.Contains("""success"":true") Then
-                            GlobalActivatePro = "True"
-                        End If
-                    End If
-                End Using
-            End Using
+            If Await CheckLicenceAsync(email, productKey, product) Then
+                GlobalActivatePro = "True"
+            End If
 
 ' This label is reached both by the GoTo jumps and after the request completes. When no licence
 ' was confirmed and productkey.txt exists, ActivateProForm opens and the key box is hidden,
@@ -1771,20 +1749,20 @@ SkipActivation:
                     ClearCacheFilesOnWindowsStartup = "True"
                     NotificationsForm.Clean_Files_Tab_Files_Removed_Label.Text = ""
                     If Nvidia_Clean_Button.Enabled = True Then
-                        Nvidia_Clean_Button.PerformClick()
+                        Nvidia_Clean_Button_Click(Nvidia_Clean_Button, EventArgs.Empty)
                         ' Each line is added after the click, whatever the cleaning did.
                         NotificationsForm.Clean_Files_Tab_Files_Removed_Label.Text &= "NVIDIA Cache Files Removed" & Environment.NewLine
                     End If
                     If Amd_Clean_Button.Enabled = True Then
-                        Amd_Clean_Button.PerformClick()
+                        Amd_Clean_Button_Click(Amd_Clean_Button, EventArgs.Empty)
                         NotificationsForm.Clean_Files_Tab_Files_Removed_Label.Text &= "AMD Cache Files Removed" & Environment.NewLine
                     End If
                     If Intel_Clean_Button.Enabled = True Then
-                        Intel_Clean_Button.PerformClick()
+                        Intel_Clean_Button_Click(Intel_Clean_Button, EventArgs.Empty)
                         NotificationsForm.Clean_Files_Tab_Files_Removed_Label.Text &= "Intel Cache Files Removed" & Environment.NewLine
                     End If
                     If DirectX_Clean_Button.Enabled = True Then
-                        DirectX_Clean_Button.PerformClick()
+                        DirectX_Clean_Button_Click(DirectX_Clean_Button, EventArgs.Empty)
                         NotificationsForm.Clean_Files_Tab_Files_Removed_Label.Text &= "DirectX Cache Files Removed" & Environment.NewLine
                     End If
                     'Just show window
@@ -1865,4 +1843,37 @@ SkipActivation:
         ' the SaveSettingsSub calls and click handlers run during load.
         EGUFirstLoadDontSave = False
     End Sub
+
+    ''' <summary>
+    ''' The licence server's check-license request, made at every start and by the Activate
+    ''' buttons: True only when the server answers valid or success. Errors are thrown.
+    ''' </summary>
+    Friend Async Function CheckLicenceAsync(email As String, productKey As String, product As String) As Task(Of Boolean)
+        ' Clean up any stray quotes or newlines
+        Dim cleanEmail As String = email.Replace("\", "\\").Replace("""", "\""").Replace(vbCr, "").Replace(vbLf, "")
+        Dim cleanProductKey As String = productKey.Replace("\", "\\").Replace("""", "\""").Replace(vbCr, "").Replace(vbLf, "")
+        Dim cleanProduct As String = product.Replace("\", "\\").Replace("""", "\""").Replace(vbCr, "").Replace(vbLf, "")
+
+        ' Build the JSON string
+        Dim jsonBody As String = "{""email"":""" & cleanEmail & """,""product_key"":""" & cleanProductKey & """,""product"":""" & cleanProduct & """}"
+
+
+        Using httpClient As New HttpClient()
+            ' A timeout surfaces as TaskCanceledException, which the callers turn into
+            ' free mode.
+            httpClient.Timeout = TimeSpan.FromSeconds(15)
+            Using content As New System.Net.Http.StringContent(jsonBody, System.Text.Encoding.UTF8, "application/json")
+                Dim response As HttpResponseMessage = Await httpClient.PostAsync("https://vendor.example/wp-json/sr-license-manager/v1/check-license", content)
+                Dim result As String = Await response.Content.ReadAsStringAsync()
+                ' Now check for activation
+                Dim normalized = result.Replace(" ", "").Replace(vbCr, "").Replace(vbLf, "").ToLower()
+                If response.IsSuccessStatusCode Then
+                    If normalized.Contains("""valid"":true") OrElse normalized.Contains("""success"":true") Then
+                        Return True
+                    End If
+                End If
+            End Using
+        End Using
+        Return False
+    End Function
 End Class

@@ -4,7 +4,7 @@ Partial Public Class Form1
     '---------------------------------------------------------------------------------------------------------------------------
     'Main window
 
-    Private Sub Main_Upgrade_Pro_Button_Click(sender As Object, e As EventArgs) Handles Main_Upgrade_Pro_Button.Click, Settings_Upgrade_Button2.Click, ToolStripMenuItem11.Click
+    Private Sub Main_Upgrade_Pro_Button_Click(sender As Object, e As EventArgs) Handles Main_Upgrade_Pro_Button.Click, Settings_Upgrade_Button2.Click, ToolStripMenuItem11.Click, Settings_Tab_Purchase_PRO_Button.Click
         ' Same prompt as the PRO gates: Pricing on its first tab, never shown in a store build.
         Pricing.TabControl1.SelectedIndex = 0
         If IsMSStoreBuild = False Then
@@ -154,6 +154,48 @@ Partial Public Class Form1
             Resource_Monitor_Log_RichTextBox.AppendText("Resource Monitor started..." & Environment.NewLine)
         Else
             Resource_Monitor_Alerts_Timer.Stop()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A key goes through the same check-license request as every start. Only a licence the
+    ''' server confirms is written to licence.txt, which Form1_Load checks and applies at the next
+    ''' start; anything else leaves the free edition as it is.
+    ''' </summary>
+    Friend Async Sub ActivatePro(email As String, productKey As String)
+        email = email.Trim()
+        productKey = productKey.Trim()
+        If email = "" OrElse productKey = "" Then
+            MsgBox("Please enter your email and product key.")
+            Exit Sub
+        End If
+        Dim activated As Boolean = False
+        Try
+            activated = Await CheckLicenceAsync(email, productKey, "Easy Gamer Utility PRO")
+        Catch ex As Exception
+            activated = False
+        End Try
+        If activated = False Then
+            MsgBox("Your product key could not be activated. Check your email, product key and internet connection.")
+            Exit Sub
+        End If
+        File.WriteAllLines(Path.Combine(localappdata, "ValdaNix", "Easy Gamer Utility", "licence.txt"), {"email=" & email, "product-key=" & productKey, "product=Easy Gamer Utility PRO"})
+        MsgBox("Easy Gamer Utility PRO activated, Now restart Easy Gamer Utility")
+    End Sub
+
+    ' Where productkey.txt exists, Form1_Load hides the key box and the key comes from that file.
+    Private Sub Settings_Tab_Activate_PRO_Button_Click(sender As Object, e As EventArgs) Handles Settings_Tab_Activate_PRO_Button.Click
+        Dim productKeyFilePath As String = Path.Combine(localappdata, "ValdaNix", "Easy Gamer Utility", "productkey.txt")
+        ActivatePro(Settings_Tab_Activate_PRO_Email_TextBox.Text, If(File.Exists(productKeyFilePath), File.ReadAllText(productKeyFilePath), Settings_Tab_Activate_PRO_TextBox.Text))
+    End Sub
+
+    ' Once Form1_Load has made it "Change PRO Key", it opens the Activate PRO page.
+    Private Sub Settings_Upgrade_Button_Click(sender As Object, e As EventArgs) Handles Settings_Upgrade_Button.Click
+        If Settings_Upgrade_Button.Text = "Change PRO Key" Then
+            Tab_Control_Settings_PictureBox_Click(sender, e)
+            Settings_Tab_TabControl_Activate_Label_Click(sender, e)
+        Else
+            Main_Upgrade_Pro_Button_Click(sender, e)
         End If
     End Sub
 

@@ -19,7 +19,7 @@ Partial Public Class Form1
     ''' The label text is the state: "Game Boost Currently Off" turns the boost on, anything else
     ''' turns it off again with the same options.
     ''' </summary>
-    Private Sub Booster_Tab_Game_Boost_Mode_Button_Click(sender As Object, e As EventArgs) Handles Booster_Tab_Game_Boost_Mode_Button.Click
+    Friend Sub Booster_Tab_Game_Boost_Mode_Button_Click(sender As Object, e As EventArgs) Handles Booster_Tab_Game_Boost_Mode_Button.Click
 
         If Booster_Tab_Game_Boost_Mode_Button_Label.Text = "Game Boost Currently Off" Then
             ApplyGameBoostOptions(True)
@@ -100,13 +100,13 @@ Partial Public Class Form1
 
         ' Entries are matched as Form1.9.vb matches the games list: by process name, so "game.exe"
         ' and "game" both close game.exe.
-        If Booster_Tab_Custom_Close_Programs_CheckBox.Checked = True Then
+        If Booster_Tab_Custom_Close_Programs_CheckBox.Checked = True AndAlso Activate_Label.Visible = False Then
             If turnOn Then
                 CloseBoostPrograms(Booster_Tab_Custom_Panel_ListBox1.Items.Cast(Of Object).Select(Function(item) Path.GetFileNameWithoutExtension(item.ToString)).ToArray())
             End If
         End If
 
-        If Booster_Tab_Custom_Close_Services_CheckBox.Checked = True Then
+        If Booster_Tab_Custom_Close_Services_CheckBox.Checked = True AndAlso Activate_Label.Visible = False Then
             SetBoostServices(Booster_Tab_Custom_Panel_ListBox2.Items.Cast(Of Object).Select(Function(item) """" & item.ToString & """").ToArray(), turnOn)
         End If
 

@@ -21,9 +21,8 @@ Partial Public Class Form1
         ' Detection runs only while Activate_Label is hidden.
         If Activate_Label.Visible = False Then
             If Booster_Tab_Game_Boost_Auto_Games_CheckBox.Checked = True Then
-                ' The label text is read once per tick, so every matching process found in this
-                ' tick calls PerformClick. The exact text "Game Boost Currently Off" must match
-                ' what the boost button sets.
+                ' The first matching process turns the boost on and ends this tick's search. The
+                ' exact text "Game Boost Currently Off" must match what the boost button sets.
                 If Booster_Tab_Game_Boost_Mode_Button_Label.Text = "Game Boost Currently Off" Then
                     For Each item As String In Booster_Tab_Custom_Panel_ListBox3.Items
                         Dim processName As String = item
@@ -38,6 +37,7 @@ Partial Public Class Form1
                                 Me.ShowInTaskbar = True
                                 Main_TabControl.SelectedIndex = 2
                                 Booster_Tab_Game_Boost_Mode_Button.PerformClick()
+                                Exit Sub
                             End If
                         Next
                     Next

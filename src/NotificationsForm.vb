@@ -72,7 +72,7 @@ Public Class NotificationsForm
 
             Form1.Main_TabControl.SelectedIndex = 2
 
-            Form1.Booster_Tab_Game_Boost_Mode_Button.PerformClick()
+            Form1.Booster_Tab_Game_Boost_Mode_Button_Click(Form1.Booster_Tab_Game_Boost_Mode_Button, EventArgs.Empty)
 
             Me.Hide()
 
@@ -84,7 +84,7 @@ Public Class NotificationsForm
 
             Form1.Main_TabControl.SelectedIndex = 2
 
-            Form1.Booster_Tab_Game_Boost_Mode_Button.PerformClick()
+            Form1.Booster_Tab_Game_Boost_Mode_Button_Click(Form1.Booster_Tab_Game_Boost_Mode_Button, EventArgs.Empty)
 
             Me.Hide()
 

@@ -227,7 +227,7 @@ Public Class Pricing
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Unlike the other buttons, this link carries a source tag identifying the pricing window.
-        Process.Start("https://shop.example/software/easy-gamer-utility-pro-checkout/?source=pricingwindow")
+        Process.Start("explorer.exe", "https://shop.example/software/easy-gamer-utility-pro-checkout/?source=pricingwindow")
 
     End Sub
 

@@ -1,35 +1,58 @@
 Public Class BoosterTweaksDiagnoseTests
 
     <Fact>
-    Public Sub GameBoostClosesACustomProgramAndTurnsOffAgain()
-        ' A copy of sleep under a name no other process has, so closing by name closes only it.
+    Public Sub GBBarBoostButtonTurnsTheBoostOnAndOffWhileAnotherPageShows()
+        Dim f = MainForm()
+        Try
+            Ui(Sub()
+                   f.Booster_Tab_Stop_Windows_Services_CheckBox.Checked = True
+                   ClickOn(f.Tab_Control_Network_Label)
+                   Easy_Gamer_Utility.My.MyProject.Forms.DesktopStatsWidgetForm.Show()
+                   ClickOn(Easy_Gamer_Utility.My.MyProject.Forms.DesktopStatsWidgetForm.Booster_Tab_Game_Boost_Mode_Button)
+               End Sub)
+            Assert.Equal("Turn Off Game Boost", Ui(Function() f.Game_Boost_ToolStripMenuItem.Text))
+            Assert.True(Ui(Function() f.Game_Booster_Timer.Enabled))
+            Assert.True(WaitFor(Function() StubLog().Contains("net stop SysMain")))
+
+            Ui(Sub() ClickOn(Easy_Gamer_Utility.My.MyProject.Forms.DesktopStatsWidgetForm.Booster_Tab_Game_Boost_Mode_Button))
+
+            Assert.Equal("Game Boost Currently Off", Ui(Function() f.Booster_Tab_Game_Boost_Mode_Button_Label.Text))
+            Assert.False(Ui(Function() f.Game_Booster_Timer.Enabled))
+            Assert.True(WaitFor(Function() StubLog().Contains("net start SysMain")))
+        Finally
+            Ui(Sub()
+                   f.Booster_Tab_Stop_Windows_Services_CheckBox.Checked = False
+                   Easy_Gamer_Utility.My.MyProject.Forms.DesktopStatsWidgetForm.Hide()
+               End Sub)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CustomCloseListFromConfigIsNotAppliedInTheFreeEdition()
+        ' A copy of sleep under a name no other process has, so closing by name would close only it.
         Dim program = Path.Combine(DataHome, "egubooster9")
         File.Copy("/bin/sleep", program, True)
         Process.Start("chmod", "+x """ & program & """").WaitForExit()
         Dim started = Process.Start(New ProcessStartInfo(program, "60") With {.UseShellExecute = False})
-        Dim f = MainForm()
+        Dim config = Path.Combine(AppFolder, "config.txt")
+        MainForm()
+        Dim savedConfig = File.ReadAllText(config)
+        Dim fresh As Form1 = Nothing
         Try
+            File.AppendAllText(config, "BoosterCustomPrograms=True" & vbLf & "BoosterCustomList1=egubooster9.exe" & vbLf)
             Ui(Sub()
-                   f.Booster_Tab_Custom_Panel_ListBox1.Items.Add("egubooster9.exe")
-                   f.Booster_Tab_Custom_Close_Programs_CheckBox.Checked = True
-                   f.Main_TabControl.SelectedTab = f.TabPage3
-                   f.Booster_Tab_Game_Boost_Mode_Button.PerformClick()
+                   fresh = New Form1()
+                   fresh.Show()
                End Sub)
-            Assert.True(started.WaitForExit(10000))
-            Assert.Equal("Turn Off Game Boost", Ui(Function() f.Game_Boost_ToolStripMenuItem.Text))
-            Assert.True(Ui(Function() f.Game_Booster_Timer.Enabled))
-
-            Ui(Sub() f.Booster_Tab_Game_Boost_Mode_Button.PerformClick())
-
-            Assert.Equal("Turn on Game Boost Mode", Ui(Function() f.Booster_Tab_Game_Boost_Mode_Button.Text))
-            Assert.Equal("Turn On Game Boost", Ui(Function() f.Game_Boost_ToolStripMenuItem.Text))
-            Assert.Equal("Game Boost Currently Off", Ui(Function() f.Booster_Tab_Game_Boost_Mode_Button_Label.Text))
-            Assert.False(Ui(Function() f.Game_Booster_Timer.Enabled))
+            Assert.True(WaitFor(Function() fresh.Booster_Tab_Custom_Close_Programs_CheckBox.Checked AndAlso fresh.Booster_Tab_Custom_Panel_ListBox1.Items.Contains("egubooster9.exe")))
+            Ui(Sub() fresh.Booster_Tab_Game_Boost_Mode_Button_Click(fresh.Booster_Tab_Game_Boost_Mode_Button, EventArgs.Empty))
+            Assert.False(started.WaitForExit(2000))
+            Ui(Sub() fresh.Booster_Tab_Game_Boost_Mode_Button_Click(fresh.Booster_Tab_Game_Boost_Mode_Button, EventArgs.Empty))
         Finally
             Ui(Sub()
-                   f.Booster_Tab_Custom_Panel_ListBox1.Items.Remove("egubooster9.exe")
-                   f.Booster_Tab_Custom_Close_Programs_CheckBox.Checked = False
+                   If fresh IsNot Nothing Then fresh.Dispose()
                End Sub)
+            File.WriteAllText(config, savedConfig)
             If Not started.HasExited Then started.Kill()
         End Try
     End Sub

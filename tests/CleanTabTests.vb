@@ -4,11 +4,11 @@ Public Class CleanTabTests
 
     ''' <summary>Clicks a clean button the way Form1_Load does when clearing caches on Windows startup, the program's path without a message box.</summary>
     Private Shared Sub CleanAsOnStartup(button As Button)
-        globalvariables.ClearCacheFilesOnWindowsStartup = "True"
+        Ui(Sub() globalvariables.ClearCacheFilesOnWindowsStartup = "True")
         Try
             Ui(Sub() button.PerformClick())
         Finally
-            globalvariables.ClearCacheFilesOnWindowsStartup = "False"
+            Ui(Sub() globalvariables.ClearCacheFilesOnWindowsStartup = "False")
         End Try
     End Sub
 
@@ -54,7 +54,7 @@ Public Class CleanTabTests
 
     <Fact>
     Public Sub Ticked_app_is_analyzed_and_its_clean_stays_locked_in_the_free_edition()
-        Dim cache = Path.Combine(globalvariables.userappdataroaming, "discord", "Cache")
+        Dim cache = Ui(Function() Path.Combine(globalvariables.userappdataroaming, "discord", "Cache"))
         Directory.CreateDirectory(cache)
         File.WriteAllBytes(Path.Combine(cache, "f_000001"), New Byte(511) {})
         Dim form = MainForm()

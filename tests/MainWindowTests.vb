@@ -33,7 +33,7 @@ Public Class MainWindowTests
         Dim fresh As Form1 = Nothing
         Try
             Ui(Sub() form.SetUbisoftConnectPath("D:\Games\Ubisoft\UbisoftConnect.exe"))
-            Assert.Equal("D:\Games\Ubisoft\cache\", globalvariables.ubisoftconnectpath)
+            Assert.Equal("D:\Games\Ubisoft\cache\", Ui(Function() globalvariables.ubisoftconnectpath))
             ' A second main window runs the same start-up and reads config.txt back.
             Dim reloaded = Ui(Function()
                                   globalvariables.ubisoftconnectpath = ""
@@ -99,6 +99,52 @@ Public Class MainWindowTests
         Finally
             Ui(Sub() form.Label36.Text = lastGame)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub Activation_with_a_made_up_key_is_refused_and_stays_free()
+        Dim form = MainForm()
+        Try
+            Ui(Sub()
+                   form.Settings_Tab_Activate_PRO_Email_TextBox.Text = "player@example.com"
+                   form.Settings_Tab_Activate_PRO_TextBox.Text = "MADE-UP-KEY-0000"
+                   ' Clicked after this call returns, so a message box shown at once can't hold the test.
+                   form.BeginInvoke(New Action(Sub() ClickOn(form.Settings_Tab_Activate_PRO_Button)))
+               End Sub)
+            ' The refusal is a message box; its modal loop still runs the test's calls.
+            Dim message As Form = Nothing
+            Assert.True(WaitFor(Function()
+                                    message = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                                    Return message IsNot Nothing
+                                End Function, 30))
+            Dim text = Ui(Function() CStr(message.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(message)))
+            Ui(Sub() message.Close())
+            Assert.Contains("could not be activated", text)
+            Assert.False(File.Exists(Path.Combine(AppFolder, "licence.txt")))
+            Assert.True(Ui(Function() form.Activate_Label.Visible))
+        Finally
+            Ui(Sub()
+                   form.Settings_Tab_Activate_PRO_Email_TextBox.Text = ""
+                   form.Settings_Tab_Activate_PRO_TextBox.Text = ""
+               End Sub)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Purchase_opens_Pricing_and_its_unlock_button_opens_the_checkout()
+        Dim form = MainForm()
+        Dim opened = Ui(Function()
+                            MyProject.Forms.Pricing.Close()
+                            ClickOn(form.Settings_Tab_Purchase_PRO_Button)
+                            Dim pricing = MyProject.Forms.Pricing
+                            Dim shown = pricing.Visible
+                            pricing.TabControl1.SelectedIndex = 0
+                            ClickOn(pricing.Button1)
+                            pricing.Close()
+                            Return shown
+                        End Function)
+        Assert.True(opened)
+        Assert.True(WaitFor(Function() StubLog().Contains("explorer.exe https://shop.example/software/easy-gamer-utility-pro-checkout/?source=pricingwindow")))
     End Sub
 
 End Class

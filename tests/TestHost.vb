@@ -6,6 +6,8 @@ Imports System.Threading
 ''' <summary>
 ''' Runs the program's forms on one UI thread with its own message loop, as the running program does,
 ''' and points the local application data folder and PATH at test places before any program code runs.
+''' Tests name the program's modules (globalvariables, ...) only inside Ui: Mono may set up a module
+''' that a method names when it compiles the method, which would make the main window on the test thread.
 ''' </summary>
 Public Module TestHost
 
@@ -35,23 +37,30 @@ Public Module TestHost
         ' Only locals are touched on the new thread: this runs while the module itself is being set up.
         Dim ready As New ManualResetEventSlim()
         Dim made As Control = Nothing
+        Dim failed As Exception = Nothing
         Dim t As New Thread(Sub()
-                                ' The program's own handler (My.Application) is not running here; log instead of
-                                ' letting WinForms open its modal error dialog, which would stall every later test.
-                                AddHandler Application.ThreadException, Sub(o, ev) File.AppendAllText(Path.Combine(Path.GetTempPath(), "egu-tests-ui-errors.log"), ev.Exception.ToString() & vbLf)
-                                ' The first control made sets the thread that Await continuations return to, and
-                                ' the program's globals make the main window when first used, so both happen here.
-                                made = New Control()
-                                made.CreateControl()
-                                Dim handle = made.Handle
-                                Dim unused = globalvariables.localappdata
+                                Try
+                                    ' The program's own handler (My.Application) is not running here; log instead of
+                                    ' letting WinForms open its modal error dialog, which would stall every later test.
+                                    AddHandler Application.ThreadException, Sub(o, ev) File.AppendAllText(Path.Combine(Path.GetTempPath(), "egu-tests-ui-errors.log"), ev.Exception.ToString() & vbLf)
+                                    ' The first control made sets the thread that Await continuations return to, and
+                                    ' the program's globals make the main window when first used, so both happen here.
+                                    made = New Control()
+                                    made.CreateControl()
+                                    Dim handle = made.Handle
+                                    Dim unused = globalvariables.localappdata
+                                Catch ex As Exception
+                                    ' E.g. no display: reported on the test thread rather than waited for.
+                                    failed = ex
+                                End Try
                                 ready.Set()
-                                Application.Run()
+                                If failed Is Nothing Then Application.Run()
                             End Sub)
         t.IsBackground = True
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
         ready.Wait()
+        If failed IsNot Nothing Then Throw New Exception("The UI thread could not start: " & failed.Message, failed)
         uiControl = made
     End Sub
 
