@@ -1273,7 +1273,7 @@ SkipActivation:
                     For Each entry In saved
                         Dim parts = entry.Split(":"c)
                         If parts.Length >= 3 Then
-                            Tab_Control_Monitor_Tab_DataGridView.Rows.Add(parts(0), parts(1), parts(2), "?")
+                            Tab_Control_Monitor_Tab_DataGridView.Rows.Add(parts(0), parts(1).Replace("%3A", ":").Replace("%2C", ","), parts(2), "?")
                         End If
                     Next
                 End If

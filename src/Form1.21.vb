@@ -91,9 +91,10 @@ Partial Public Class Form1
             configwriter.WriteLine("BoosterCustomList2=" & String.Join(",", Booster_Tab_Custom_Panel_ListBox2.Items.Cast(Of Object)))
             configwriter.WriteLine("BoosterCustomList3=" & String.Join(",", Booster_Tab_Custom_Panel_ListBox3.Items.Cast(Of Object)))
             configwriter.WriteLine("BoosterTotalRunTime=" & Booster_Tab_Game_Booster_All_Time_Label.Text)
-            ' Each watched game is AppID:Name:TargetPrice, the form the loop splits again.
+            ' Each watched game is AppID:Name:TargetPrice, the form the loop splits again; a ":" or
+            ' "," in the name is written as %3A or %2C, which the loop turns back.
             configwriter.WriteLine("MonitorPriceWatchList=" & String.Join(",", Tab_Control_Monitor_Tab_DataGridView.Rows.Cast(Of DataGridViewRow).
-                Select(Function(row) row.Cells("AppID").Value & ":" & row.Cells("GameName").Value & ":" & row.Cells("TargetPrice").Value)))
+                Select(Function(row) row.Cells("AppID").Value & ":" & (row.Cells("GameName").Value & "").Replace(":", "%3A").Replace(",", "%2C") & ":" & row.Cells("TargetPrice").Value)))
             configwriter.WriteLine("EnablePriceMonitor=" & Tab_Control_Monitor_Tab_Enable_Price_Monitor_CheckBox.Checked)
             configwriter.WriteLine("EGUGameLightTheme=" & Settings_Enable_Light_Theme_CheckBox.Checked)
         End Using

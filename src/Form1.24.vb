@@ -19,6 +19,11 @@ Partial Public Class Form1
             If attemptsleft > 0 Then
                 Game_Fixer_Label_Trial.Text = attemptsleft - 1
                 Game_Fixer_Label_Trial3.Text = attemptsleft - 1
+                ' Form1_Load reads the count back from RTLog whenever RT= is above 0.
+                Try
+                    Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\ValdaNix\Easy Gamer Utility").SetValue("RTLog", Game_Fixer_Label_Trial.Text)
+                Catch ex As Exception
+                End Try
                 SaveSettingsSub()
             End If
             If Game_Fixer_Label_Trial.Text = "0" Then
@@ -60,7 +65,7 @@ Partial Public Class Form1
     '---------------------------------------------------------------------------------------------
     'Games
     ' The "All Done, Launching ... :)" texts are the ones Timer1 watches to raise the game's
-    ' priority once it runs.
+    ' priority once it runs; each launch restarts Timer1 for that.
     Private Sub Game_Fixer_Fortnite_Button_Click(sender As Object, e As EventArgs) Handles Game_Fixer_Fortnite_Button.Click
         ' WindowsClient holds GameUserSettings.ini, the settings Fortnite most often fails to start with.
         If RunGameFixer("Fortnite", Game_Fixer_Fortnite_Label, Games_Fixer_ProgressBar, New List(Of String) From {
@@ -70,6 +75,8 @@ Partial Public Class Form1
         }) Then
             Game_Fixer_Fortnite_Label.Text = "All Done, Launching Fortnite :)"
             Process.Start("explorer.exe", "com.epicgames.launcher://apps/Fortnite?action=launch&silent=true")
+            Timer1.Stop()
+            Timer1.Start()
         End If
     End Sub
 
@@ -84,6 +91,8 @@ Partial Public Class Form1
         }) Then
             Game_Fixer_Warzone_Label.Text = "All Done, Launching Warzone :)"
             Process.Start("explorer.exe", "steam://rungameid/1962663")
+            Timer1.Stop()
+            Timer1.Start()
         End If
     End Sub
 
@@ -95,6 +104,33 @@ Partial Public Class Form1
         }) Then
             Game_Fixer_Roblox_App_Label.Text = "All Done, Launching Roblox :)"
             Process.Start("explorer.exe", "shell:AppsFolder\ROBLOXCORPORATION.ROBLOX_55nm5eh3cm0pr!App")
+            Timer1.Stop()
+            Timer1.Start()
+        End If
+    End Sub
+
+    ' The web browser version runs RobloxPlayerBeta.exe, started from the Roblox site.
+    Private Sub Game_Fixer_Roblox_Button_Click(sender As Object, e As EventArgs) Handles Game_Fixer_Roblox_Button.Click
+        If RunGameFixer("Roblox", Game_Fixer_Roblox_Label, Games_Fixer_ProgressBar, New List(Of String) From {
+            localappdata & "\Roblox\logs",
+            localappdata & "\Roblox\http"
+        }) Then
+            Game_Fixer_Roblox_Label.Text = "All Done, Launching Roblox :)"
+            Process.Start("explorer.exe", "https://www.roblox.com/home")
+            Timer1.Stop()
+            Timer1.Start()
+        End If
+    End Sub
+
+    Private Sub Game_Fixer_Minecraft_Button_Click(sender As Object, e As EventArgs) Handles Game_Fixer_Minecraft_Button.Click
+        If RunGameFixer("Minecraft", Game_Fixer_Minecraft_Label, Games_Fixer_ProgressBar, New List(Of String) From {
+            userappdataroaming & "\.minecraft\logs",
+            userappdataroaming & "\.minecraft\crash-reports"
+        }) Then
+            Game_Fixer_Minecraft_Label.Text = "All Done, Launching Minecraft :)"
+            Process.Start("explorer.exe", "minecraft://")
+            Timer1.Stop()
+            Timer1.Start()
         End If
     End Sub
 
@@ -211,6 +247,8 @@ Partial Public Class Form1
         Else
             Game_Fixer_All_Games_Label.Text = "All Done, Launching Game :)"
             Process.Start(Game_Fixer_Locate_Game_TextBox.Text)
+            Timer1.Stop()
+            Timer1.Start()
         End If
     End Sub
 

@@ -558,7 +558,7 @@ Partial Public Class Form1
 
         End If
 
-        If Game_ListBox.Text = "PalWorld GamePass" Then
+        If Game_ListBox.Text = "PalWorld Xbox Version" Then
 
             Mods_Button.Text = "Mod files"
             ' This name is matched only in this handler. A selection must carry exactly this text

@@ -459,11 +459,11 @@ Partial Public Class Form1
     ' Start or stop monitoring when checkbox is toggled
     Private Sub Tab_Control_Monitor_Tab_Enable_Price_Monitor_CheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles Tab_Control_Monitor_Tab_Enable_Price_Monitor_CheckBox.CheckedChanged
         If Tab_Control_Monitor_Tab_Enable_Price_Monitor_CheckBox.Checked Then
-            Timer1.Start()
+            Price_Monitor_Timer.Start()
             ' Checks once right away instead of waiting for the first tick.
             Price_Monitor_Timer_Tick(Nothing, Nothing)
         Else
-            Timer1.Stop()
+            Price_Monitor_Timer.Stop()
         End If
     End Sub
 

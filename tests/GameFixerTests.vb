@@ -1,3 +1,5 @@
+Imports Microsoft.Win32
+
 Public Class GameFixerTests
 
     Private Shared Function LayOut(name As String, ParamArray folder As String()) As String
@@ -15,11 +17,22 @@ Public Class GameFixerTests
 
     ''' <summary>
     ''' Opens the fixer's page and presses it in the free edition with the given attempts left.
-    ''' Returns the attempts shown afterwards; the count and the info box are then put back.
+    ''' Returns the attempts shown afterwards; the count, its RTLog copy in Mono's machine-wide
+    ''' HKLM and the info box are then put back.
     ''' </summary>
     Private Shared Function PressFixer(form As Form1, page As Label, fixer As Button, attempts As String) As String
         ClickOn(form.Tab_Control_Game_Fixer_Label)
         ClickOn(page)
+        Dim key = Registry.LocalMachine.CreateSubKey("SOFTWARE\ValdaNix\Easy Gamer Utility")
+        Dim rtLog = key.GetValue("RTLog")
+        Try
+            Return PressFixerOnce(form, fixer, attempts)
+        Finally
+            If rtLog Is Nothing Then key.DeleteValue("RTLog", False) Else key.SetValue("RTLog", rtLog)
+        End Try
+    End Function
+
+    Private Shared Function PressFixerOnce(form As Form1, fixer As Button, attempts As String) As String
         Return Ui(Function()
                       Dim before = form.Game_Fixer_Label_Trial.Text
                       form.Game_Fixer_Label_Trial.Text = attempts
@@ -81,6 +94,52 @@ Public Class GameFixerTests
         Assert.Equal("0", left)
         Assert.True(Ui(Function() form.Game_Fixer_Upgrade_PRO_Label.Visible))
         File.Delete(log)
+    End Sub
+
+    <Fact>
+    Public Sub Roblox_browser_fixer_backs_up_and_clears_Roblox_then_watches_its_launch()
+        Dim form = MainForm()
+        Dim log = LayOut("fixer-roblox.log", "Roblox", "logs")
+        Ui(Sub() form.Timer1.Stop())
+        PressFixer(form, form.Game_Fixer_Tab_TabControl_Games_Label, form.Game_Fixer_Roblox_Button, "5")
+        Assert.False(File.Exists(log))
+        Assert.True(BackedUp("fixer-roblox.log"))
+        ' Timer1 raises the launched game's priority when it ticks.
+        Assert.True(Ui(Function() form.Timer1.Enabled))
+        Assert.True(WaitFor(Function() StubLog().Contains("explorer.exe https://www.roblox.com/home")))
+        Ui(Sub() form.Timer1.Stop())
+    End Sub
+
+    <Fact>
+    Public Sub An_attempt_spent_is_still_spent_after_a_fresh_load()
+        Dim form = MainForm()
+        Dim key = Registry.LocalMachine.CreateSubKey("SOFTWARE\ValdaNix\Easy Gamer Utility")
+        Dim rtLog = key.GetValue("RTLog")
+        Dim attempts = Ui(Function() form.Game_Fixer_Label_Trial.Text)
+        Dim fresh As Form1 = Nothing
+        Try
+            ' Form1_Load takes RTLog over RT= whenever RT= is above 0.
+            key.SetValue("RTLog", "3")
+            Ui(Sub()
+                   form.Game_Fixer_Label_Trial.Text = "3"
+                   ClickOn(form.Game_Fixer_Minecraft_Button)
+                   fresh = New Form1()
+                   fresh.Show()
+               End Sub)
+            Assert.Equal("2", Ui(Function() fresh.Game_Fixer_Label_Trial.Text))
+            Assert.True(WaitFor(Function() StubLog().Contains("explorer.exe minecraft://")))
+        Finally
+            If rtLog Is Nothing Then key.DeleteValue("RTLog", False) Else key.SetValue("RTLog", rtLog)
+            Ui(Sub()
+                   If fresh IsNot Nothing Then fresh.Dispose()
+                   form.Timer1.Stop()
+                   form.Game_Fixer_Label_Trial.Text = attempts
+                   form.Game_Fixer_Label_Trial3.Text = attempts
+                   form.SaveSettingsSub()
+                   form.Info_Textbox.Visible = False
+                   form.Info_Textbox_Label.Visible = False
+               End Sub)
+        End Try
     End Sub
 
 End Class

@@ -147,4 +147,33 @@ Public Class MainWindowTests
         Assert.True(WaitFor(Function() StubLog().Contains("explorer.exe https://shop.example/software/easy-gamer-utility-pro-checkout/?source=pricingwindow")))
     End Sub
 
+    <Fact>
+    Public Sub Price_watch_name_with_a_colon_survives_a_restart_and_monitoring_starts_its_timer()
+        Dim form = MainForm()
+        Dim fresh As Form1 = Nothing
+        Try
+            Ui(Sub()
+                   form.Tab_Control_Monitor_Tab_DataGridView.Rows.Add("1172710", "Dune: Awakening, Deluxe", "1999", "?")
+                   form.Tab_Control_Monitor_Tab_Enable_Price_Monitor_CheckBox.Checked = True
+               End Sub)
+            Assert.True(Ui(Function() form.Price_Monitor_Timer.Enabled))
+            Dim names = Ui(Function()
+                               form.SaveSettingsSub()
+                               fresh = New Form1()
+                               fresh.Show()
+                               Return fresh.Tab_Control_Monitor_Tab_DataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("GameName").Value)).ToList()
+                           End Function)
+            Assert.Contains("Dune: Awakening, Deluxe", names)
+        Finally
+            Ui(Sub()
+                   If fresh IsNot Nothing Then fresh.Dispose()
+                   form.Tab_Control_Monitor_Tab_Enable_Price_Monitor_CheckBox.Checked = False
+                   For Each row In form.Tab_Control_Monitor_Tab_DataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells("AppID").Value) = "1172710").ToList()
+                       form.Tab_Control_Monitor_Tab_DataGridView.Rows.Remove(row)
+                   Next
+                   form.SaveSettingsSub()
+               End Sub)
+        End Try
+    End Sub
+
 End Class

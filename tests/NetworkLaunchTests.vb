@@ -13,25 +13,24 @@ Public Class NetworkLaunchTests
     End Sub
 
     <Fact>
-    Public Sub Ping_tool_shows_results_for_an_entered_address()
+    Public Sub Ping_tool_shows_results_for_a_ticked_server()
         Dim form = MainForm()
         Ui(Sub() ClickOn(form.Tab_Control_Network_Label))
         Ui(Sub() ClickOn(form.Network_Tab_TabControl_Ping_Tool_Label))
         Dim row = Ui(Function()
                          Dim servers = form.Ping_Tool_CheckedListBox
                          Dim checkedBefore = servers.CheckedIndices.Cast(Of Integer)().ToList()
-                         For Each index In checkedBefore
-                             servers.SetItemChecked(index, False)
+                         For index = 0 To servers.Items.Count - 1
+                             servers.SetItemChecked(index, servers.Items(index).ToString() = "Cloudflare (DNS)")
                          Next
-                         servers.SetItemChecked(servers.Items.Add("127.0.0.1"), True)
                          form.Ping_Tool_Start_Button.PerformClick()
-                         servers.Items.Remove("127.0.0.1")
-                         For Each index In checkedBefore
-                             servers.SetItemChecked(index, True)
+                         For index = 0 To servers.Items.Count - 1
+                             servers.SetItemChecked(index, checkedBefore.Contains(index))
                          Next
                          Return form.Ping_Tool_DataGridView.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(cell) CStr(cell.Value)).ToList()
                      End Function)
-        Assert.Equal("127.0.0.1", row(1))
+        ' EGU_PING_HOST makes the stand-in ping this machine for the server's fixed address.
+        Assert.Equal("1.1.1.1", row(1))
         Assert.Equal("0 (0% loss)", row(2))
         Assert.Matches("^\d+ms$", row(5))
     End Sub

@@ -24,6 +24,8 @@ Public Module TestHost
         Dim stubs = Path.Combine(TestSourceFolder(), "..", "stubs")
         Environment.SetEnvironmentVariable("PATH", stubs & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
         Environment.SetEnvironmentVariable("EGU_STUB_LOG", Path.Combine(home, "share", "stubs.log"))
+        ' The cmd.exe stand-in pings this machine instead of the servers the Ping Tool names.
+        Environment.SetEnvironmentVariable("EGU_PING_HOST", "127.0.0.1")
         EnsureUiThread()
         Return Path.Combine(home, "share")
     End Function
