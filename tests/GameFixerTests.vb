@@ -23,14 +23,30 @@ Public Class GameFixerTests
     Private Shared Function PressFixer(form As Form1, page As Label, fixer As Button, attempts As String) As String
         ClickOn(form.Tab_Control_Game_Fixer_Label)
         ClickOn(page)
-        Dim key = Registry.LocalMachine.CreateSubKey("SOFTWARE\ValdaNix\Easy Gamer Utility")
-        Dim rtLog = key.GetValue("RTLog")
-        Try
-            Return PressFixerOnce(form, fixer, attempts)
-        Finally
-            If rtLog Is Nothing Then key.DeleteValue("RTLog", False) Else key.SetValue("RTLog", rtLog)
-        End Try
+        Dim left As String = Nothing
+        KeepingRTLog(Sub() left = PressFixerOnce(form, fixer, attempts))
+        Return left
     End Function
+
+    ''' <summary>Runs the action, then puts Mono's machine-wide HKLM RTLog back as it was, keys included.</summary>
+    Private Shared Sub KeepingRTLog(action As Action)
+        Dim hadMaker = Registry.LocalMachine.OpenSubKey("SOFTWARE\ValdaNix") IsNot Nothing
+        Dim hadKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\ValdaNix\Easy Gamer Utility") IsNot Nothing
+        Dim rtLog = If(hadKey, Registry.LocalMachine.OpenSubKey("SOFTWARE\ValdaNix\Easy Gamer Utility").GetValue("RTLog"), Nothing)
+        Try
+            action()
+        Finally
+            If Not hadMaker Then
+                Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\ValdaNix", False)
+            ElseIf Not hadKey Then
+                Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\ValdaNix\Easy Gamer Utility", False)
+            ElseIf rtLog Is Nothing Then
+                Registry.LocalMachine.CreateSubKey("SOFTWARE\ValdaNix\Easy Gamer Utility").DeleteValue("RTLog", False)
+            Else
+                Registry.LocalMachine.CreateSubKey("SOFTWARE\ValdaNix\Easy Gamer Utility").SetValue("RTLog", rtLog)
+            End If
+        End Try
+    End Sub
 
     Private Shared Function PressFixerOnce(form As Form1, fixer As Button, attempts As String) As String
         Return Ui(Function()
@@ -113,23 +129,22 @@ Public Class GameFixerTests
     <Fact>
     Public Sub An_attempt_spent_is_still_spent_after_a_fresh_load()
         Dim form = MainForm()
-        Dim key = Registry.LocalMachine.CreateSubKey("SOFTWARE\ValdaNix\Easy Gamer Utility")
-        Dim rtLog = key.GetValue("RTLog")
         Dim attempts = Ui(Function() form.Game_Fixer_Label_Trial.Text)
         Dim fresh As Form1 = Nothing
         Try
-            ' Form1_Load takes RTLog over RT= whenever RT= is above 0.
-            key.SetValue("RTLog", "3")
-            Ui(Sub()
-                   form.Game_Fixer_Label_Trial.Text = "3"
-                   ClickOn(form.Game_Fixer_Minecraft_Button)
-                   fresh = New Form1()
-                   fresh.Show()
-               End Sub)
-            Assert.Equal("2", Ui(Function() fresh.Game_Fixer_Label_Trial.Text))
+            KeepingRTLog(Sub()
+                             ' Form1_Load takes RTLog over RT= whenever RT= is above 0.
+                             Registry.LocalMachine.CreateSubKey("SOFTWARE\ValdaNix\Easy Gamer Utility").SetValue("RTLog", "3")
+                             Ui(Sub()
+                                    form.Game_Fixer_Label_Trial.Text = "3"
+                                    ClickOn(form.Game_Fixer_Minecraft_Button)
+                                    fresh = New Form1()
+                                    fresh.Show()
+                                End Sub)
+                             Assert.Equal("2", Ui(Function() fresh.Game_Fixer_Label_Trial.Text))
+                         End Sub)
             Assert.True(WaitFor(Function() StubLog().Contains("explorer.exe minecraft://")))
         Finally
-            If rtLog Is Nothing Then key.DeleteValue("RTLog", False) Else key.SetValue("RTLog", rtLog)
             Ui(Sub()
                    If fresh IsNot Nothing Then fresh.Dispose()
                    form.Timer1.Stop()
