@@ -119,6 +119,10 @@ Public Class MainWindowTests
                                 End Function, 30))
             Dim text = Ui(Function() CStr(message.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(message)))
             Ui(Sub() message.Close())
+            ' Disposed once its modal loop has ended: left to the finalizer at exit, an owned form
+            ' crashes Mono's test host.
+            Assert.True(WaitFor(Function() Not message.Visible))
+            Ui(Sub() message.Dispose())
             Assert.Contains("could not be activated", text)
             Assert.False(File.Exists(Path.Combine(AppFolder, "licence.txt")))
             Assert.True(Ui(Function() form.Activate_Label.Visible))
