@@ -85,7 +85,7 @@ Public Class DesktopStatsWidgetForm
     End Sub
 
     'Opening the Task Manager
-    Private Sub Open_Task_Manager_Button_Click(sender As Object, e As EventArgs) Handles Open_Task_Manager_Button.Click
+    Friend Sub Open_Task_Manager_Button_Click(sender As Object, e As EventArgs) Handles Open_Task_Manager_Button.Click
         'Open code
         Try
             Process.Start("taskmgr.exe")
@@ -95,7 +95,7 @@ Public Class DesktopStatsWidgetForm
     End Sub
 
     'Opening the Xbox App
-    Private Sub Open_Xbox_Button_Click(sender As Object, e As EventArgs) Handles Open_Xbox_Button.Click
+    Friend Sub Open_Xbox_Button_Click(sender As Object, e As EventArgs) Handles Open_Xbox_Button.Click
         'Open code
         Try
             Process.Start("explorer.exe", "xbox://")

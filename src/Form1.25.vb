@@ -36,19 +36,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Xbox_App_Menu_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem21.Click
-        Try
-            Process.Start("explorer.exe", "xbox://")
-        Catch
-            MessageBox.Show("Xbox app could not be opened.", "Easy Gamer Utility", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
+        DesktopStatsWidgetForm.Open_Xbox_Button_Click(sender, e)
     End Sub
 
     Private Sub Task_Manager_Menu_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem19.Click
-        Try
-            Process.Start("taskmgr.exe")
-        Catch
-            MessageBox.Show("Task Manager could not be opened.", "Easy Gamer Utility", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
+        DesktopStatsWidgetForm.Open_Task_Manager_Button_Click(sender, e)
     End Sub
 
     Private Sub Main_Notification_PictureBox_Click(sender As Object, e As EventArgs) Handles Main_Notification_PictureBox.Click, Main_Notification_PictureBox_Label.Click
