@@ -142,4 +142,32 @@ Public Class BoosterTweaksDiagnoseTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TweaksApplyAndRestorePointStayLockedAndRunNothingInTheFreeEdition()
+        Dim f = MainForm()
+        Try
+            Ui(Sub()
+                   ClickOn(f.Tab_Control_Tweaks_Label)
+                   f.Tweaks_Ultimate_Power_Plan_CheckBox.Checked = True
+                   ' Clicked after this call returns, so a message box a tweak would show can't hold the test.
+                   f.BeginInvoke(New Action(Sub()
+                                                f.Tweaks_Apply_Button.PerformClick()
+                                                f.Tweaks_Create_Restore_Point_Button.PerformClick()
+                                            End Sub))
+               End Sub)
+            ' Runs after the clicks, or inside a message box they opened, which is closed.
+            Dim ran = Ui(Function()
+                             Dim boxes = Application.OpenForms.Cast(Of Form)().Where(Function(w) w.GetType().Name = "MessageBoxForm").ToList()
+                             boxes.ForEach(Sub(box) box.Close())
+                             Return f.Tweaks_Run_As_Admin_Label.Visible OrElse boxes.Any()
+                         End Function)
+            Assert.False(ran)
+            Assert.False(Ui(Function() f.Tweaks_Apply_Button.Enabled OrElse f.Tweaks_Create_Restore_Point_Button.Enabled))
+            Assert.DoesNotContain("powercfg -duplicatescheme", StubLog())
+            Assert.DoesNotContain("Checkpoint-Computer", StubLog())
+        Finally
+            Ui(Sub() f.Tweaks_Ultimate_Power_Plan_CheckBox.Checked = False)
+        End Try
+    End Sub
+
 End Class

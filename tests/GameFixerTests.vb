@@ -157,4 +157,38 @@ Public Class GameFixerTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Dead_pixel_test_cycles_its_colours_and_the_free_fixer_stops_at_its_limit_opening_Pricing()
+        Dim form = MainForm()
+        Dim seen As New HashSet(Of Color)
+        Dim window = Ui(Function()
+                            Easy_Gamer_Utility.My.MyProject.Forms.Pricing.Close()
+                            ClickOn(form.Tab_Control_Game_Fixer_Label)
+                            ClickOn(form.Game_Fixer_Tab_TabControl_Dead_Pixel_Label)
+                            Dim test = Easy_Gamer_Utility.My.MyProject.Forms.DeadPixelsForm
+                            AddHandler test.BackColorChanged, Sub() seen.Add(test.BackColor)
+                            test.Dead_Pixel_Test_Timer.Interval = 20
+                            form.Dead_PixelTab_Start_Test_Button.PerformClick()
+                            Return test
+                        End Function)
+        Try
+            Assert.True(WaitFor(Function() seen.SetEquals({Color.White, Color.Black, Color.Red, Color.GreenYellow, Color.Blue, Color.Yellow, Color.Fuchsia, Color.Orange, Color.Aqua})))
+            ' The fixer paints the window's picture every tick; a small window and short ticks reach the limit soon.
+            Ui(Sub()
+                   window.Dead_Pixel_Fixer_Timer.Interval = 1
+                   form.Dead_PixelTab_Run_Fixer_Button.PerformClick()
+                   window.ClientSize = New Size(8, 8)
+               End Sub)
+            Assert.True(WaitFor(Function() Easy_Gamer_Utility.My.MyProject.Forms.Pricing.Visible, 60))
+            Assert.Equal(2, Ui(Function() Easy_Gamer_Utility.My.MyProject.Forms.Pricing.TabControl1.SelectedIndex))
+            Assert.False(Ui(Function() window.Visible OrElse window.Dead_Pixel_Fixer_Timer.Enabled OrElse window.Dead_Pixel_Test_Timer.Enabled))
+            Assert.Equal(280, CInt(window.GetType().GetField("DeadPixelFixTrial", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(window)))
+        Finally
+            Ui(Sub()
+                   window.Close()
+                   Easy_Gamer_Utility.My.MyProject.Forms.Pricing.Close()
+               End Sub)
+        End Try
+    End Sub
+
 End Class

@@ -180,4 +180,88 @@ Public Class MainWindowTests
         End Try
     End Sub
 
+    ''' <summary>Opens the tray menu as a right click on the tray icon does, and finds an entry in it.</summary>
+    Private Shared Function TrayMenuEntry(form As Form1, name As String) As ToolStripItem
+        GetType(ToolStripDropDown).GetMethod("OnOpening", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.ContextMenuStrip1, {New ComponentModel.CancelEventArgs()})
+        Return form.ContextMenuStrip1.Items.Cast(Of ToolStripItem)().FirstOrDefault(Function(item) item.Text = name)
+    End Function
+
+    ''' <summary>Raises the tray menu's ItemClicked for an entry, as clicking it does; errors of the handler come out unwrapped.</summary>
+    Private Shared Sub ClickTrayEntry(form As Form1, entry As ToolStripItem)
+        Dim onItemClicked = GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        CType([Delegate].CreateDelegate(GetType(Action(Of ToolStripItemClickedEventArgs)), form.ContextMenuStrip1, onItemClicked), Action(Of ToolStripItemClickedEventArgs))(New ToolStripItemClickedEventArgs(entry))
+    End Sub
+
+    <Fact>
+    Public Sub Tray_menu_lists_the_saved_games_and_starts_the_one_clicked()
+        Dim form = MainForm()
+        Dim marker = Path.Combine(DataHome, "tray-game-started")
+        Dim game = Path.Combine(DataHome, "traygame.sh")
+        File.WriteAllText(game, "#!/bin/sh" & vbLf & "touch """ & marker & """" & vbLf)
+        Process.Start("chmod", "+x """ & game & """").WaitForExit()
+        Dim lastGame = Ui(Function() form.Label36.Text)
+        Try
+            Dim entry = Ui(Function()
+                               form.Launch_Games_ListBox.Items.Add(game)
+                               Return TrayMenuEntry(form, "traygame")
+                           End Function)
+            Assert.NotNull(entry)
+            Ui(Sub() ClickTrayEntry(form, entry))
+            Assert.True(WaitFor(Function() File.Exists(marker)))
+        Finally
+            Ui(Sub()
+                   form.Timer1.Stop()
+                   form.Launch_Games_ListBox.Items.Remove(game)
+                   form.Label36.Text = lastGame
+               End Sub)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Error_in_a_click_opens_the_crash_report_with_its_message()
+        Dim form = MainForm()
+        ' A tray game whose file is gone: starting it fails in the click.
+        Dim game = Path.Combine(DataHome, "deletedgame.exe")
+        Dim lastGame = Ui(Function() form.Label36.Text)
+        Try
+            Dim clickError = Assert.ThrowsAny(Of Exception)(Sub() Ui(Sub()
+                                                                          form.Launch_Games_ListBox.Items.Add(game)
+                                                                          ClickTrayEntry(form, TrayMenuEntry(form, "deletedgame"))
+                                                                      End Sub)).InnerException
+            Dim report = Ui(Function()
+                                ' The program's start-up object joins its crash handler to the UI thread's errors,
+                                ' which the message loop hands on as here.
+                                Dim unused = Easy_Gamer_Utility.My.MyProject.Application
+                                System.Windows.Forms.Application.OnThreadException(clickError)
+                                Dim crash = System.Windows.Forms.Application.OpenForms.OfType(Of CrashReporterForm)().Single()
+                                Dim text = crash.Error_Message_TextBox.Text
+                                crash.Close()
+                                Return text
+                            End Function)
+            Assert.StartsWith("Easy Gamer Utility error occurred:", report)
+            Assert.EndsWith(clickError.Message, report)
+        Finally
+            Ui(Sub()
+                   form.Timer1.Stop()
+                   form.Launch_Games_ListBox.Items.Remove(game)
+                   form.Label36.Text = lastGame
+               End Sub)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Update_check_without_its_server_says_so_and_opens_no_update_window()
+        Dim form = MainForm()
+        Dim shown = Ui(Function()
+                           For Each window In System.Windows.Forms.Application.OpenForms.OfType(Of NewUpdateForm)().ToList()
+                               window.Hide()
+                           Next
+                           form.Check_For_Updates_Label.Text = "Check for updates"
+                           form.Internet_Connection_Label.Text = "Online status:"
+                           ClickOn(form.Check_For_Updates_Label)
+                           Return {form.Check_For_Updates_Label.Text, form.Internet_Connection_Label.Text, System.Windows.Forms.Application.OpenForms.OfType(Of NewUpdateForm)().Any(Function(window) window.Visible).ToString()}
+                       End Function)
+        Assert.Equal({"No New Updates", "You are not connected to the internet", "False"}, shown)
+    End Sub
+
 End Class

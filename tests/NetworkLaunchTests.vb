@@ -36,37 +36,44 @@ Public Class NetworkLaunchTests
     End Sub
 
     <Fact>
-    Public Sub Force_priority_adds_saves_and_removes_a_game()
+    Public Sub Change_IP_and_Reset_adapter_run_their_commands_through_cmd()
+        Dim form = MainForm()
+        Ui(Sub() ClickOn(form.Tab_Control_Network_Label))
+        Ui(Sub() ClickOn(form.Network_Tab_TabControl_Troubleshoot_Label))
+        Ui(Sub()
+               form.Change_IP_Button.PerformClick()
+               form.Reset_Network_Adapter_Button.PerformClick()
+           End Sub)
+        Assert.Contains("cmd.exe /c ipconfig /release & ipconfig /renew", StubLog())
+        Assert.Contains("cmd.exe /c netsh winsock reset & netsh int ip reset", StubLog())
+        Assert.True(Ui(Function() form.Change_IP_Label.Visible AndAlso form.Reset_Network_Adapter_Label.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub Force_priority_stays_locked_in_the_free_edition()
         Dim form = MainForm()
         Dim game = Path.Combine(DataHome, "forcegame.exe")
         File.WriteAllText(game, "")
         Dim config = Path.Combine(AppFolder, "config.txt")
         Ui(Sub() ClickOn(form.Tab_Control_Launch_Label))
         Ui(Sub() ClickOn(form.Launch_Tab_TabControl_Force_Game_Priority_Label))
-        ' The free edition locks these PRO controls; they are unlocked here as a PRO start does,
-        ' and locked again afterwards.
-        Ui(Sub()
-               form.Launch_Force_Priority_Button.Enabled = True
-               form.Launch_Remove_Force_Game_Button.Enabled = True
-           End Sub)
         Try
-            Ui(Sub()
-                   form.Launch_TextBox2.Text = game
-                   form.Launch_Force_Priority_Button.PerformClick()
-               End Sub)
-            Assert.True(Ui(Function() form.Force_Game_Priority_ListBox.Items.Contains(game)))
-            Assert.Contains("ForceGame=" & game, File.ReadAllLines(config))
-            Ui(Sub()
-                   form.Force_Game_Priority_ListBox.SelectedItem = game
-                   form.Launch_Remove_Force_Game_Button.PerformClick()
-               End Sub)
-            Assert.False(Ui(Function() form.Force_Game_Priority_ListBox.Items.Contains(game)))
+            Dim listed = Ui(Function()
+                                ' A game listed from config.txt stays listed, and the chosen one is not added.
+                                form.Force_Game_Priority_ListBox.Items.Add("listedgame.exe")
+                                form.Force_Game_Priority_ListBox.SelectedItem = "listedgame.exe"
+                                form.Launch_TextBox2.Text = game
+                                form.Launch_Force_Priority_Button.PerformClick()
+                                form.Launch_Remove_Force_Game_Button.PerformClick()
+                                Return form.Force_Game_Priority_ListBox.Items.Cast(Of String)().ToList()
+                            End Function)
+            Assert.Equal({"listedgame.exe"}, listed)
+            Assert.False(Ui(Function() form.Launch_Force_Priority_Button.Enabled OrElse form.Launch_Remove_Force_Game_Button.Enabled))
             Assert.DoesNotContain("ForceGame=" & game, File.ReadAllLines(config))
         Finally
             Ui(Sub()
                    form.Launch_TextBox2.Text = ""
-                   form.Launch_Force_Priority_Button.Enabled = False
-                   form.Launch_Remove_Force_Game_Button.Enabled = False
+                   form.Force_Game_Priority_ListBox.Items.Remove("listedgame.exe")
                End Sub)
         End Try
     End Sub
@@ -128,6 +135,48 @@ Public Class NetworkLaunchTests
                    form.SaveSettingsSub()
                End Sub)
             Ui(Sub() ClickOn(form.GL2_Tab_Custom_Panel_Close_Label))
+        End Try
+    End Sub
+
+    ''' <summary>The first key of the path under HKLM that is not there yet, which removing undoes the test's keys.</summary>
+    Private Shared Function FirstNewKey(keyPath As String) As String
+        Dim parts = keyPath.Split("\"c)
+        For i = 1 To parts.Length
+            Using existing = Registry.LocalMachine.OpenSubKey(String.Join("\", parts.Take(i)))
+                If existing Is Nothing Then Return String.Join("\", parts.Take(i))
+            End Using
+        Next
+        Return keyPath
+    End Function
+
+    <Fact>
+    Public Sub EA_and_Ubisoft_views_list_the_games_in_the_registry()
+        ' Mono keeps HKLM for the whole machine: the keys made here are removed again.
+        Dim eaGame = "SOFTWARE\WOW6432Node\Microsoft\Windows\CurrentVersion\Uninstall\EGU Test Game"
+        Dim ubisoftGame = "SOFTWARE\WOW6432Node\Ubisoft\Launcher\Installs\99901"
+        Dim made = {FirstNewKey(eaGame), FirstNewKey(ubisoftGame)}
+        Try
+            Using key = Registry.LocalMachine.CreateSubKey(eaGame)
+                key.SetValue("DisplayName", "EGU Test Game")
+                key.SetValue("DisplayIcon", """C:\Games\EGU Test\game.exe"",0")
+                key.SetValue("UninstallString", "C:\ProgramData\EA Desktop\EAInstaller\Cleanup.exe")
+            End Using
+            Using key = Registry.LocalMachine.CreateSubKey(ubisoftGame)
+                key.SetValue("InstallDir", "C:/Ubisoft/games/EGU Test Cry/")
+            End Using
+            Dim form = MainForm()
+            Dim listed = Function(view As Label) Ui(Function()
+                                                        ClickOn(view)
+                                                        Return form.LaunchTab_Game_launching2_Tab_ListView.Items.Cast(Of ListViewItem)().Select(Function(item) item.Text & " " & item.Tag).ToList()
+                                                    End Function)
+            Ui(Sub() ClickOn(form.Tab_Control_Launch_Label))
+            Ui(Sub() ClickOn(form.Launch_Tab_TabControl_Game_Launching2_Label))
+            Assert.Contains("EGU Test Game C:\Games\EGU Test\game.exe", listed(form.LaunchTab_Game_launching2_Tab_EA_App_Label))
+            Assert.Contains("EGU Test Cry uplay://launch/99901/0", listed(form.LaunchTab_Game_launching2_Tab_Ubisoft_App_Label))
+        Finally
+            For Each key In made
+                Registry.LocalMachine.DeleteSubKeyTree(key, False)
+            Next
         End Try
     End Sub
 
