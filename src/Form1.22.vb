@@ -96,6 +96,8 @@ Partial Public Class Form1
 	End Function
 
 	Private Sub UpdateCleanerStatus(text As String)
+		' A report posted just before the scan ended can arrive after its final status, which stays.
+		If CleanerTab_Status_Label.Text.StartsWith("Scan ") Then Exit Sub
 		CleanerTab_Status_Label.Text = text
 	End Sub
 
@@ -163,6 +165,8 @@ Partial Public Class Form1
 	End Function
 
 	Private Sub UpdateStorageStatus(text As String)
+		' A report posted just before the scan ended can arrive after its final status, which stays.
+		If Tab_Control_Storage_Tab_Status_Label.Text.StartsWith("Scan ") Then Exit Sub
 		Tab_Control_Storage_Tab_Status_Label.Text = text
 	End Sub
 

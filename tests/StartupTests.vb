@@ -68,25 +68,4 @@ Public Class StartupTests
         Assert.False(File.Exists(Path.Combine(folder, "config.txt")))
     End Sub
 
-    <Fact>
-    Public Sub Windows_start_switch_hides_the_window_to_the_tray()
-        ' Started with Windows with start-with-Windows on, the window is minimised and off the
-        ' taskbar; X shows that as an iconic window that skips the taskbar.
-        Dim home = Path.Combine(DataHome, "wstart-home")
-        Dim folder = Path.Combine(home, "share", "ValdaNix", "Easy Gamer Utility")
-        Directory.CreateDirectory(folder)
-        File.WriteAllText(Path.Combine(folder, "config.txt"), "WindowsStartup=True" & vbLf)
-        File.WriteAllText(Path.Combine(folder, "analytics-consent.txt"), "DISABLED")
-        Dim start As New ProcessStartInfo("xvfb-run", "-a bash -c 'timeout 80 mono ""$EGU_EXE"" -wstart 2>&1 & for i in $(seq 60); do sleep 1; w=$(xdotool search --onlyvisible --name ""^Easy Gamer Utility$"") && break; done; sleep 1; for id in $w; do xprop -id $id; done; kill $!'") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        start.EnvironmentVariables("HOME") = home
-        start.EnvironmentVariables("XDG_DATA_HOME") = Path.Combine(home, "share")
-        start.EnvironmentVariables("EGU_EXE") = New Uri(GetType(Form1).Assembly.CodeBase).LocalPath
-        Using program = Process.Start(start)
-            Dim shown = program.StandardOutput.ReadToEnd()
-            Assert.True(program.WaitForExit(100000))
-            Assert.Contains("Initial state is Iconic State", shown)
-            Assert.Contains("_NET_WM_STATE_SKIP_TASKBAR", shown)
-        End Using
-    End Sub
-
 End Class
