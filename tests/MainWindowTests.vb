@@ -85,14 +85,12 @@ Public Class MainWindowTests
     Public Sub Tray_Screenshots_entry_launches_nothing()
         Dim form = MainForm()
         Dim marker = Path.Combine(DataHome, "last-game-started")
-        Dim game = Path.Combine(DataHome, "last-game.sh")
-        File.WriteAllText(game, "#!/bin/sh" & vbLf & "touch """ & marker & """" & vbLf)
-        Process.Start("chmod", "+x """ & game & """").WaitForExit()
+        Dim game = GameScript("last-game.sh", marker)
         Dim lastGame = Ui(Function() form.Label36.Text)
         Try
             Ui(Sub()
                    form.Label36.Text = game
-                   GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.ContextMenuStrip1, {New ToolStripItemClickedEventArgs(form.Screenshots_ToolStripMenuItem)})
+                   ClickTrayEntry(form, form.Screenshots_ToolStripMenuItem)
                End Sub)
             Threading.Thread.Sleep(2000)
             Assert.False(File.Exists(marker))
@@ -180,6 +178,14 @@ Public Class MainWindowTests
         End Try
     End Sub
 
+    ''' <summary>A small game: a script that makes the marker file when it starts.</summary>
+    Private Shared Function GameScript(name As String, marker As String) As String
+        Dim game = Path.Combine(DataHome, name)
+        File.WriteAllText(game, "#!/bin/sh" & vbLf & "touch """ & marker & """" & vbLf)
+        Process.Start("chmod", "+x """ & game & """").WaitForExit()
+        Return game
+    End Function
+
     ''' <summary>Opens the tray menu as a right click on the tray icon does, and finds an entry in it.</summary>
     Private Shared Function TrayMenuEntry(form As Form1, name As String) As ToolStripItem
         GetType(ToolStripDropDown).GetMethod("OnOpening", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.ContextMenuStrip1, {New ComponentModel.CancelEventArgs()})
@@ -196,9 +202,7 @@ Public Class MainWindowTests
     Public Sub Tray_menu_lists_the_saved_games_and_starts_the_one_clicked()
         Dim form = MainForm()
         Dim marker = Path.Combine(DataHome, "tray-game-started")
-        Dim game = Path.Combine(DataHome, "traygame.sh")
-        File.WriteAllText(game, "#!/bin/sh" & vbLf & "touch """ & marker & """" & vbLf)
-        Process.Start("chmod", "+x """ & game & """").WaitForExit()
+        Dim game = GameScript("traygame.sh", marker)
         Dim lastGame = Ui(Function() form.Label36.Text)
         Try
             Dim entry = Ui(Function()
