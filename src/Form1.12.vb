@@ -13,12 +13,17 @@ Imports System.Reflection
 Partial Public Class Form1
     Inherits Form
 
+    Private FormLoaded As Boolean
+
     ''' <summary>
     ''' Startup for the main form. Order matters throughout: theme first, then the update check, the
     ''' licence check, config.txt, the offers, the command-line switches, the cache-folder probes
     ''' and the progress file. Later steps read labels and flags that earlier steps set.
     ''' </summary>
     Private Async Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono raises Load again for each new window handle (ShowInTaskbar makes one); it runs once.
+        If FormLoaded Then Exit Sub
+        FormLoaded = True
         EGUFirstLoadDontSave = True
         ValdaNix_Label.Text = "© " + Date.Now.Year.ToString + " ValdaNix"
         Easy_Gamer_Utility_Title_Label.ForeColor = Color.FromArgb(13, 215, 248)
@@ -1531,18 +1536,21 @@ SkipActivation:
         If GetArgs.Length > 1 Then
             '' Gets the last environment command from the last launched app
             For Each EnvironmentCommand As String In GetArgs
-                ' Started by the Windows startup entry. The window is hidden only if
-                ' start-with-Windows is enabled. If a game is set to start with Windows, tab 1
-                ' opens and Timer_Task is started with 5 s.
+                ' Started by the Windows startup entry. The window is hidden to the tray only if
+                ' start-with-Windows is enabled, once it has been shown (posted, as a minimised
+                ' window that ShowInTaskbar rebuilds during Load never maps under Mono). If a game
+                ' is set to start with Windows, tab 1 opens and Timer_Task is started with 5 s.
                 If EnvironmentCommand.ToLower() = "-wstart" Then
                     ' The earlier steps read EGUStartedWithWindows before these switches set it.
                     ' The Pricing window, the ad image load and the widget counter therefore saw
                     ' the value it held on entry.
                     EGUStartedWithWindows = "True"
                     If Settings_Start_With_Windows_CheckBox.Checked = True Then
-                        Me.WindowState = FormWindowState.Minimized
-                        Me.ShowInTaskbar = False
-                        Me.Hide()
+                        BeginInvoke(Sub()
+                                        Me.WindowState = FormWindowState.Minimized
+                                        Me.ShowInTaskbar = False
+                                        Me.Hide()
+                                    End Sub)
                     End If
                     If Launch_Start_Game_Windows_CheckBox.Checked = True Then
                         NotificationsForm.Game_Launch_Tab_Game_Name_Label.Text = Launch_Game_Selected_Label.Text
@@ -1567,9 +1575,11 @@ SkipActivation:
                     EGUStartedWithWindows = "True"
                     '(-tswstart stands for TEMPORARY START WITH WINDOWS)
                     If Settings_Start_With_Windows_CheckBox.Checked = True Then
-                        Me.WindowState = FormWindowState.Minimized
-                        Me.ShowInTaskbar = False
-                        Me.Hide()
+                        BeginInvoke(Sub()
+                                        Me.WindowState = FormWindowState.Minimized
+                                        Me.ShowInTaskbar = False
+                                        Me.Hide()
+                                    End Sub)
                     End If
                     If Launch_Start_Game_Windows_CheckBox.Checked = True Then
                         NotificationsForm.Game_Launch_Tab_Game_Name_Label.Text = Launch_Game_Selected_Label.Text

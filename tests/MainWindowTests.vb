@@ -178,14 +178,6 @@ Public Class MainWindowTests
         End Try
     End Sub
 
-    ''' <summary>A small game: a script that makes the marker file when it starts.</summary>
-    Private Shared Function GameScript(name As String, marker As String) As String
-        Dim game = Path.Combine(DataHome, name)
-        File.WriteAllText(game, "#!/bin/sh" & vbLf & "touch """ & marker & """" & vbLf)
-        Process.Start("chmod", "+x """ & game & """").WaitForExit()
-        Return game
-    End Function
-
     ''' <summary>Opens the tray menu as a right click on the tray icon does, and finds an entry in it.</summary>
     Private Shared Function TrayMenuEntry(form As Form1, name As String) As ToolStripItem
         GetType(ToolStripDropDown).GetMethod("OnOpening", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.ContextMenuStrip1, {New ComponentModel.CancelEventArgs()})

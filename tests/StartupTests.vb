@@ -57,15 +57,28 @@ Public Class StartupTests
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(folder, "config.txt"), "EGUStartUp1=Network Tab" & vbLf)
         File.WriteAllText(Path.Combine(folder, "analytics-consent.txt"), "DISABLED")
-        Dim start As New ProcessStartInfo("xvfb-run", "-a bash -c 'timeout 40 mono ""$EGU_EXE"" -reset & while kill -0 $! 2>/dev/null; do sleep 1; [ -e ""$EGU_CONFIG"" ] || xdotool key Return; done'") With {.UseShellExecute = False}
-        start.EnvironmentVariables("HOME") = home
-        start.EnvironmentVariables("XDG_DATA_HOME") = Path.Combine(home, "share")
-        start.EnvironmentVariables("EGU_EXE") = New Uri(GetType(Form1).Assembly.CodeBase).LocalPath
+        Dim start As New ProcessStartInfo("xvfb-run", "-a -s ""-screen 0 1280x1024x24 -noreset"" bash -c 'timeout 40 mono ""$EGU_EXE"" -reset & while kill -0 $! 2>/dev/null; do sleep 1; [ -e ""$EGU_CONFIG"" ] || xdotool key Return; done'")
         start.EnvironmentVariables("EGU_CONFIG") = Path.Combine(folder, "config.txt")
-        Using program = Process.Start(start)
-            Assert.True(program.WaitForExit(60000))
-        End Using
+        RunProgram(start, home)
         Assert.False(File.Exists(Path.Combine(folder, "config.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub Windows_start_hides_the_window_to_the_tray_and_starts_the_selected_game()
+        ' Its own display and data folder again; the windows still shown are counted once the game ran.
+        Dim home = Path.Combine(DataHome, "wstart-home")
+        Dim folder = Path.Combine(home, "share", "ValdaNix", "Easy Gamer Utility")
+        Directory.CreateDirectory(folder)
+        Dim marker = Path.Combine(home, "game-ran")
+        Dim game = GameScript("wstart-game.sh", marker)
+        File.WriteAllText(Path.Combine(folder, "config.txt"), "GameStart=True" & vbLf & "GameStartDIR=" & game & vbLf & "WindowsStartup=True" & vbLf)
+        File.WriteAllText(Path.Combine(folder, "analytics-consent.txt"), "DISABLED")
+        Dim start As New ProcessStartInfo("xvfb-run", "-a -s ""-screen 0 1280x1024x24 -noreset"" bash -c 'timeout 40 mono ""$EGU_EXE"" -wstart & for i in $(seq 30); do sleep 1; [ -e ""$EGU_MARKER"" ] && break; kill -0 $! 2>/dev/null || break; done; sleep 1; echo shown: $(xdotool search --onlyvisible --name ""^Easy Gamer Utility$"" | wc -l); kill $!'")
+        start.EnvironmentVariables("EGU_MARKER") = marker
+        Dim output = RunProgram(start, home)
+        Assert.True(File.Exists(marker))
+        Assert.Contains("EGUDesktopPosition=", File.ReadAllText(Path.Combine(folder, "config.txt")))
+        Assert.Contains("shown: 0", output)
     End Sub
 
 End Class

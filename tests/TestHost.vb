@@ -117,4 +117,36 @@ Public Module TestHost
         Return Ui(Function() Easy_Gamer_Utility.My.MyProject.Forms.Form1)
     End Function
 
+    ''' <summary>A small game: a script that makes the marker file when it starts.</summary>
+    Public Function GameScript(name As String, marker As String) As String
+        Dim game = Path.Combine(DataHome, name)
+        File.WriteAllText(game, "#!/bin/sh" & vbLf & "touch """ & marker & """" & vbLf)
+        Process.Start("chmod", "+x """ & game & """").WaitForExit()
+        Return game
+    End Function
+
+    ''' <summary>
+    ''' Runs the real program in its own process (start: a shell line under xvfb-run that names it
+    ''' $EGU_EXE) with its own home folder, and returns what it printed. Mono's X11 driver sometimes
+    ''' cannot open a display that is there, so such a start is made again, up to three times in all.
+    ''' </summary>
+    Public Function RunProgram(start As ProcessStartInfo, home As String) As String
+        start.UseShellExecute = False
+        start.RedirectStandardOutput = True
+        start.RedirectStandardError = True
+        start.EnvironmentVariables("HOME") = home
+        start.EnvironmentVariables("XDG_DATA_HOME") = Path.Combine(home, "share")
+        start.EnvironmentVariables("EGU_EXE") = New Uri(GetType(Form1).Assembly.CodeBase).LocalPath
+        Dim output = ""
+        For attempt = 1 To 3
+            Using program = Process.Start(start)
+                Dim errors = program.StandardError.ReadToEndAsync()
+                output = program.StandardOutput.ReadToEnd() & errors.Result
+                Assert.True(program.WaitForExit(60000))
+            End Using
+            If Not output.Contains("Could not open display") Then Exit For
+        Next
+        Return output
+    End Function
+
 End Module
