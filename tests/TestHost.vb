@@ -26,7 +26,6 @@ Public Module TestHost
         Environment.SetEnvironmentVariable("EGU_STUB_LOG", Path.Combine(home, "share", "stubs.log"))
         ' The cmd.exe stand-in pings this machine instead of the servers the Ping Tool names.
         Environment.SetEnvironmentVariable("EGU_PING_HOST", "127.0.0.1")
-        EnsureUiThread()
         Return Path.Combine(home, "share")
     End Function
 
@@ -36,7 +35,8 @@ Public Module TestHost
 
     Private Sub EnsureUiThread()
         If uiControl IsNot Nothing Then Return
-        ' Only locals are touched on the new thread: this runs while the module itself is being set up.
+        ' Made at the first Ui call, not while this module is set up: a UI thread started and waited
+        ' for inside the module's initializer sometimes deadlocked Mono at start.
         Dim ready As New ManualResetEventSlim()
         Dim made As Control = Nothing
         Dim failed As Exception = Nothing
