@@ -61,7 +61,7 @@ Public Module TestHost
         t.IsBackground = True
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
-        ready.Wait()
+        If Not ready.Wait(TimeSpan.FromMinutes(1)) Then Throw New Exception("The UI thread did not start (an error while Mono compiled it).")
         If failed IsNot Nothing Then Throw New Exception("The UI thread could not start: " & failed.Message, failed)
         uiControl = made
     End Sub
