@@ -57,9 +57,7 @@ Public Class StartupTests
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(folder, "config.txt"), "EGUStartUp1=Network Tab" & vbLf)
         File.WriteAllText(Path.Combine(folder, "analytics-consent.txt"), "DISABLED")
-        Dim start As New ProcessStartInfo("xvfb-run", "-a -s ""-screen 0 1280x1024x24 -noreset"" bash -c 'timeout 40 mono ""$EGU_EXE"" -reset & while kill -0 $! 2>/dev/null; do sleep 1; [ -e ""$EGU_CONFIG"" ] || xdotool key Return; done'")
-        start.EnvironmentVariables("EGU_CONFIG") = Path.Combine(folder, "config.txt")
-        RunProgram(start, home)
+        RunProgram(home, "-reset", "while kill -0 $! 2>/dev/null; do sleep 1; [ -e ""$XDG_DATA_HOME/ValdaNix/Easy Gamer Utility/config.txt"" ] || xdotool key Return; done")
         Assert.False(File.Exists(Path.Combine(folder, "config.txt")))
     End Sub
 
@@ -73,9 +71,7 @@ Public Class StartupTests
         Dim game = GameScript("wstart-game.sh", marker)
         File.WriteAllText(Path.Combine(folder, "config.txt"), "GameStart=True" & vbLf & "GameStartDIR=" & game & vbLf & "WindowsStartup=True" & vbLf)
         File.WriteAllText(Path.Combine(folder, "analytics-consent.txt"), "DISABLED")
-        Dim start As New ProcessStartInfo("xvfb-run", "-a -s ""-screen 0 1280x1024x24 -noreset"" bash -c 'timeout 40 mono ""$EGU_EXE"" -wstart & for i in $(seq 30); do sleep 1; [ -e ""$EGU_MARKER"" ] && break; kill -0 $! 2>/dev/null || break; done; sleep 1; echo shown: $(xdotool search --onlyvisible --name ""^Easy Gamer Utility$"" | wc -l); kill $!'")
-        start.EnvironmentVariables("EGU_MARKER") = marker
-        Dim output = RunProgram(start, home)
+        Dim output = RunProgram(home, "-wstart", "for i in $(seq 30); do sleep 1; [ -e ""$HOME/game-ran"" ] && break; kill -0 $! 2>/dev/null || break; done; sleep 1; echo shown: $(xdotool search --onlyvisible --name ""^Easy Gamer Utility$"" | wc -l); kill $!")
         Assert.True(File.Exists(marker))
         Assert.Contains("EGUDesktopPosition=", File.ReadAllText(Path.Combine(folder, "config.txt")))
         Assert.Contains("shown: 0", output)

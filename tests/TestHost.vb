@@ -26,6 +26,7 @@ Public Module TestHost
         Environment.SetEnvironmentVariable("EGU_STUB_LOG", Path.Combine(home, "share", "stubs.log"))
         ' The cmd.exe stand-in pings this machine instead of the servers the Ping Tool names.
         Environment.SetEnvironmentVariable("EGU_PING_HOST", "127.0.0.1")
+        EnsureUiThread()
         Return Path.Combine(home, "share")
     End Function
 
@@ -35,8 +36,7 @@ Public Module TestHost
 
     Private Sub EnsureUiThread()
         If uiControl IsNot Nothing Then Return
-        ' Made at the first Ui call, not while this module is set up: a UI thread started and waited
-        ' for inside the module's initializer sometimes deadlocked Mono at start.
+        ' Only locals are touched on the new thread: this runs while the module itself is being set up.
         Dim ready As New ManualResetEventSlim()
         Dim made As Control = Nothing
         Dim failed As Exception = Nothing
@@ -126,14 +126,14 @@ Public Module TestHost
     End Function
 
     ''' <summary>
-    ''' Runs the real program in its own process (start: a shell line under xvfb-run that names it
-    ''' $EGU_EXE) with its own home folder, and returns what it printed. Mono's X11 driver sometimes
-    ''' cannot open a display that is there, so such a start is made again, up to three times in all.
+    ''' Runs the real program with a switch on its own display (an Xvfb without reset) and with its own
+    ''' home folder, while the shell line watch runs beside it ($! is the program), and returns what
+    ''' both printed. Mono sometimes cannot open a display that is there, so such a start is made
+    ''' again, up to three times in all.
     ''' </summary>
-    Public Function RunProgram(start As ProcessStartInfo, home As String) As String
-        start.UseShellExecute = False
-        start.RedirectStandardOutput = True
-        start.RedirectStandardError = True
+    Public Function RunProgram(home As String, switch As String, watch As String) As String
+        Dim start As New ProcessStartInfo("xvfb-run", "-a -s ""-screen 0 1280x1024x24 -noreset"" bash -c 'timeout 40 mono ""$EGU_EXE"" " & switch & " & " & watch & "'") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
         start.EnvironmentVariables("HOME") = home
         start.EnvironmentVariables("XDG_DATA_HOME") = Path.Combine(home, "share")
         start.EnvironmentVariables("EGU_EXE") = New Uri(GetType(Form1).Assembly.CodeBase).LocalPath
