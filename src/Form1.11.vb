@@ -104,6 +104,7 @@ Partial Public Class Form1
 		CleanerTab_Status_Label.Text = "Starting scan..."
 
 		cancelCleanerScan = New CancellationTokenSource()
+		CleanerTab_Analyze_Button.Enabled = False
 
 		Dim reportProgress As New Progress(Of Integer)(AddressOf UpdateCleanerProgress)
 		Dim reportStatus As New Progress(Of String)(AddressOf UpdateCleanerStatus)
@@ -138,6 +139,8 @@ Partial Public Class Form1
 		Catch ex As OperationCanceledException
 			CleanerTab_Status_Label.Text = "Scan cancelled"
 			CleanerTab_ProgressBar.Value = 0
+		Finally
+			CleanerTab_Analyze_Button.Enabled = True
 		End Try
 
 	End Sub
@@ -216,9 +219,9 @@ Partial Public Class Form1
 			' ===== UPDATE ROWS (THIS MAKES IT FEEL REAL) =====
 			For Each row As DataGridViewRow In CleanerTab_DataGridView.Rows
 
-				' Rows are matched by their checkbox state as read after the clean finishes, not
-				' against selectedTargets.
-				If Convert.ToBoolean(row.Cells("Select").Value) = True Then
+				' Rows are matched against selectedTargets, not their checkbox state as read after
+				' the clean finishes.
+				If selectedTargets.Contains($"{row.Cells("Launcher").Value}|{row.Cells("Game").Value}|{row.Cells("Type").Value}") Then
 
 					row.Cells("Size").Value = "0 KB"
 

@@ -18,13 +18,17 @@ Public Class AdvancedCleanerStorageTests
         WriteFile(Path.Combine(game, "ShaderCache", "shaders.bin"), 700)
         Dim f = MainForm()
 
-        Ui(Sub()
-               f.cleanerGameInstalls = New List(Of GameInstallDetector.GameInstall) From {New GameInstallDetector.GameInstall With {.Path = game, .Launcher = "Steam"}}
-               f.Main_TabControl.SelectedTab = f.TabPage1
-               f.Clean_Tab_TabControl.SelectedTab = f.TabPage36
-               f.CleanerTab_Analyze_Button.PerformClick()
-           End Sub)
-        Assert.True(WaitFor(Function() f.CleanerTab_Status_Label.Text = "Scan complete"))
+        ' A second click while the scan runs starts no second scan, whose rows would be added twice.
+        Dim scanning = Ui(Function()
+                              f.cleanerGameInstalls = New List(Of GameInstallDetector.GameInstall) From {New GameInstallDetector.GameInstall With {.Path = game, .Launcher = "Steam"}}
+                              f.Main_TabControl.SelectedTab = f.TabPage1
+                              f.Clean_Tab_TabControl.SelectedTab = f.TabPage36
+                              f.CleanerTab_Analyze_Button.PerformClick()
+                              f.CleanerTab_Analyze_Button.PerformClick()
+                              Return Not f.CleanerTab_Analyze_Button.Enabled
+                          End Function)
+        Assert.True(scanning)
+        Assert.True(WaitFor(Function() f.CleanerTab_Status_Label.Text = "Scan complete" AndAlso f.CleanerTab_Analyze_Button.Enabled))
         Dim targets = Ui(Function() f.CleanerTab_DataGridView.Rows.Cast(Of DataGridViewRow)().
             Select(Function(r) $"{r.Cells("Launcher").Value}|{r.Cells("Game").Value}|{r.Cells("Type").Value}").OrderBy(Function(t) t).ToList())
         Assert.Equal({"Steam|Test Game|Crash Dumps", "Steam|Test Game|Logs", "Steam|Test Game|Shader Cache"}, targets)
