@@ -435,14 +435,10 @@ Partial Public Class Form1
                     If line.Contains("newversion=") Then
                         'Main notifications tab new update info
                         Dim CheckUpdate As String
-                        Dim NewestUpdateNumber As String
-                        Dim NewUpdateVersionNumber As String
                         CheckUpdate = line.Replace("newversion=", "").Trim
-                        NewestUpdateNumber = CheckUpdate.Replace(".", "").Trim
-                        NewUpdateVersionNumber = currentsoftwareversion.Replace(".", "").Trim
-                        ' CInt throws on a non-numeric version, and the Catch below then reports
+                        ' New Version throws on a malformed version, and the Catch below then reports
                         ' "not connected" just as it does for a network failure.
-                        If CInt(NewestUpdateNumber) >= CDbl(NewUpdateVersionNumber) Then
+                        If New Version(CheckUpdate) > New Version(currentsoftwareversion) Then
                             Check_For_Updates_Label.Text = "New Update Available"
                             Check_For_Updates_Label.ForeColor = Color.FromArgb(67, 255, 65)
                             NewUpdateForm.New_Version_Label.Text = "New Version Available " & CheckUpdate
@@ -1466,6 +1462,7 @@ SkipActivation:
                             End If
                         End If
                         'Show Every 7 Days
+                        If adpopupdate <> "" Then
                         'dateValue1 is the reference point
                         Dim dateValue1 As Date = Date.Now
                         'elapsedTime is the difference in days.
@@ -1489,6 +1486,7 @@ SkipActivation:
                                 NotificationsForm.AD_Popup_Shown_Label.Text = "True"
                                 SaveSettingsSub()
                             End If
+                        End If
                         End If
                     End If
 
@@ -1603,7 +1601,7 @@ SkipActivation:
         ' UpdatingForm to run the automatic update. Timer_Task is shared with the game launch
         ' above (5 s), and the last Interval and Start set here are what it runs with.
         If EGUStartedWithWindows = "False" Then ' Opened Manually by user
-            If Check_For_Updates_Label.Text = "New Update Available" Then
+            If Check_For_Updates_Label.Text = "New Update Available" AndAlso EGU_User_Plan_Label.Text <> "Yearly" AndAlso EGU_User_Plan_Label.Text <> "Lifetime" Then
                 'Run Auto Upgrade
                 UpdatingForm.EGU_Run_Auto_Update_Label.Text = "True"
                 Activate_Label.Visible = True
