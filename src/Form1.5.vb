@@ -19,6 +19,8 @@ Partial Public Class Form1
         Using reader As StreamReader = command.StandardOutput
             thought = reader.ReadToEnd
         End Using
+        command.WaitForExit()
+        command.Dispose()
         ' -n 2 sends two echo requests. The server counts as online only when both replies come
         ' back, so one lost reply shows Offline.
         If thought.Contains("Received = 2") = True Then
@@ -88,6 +90,8 @@ Partial Public Class Form1
         Using reader As StreamReader = command.StandardOutput
             thought = reader.ReadToEnd
         End Using
+        command.WaitForExit()
+        command.Dispose()
         Server_Status_Quality_TextBox1.Text = thought
         ' Every IPv4 entry overwrites localIP, so the last one in the address list is shown. If
         ' there is none, the label shows an empty address.
@@ -152,7 +156,13 @@ Partial Public Class Form1
         g.StartInfo.FileName = CStr(Launch_Games_ListBox.SelectedItem)
         g.StartInfo.WindowStyle = ProcessWindowStyle.Normal
         g.StartInfo.UseShellExecute = True
-        g.Start()
+        Try
+            g.Start()
+        Catch ex As System.ComponentModel.Win32Exception
+            Timer1.Start()
+            MsgBox("Game path is incorrect could not find the game .exe.")
+            Exit Sub
+        End Try
         Timer1.Start()
         Launch_Priority_Label.Text = "Game Launching"
     End Sub
