@@ -156,6 +156,7 @@ Partial Public Class Form1
                 }
             }
             Process.Start()
+            Process.Dispose()
             Timer1.Start()
 
             Launch_Priority_Label.Text = "Game Launching"
@@ -437,8 +438,7 @@ Partial Public Class Form1
                         .FileName = (Game_Fixer_Locate_Game_TextBox.Text),
                         .WindowStyle = ProcessWindowStyle.Normal,
                         .UseShellExecute = True,
-                        .Verb = "runas",
-                        .Arguments = "/user:Administrator"
+                        .Verb = "runas"
                     }
                 }
                 Process.Start()
