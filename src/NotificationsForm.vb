@@ -6,8 +6,8 @@ Public Class NotificationsForm
 
         Dim x, y As Integer
 
-        x = System.Windows.Forms.Screen.PrimaryScreen.WorkingArea.Width
-        y = System.Windows.Forms.Screen.PrimaryScreen.WorkingArea.Height
+        x = System.Windows.Forms.Screen.PrimaryScreen.WorkingArea.Right
+        y = System.Windows.Forms.Screen.PrimaryScreen.WorkingArea.Bottom
 
         Dim dx, dy As Integer
         dx = Me.Width
