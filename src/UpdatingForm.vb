@@ -35,7 +35,7 @@ Public Class UpdatingForm
 
     End Sub
 
-    Private Sub Update_Timer_Tick(sender As Object, e As EventArgs) Handles Update_Timer.Tick
+    Private Async Sub Update_Timer_Tick(sender As Object, e As EventArgs) Handles Update_Timer.Tick
 
         Update_Timer.Stop()
 
@@ -49,7 +49,7 @@ Public Class UpdatingForm
             End If
 
             Using wc As New System.Net.WebClient()
-                wc.DownloadFile(downloadUrl, downloadPath)
+                Await wc.DownloadFileTaskAsync(downloadUrl, downloadPath)
             End Using
 
             If Not System.IO.File.Exists(downloadPath) OrElse New System.IO.FileInfo(downloadPath).Length <= 100000 Then
