@@ -155,7 +155,13 @@ Partial Public Class Form1
                     .UseShellExecute = True
                 }
             }
-            Process.Start()
+            Try
+                Process.Start()
+            Catch ex As System.ComponentModel.Win32Exception
+                Timer1.Start()
+                MsgBox("Game path is incorrect could not find the game .exe.")
+                Exit Sub
+            End Try
             Process.Dispose()
             Timer1.Start()
 

@@ -109,19 +109,8 @@ Public Class MainWindowTests
                    ' Clicked after this call returns, so a message box shown at once can't hold the test.
                    form.BeginInvoke(New Action(Sub() ClickOn(form.Settings_Tab_Activate_PRO_Button)))
                End Sub)
-            ' The refusal is a message box; its modal loop still runs the test's calls.
-            Dim message As Form = Nothing
-            Assert.True(WaitFor(Function()
-                                    message = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
-                                    Return message IsNot Nothing
-                                End Function, 30))
-            Dim text = Ui(Function() CStr(message.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(message)))
-            Ui(Sub() message.Close())
-            ' Disposed once its modal loop has ended: left to the finalizer at exit, an owned form
-            ' crashes Mono's test host.
-            Assert.True(WaitFor(Function() Not message.Visible))
-            Ui(Sub() message.Dispose())
-            Assert.Contains("could not be activated", text)
+            ' The refusal is a message box.
+            Assert.Contains("could not be activated", CloseMessageBox())
             Assert.False(File.Exists(Path.Combine(AppFolder, "licence.txt")))
             Assert.True(Ui(Function() form.Activate_Label.Visible))
         Finally
@@ -214,28 +203,25 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub Error_in_a_click_opens_the_crash_report_with_its_message()
+    Public Sub Launching_a_listed_game_whose_file_is_gone_says_so_and_restarts_the_timer()
         Dim form = MainForm()
-        ' A tray game whose file is gone: starting it fails in the click.
         Dim game = Path.Combine(DataHome, "deletedgame.exe")
         Dim lastGame = Ui(Function() form.Label36.Text)
         Try
-            Dim clickError = Assert.ThrowsAny(Of Exception)(Sub() Ui(Sub()
-                                                                          form.Launch_Games_ListBox.Items.Add(game)
-                                                                          ClickTrayEntry(form, TrayMenuEntry(form, "deletedgame"))
-                                                                      End Sub)).InnerException
-            Dim report = Ui(Function()
-                                ' The program's start-up object joins its crash handler to the UI thread's errors,
-                                ' which the message loop hands on as here.
-                                Dim unused = Easy_Gamer_Utility.My.MyProject.Application
-                                System.Windows.Forms.Application.OnThreadException(clickError)
-                                Dim crash = System.Windows.Forms.Application.OpenForms.OfType(Of CrashReporterForm)().Single()
-                                Dim text = crash.Error_Message_TextBox.Text
-                                crash.Close()
-                                Return text
-                            End Function)
-            Assert.StartsWith("Easy Gamer Utility error occurred:", report)
-            Assert.EndsWith(clickError.Message, report)
+            Ui(Sub()
+                   form.Launch_Games_ListBox.Items.Add(game)
+                   form.Launch_Games_ListBox.SelectedItem = game
+                   Dim entry = TrayMenuEntry(form, "deletedgame")
+                   ' Clicked after this call returns, so a message box shown at once can't hold the test.
+                   form.BeginInvoke(New Action(Sub()
+                                                   ClickTrayEntry(form, entry)
+                                                   ClickOn(form.Launch_Game_Button)
+                                               End Sub))
+               End Sub)
+            For Each launch In {"tray menu", "Launch Game button"}
+                Assert.Contains("could not find the game", CloseMessageBox())
+                Assert.True(Ui(Function() form.Timer1.Enabled), launch)
+            Next
         Finally
             Ui(Sub()
                    form.Timer1.Stop()
@@ -243,6 +229,22 @@ Public Class MainWindowTests
                    form.Label36.Text = lastGame
                End Sub)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub Unhandled_error_opens_the_crash_report_with_its_message()
+        Dim report = Ui(Function()
+                            ' The program's start-up object joins its crash handler to the UI thread's errors,
+                            ' which the message loop hands on as here.
+                            Dim unused = Easy_Gamer_Utility.My.MyProject.Application
+                            System.Windows.Forms.Application.OnThreadException(New IOException("The game folder could not be read."))
+                            Dim crash = System.Windows.Forms.Application.OpenForms.OfType(Of CrashReporterForm)().Single()
+                            Dim text = crash.Error_Message_TextBox.Text
+                            crash.Close()
+                            Return text
+                        End Function)
+        Assert.StartsWith("Easy Gamer Utility error occurred:", report)
+        Assert.EndsWith("The game folder could not be read.", report)
     End Sub
 
     <Fact>

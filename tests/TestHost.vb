@@ -101,6 +101,24 @@ Public Module TestHost
         Ui(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty}))
     End Sub
 
+    ''' <summary>
+    ''' Waits for a message box, closes it and returns its text. Its modal loop still runs the test's calls.
+    ''' </summary>
+    Public Function CloseMessageBox() As String
+        Dim message As Form = Nothing
+        Assert.True(WaitFor(Function()
+                                message = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                                Return message IsNot Nothing
+                            End Function, 30))
+        Dim text = Ui(Function() CStr(message.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(message)))
+        Ui(Sub() message.Close())
+        ' Disposed once its modal loop has ended: left to the finalizer at exit, an owned form
+        ' crashes Mono's test host.
+        Assert.True(WaitFor(Function() Not message.Visible))
+        Ui(Sub() message.Dispose())
+        Return text
+    End Function
+
     ''' <summary>The stand-ins' log lines (explorer.exe, cmd.exe, taskmgr.exe calls).</summary>
     Public Function StubLog() As String
         Dim logPath = Environment.GetEnvironmentVariable("EGU_STUB_LOG")
