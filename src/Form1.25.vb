@@ -97,7 +97,7 @@ Partial Public Class Form1
 
     Private Sub Check_For_Updates_Label_Click(sender As Object, e As EventArgs) Handles Check_For_Updates_Label.Click
         ' Without a known update, the server is asked again with the rule Form1_Load uses: the
-        ' version literal there, the same >= comparison and the same labels.
+        ' version literal there, the same comparison and the same labels.
         If Check_For_Updates_Label.Text <> "New Update Available" Then
             Try
                 Dim webClient As New System.Net.WebClient
@@ -106,7 +106,7 @@ Partial Public Class Form1
                 For Each line In webClient.DownloadString("https://downloads.vendor.example/egulatestversion.txt").Split(Environment.NewLine)
                     If line.Contains("newversion=") Then
                         Dim CheckUpdate As String = line.Replace("newversion=", "").Trim
-                        If CInt(CheckUpdate.Replace(".", "").Trim) >= CDbl("1.3.111.0".Replace(".", "")) Then
+                        If New Version(CheckUpdate) > New Version("1.3.111.0") Then
                             Check_For_Updates_Label.Text = "New Update Available"
                             Check_For_Updates_Label.ForeColor = Color.FromArgb(67, 255, 65)
                             NewUpdateForm.New_Version_Label.Text = "New Version Available " & CheckUpdate
