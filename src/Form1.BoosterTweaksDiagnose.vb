@@ -98,7 +98,7 @@ Partial Public Class Form1
             End If
         End If
 
-        ' Entries are matched as Form1.9.vb matches the games list: by process name, so "game.exe"
+        ' Entries are matched as Game_Booster_Auto_Game_Detect_Timer_Tick matches the games list: by process name, so "game.exe"
         ' and "game" both close game.exe.
         If Booster_Tab_Custom_Close_Programs_CheckBox.Checked = True AndAlso Activate_Label.Visible = False Then
             If turnOn Then
@@ -182,7 +182,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Runs a Windows command line through cmd.exe as Form1.5.vb does and returns what it printed.
+    ''' Runs a Windows command line through cmd.exe as the Network tab's server status does and returns what it printed.
     ''' </summary>
     Friend Shared Function RunWindowsCommand(commandline As String) As String
         Dim command As New Process()
