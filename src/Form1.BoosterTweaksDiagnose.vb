@@ -113,8 +113,8 @@ Partial Public Class Form1
         If Booster_Tab_Change_Power_Plan_CheckBox.Checked = True Then
             If turnOn Then
                 ' "Power Scheme GUID: 381b4222-... (Balanced)" gives the GUID to go back to.
-                Dim thought As String = RunWindowsCommand("powercfg /getactivescheme")
-                Dim found = System.Text.RegularExpressions.Regex.Match(thought, "[0-9a-fA-F]{8}(-[0-9a-fA-F]{4}){3}-[0-9a-fA-F]{12}")
+                Dim output As String = RunWindowsCommand("powercfg /getactivescheme")
+                Dim found = System.Text.RegularExpressions.Regex.Match(output, "[0-9a-fA-F]{8}(-[0-9a-fA-F]{4}){3}-[0-9a-fA-F]{12}")
                 currentpowerplanguid = found.Value
                 ' 8c5e7fda-... is Windows' own High performance scheme.
                 RunWindowsCommand("powercfg /setactive 8c5e7fda-e8bf-4a96-9a85-a6e23a8c635c")

@@ -41,8 +41,8 @@ Partial Public Class Form1
                 Case "OpenDNS (Cisco)" : address = "208.67.222.222"
                 Case "Quad9 (DNS)" : address = "9.9.9.9"
             End Select
-            Dim thought As String = RunWindowsCommand("ping -n 4 """ & address.Replace("""", "") & """")
-            Ping_Tool_DataGridView.Rows.Add(server.ToString, address, PingToolValue(thought, "Lost ="), PingToolValue(thought, "Minimum ="), PingToolValue(thought, "Maximum ="), PingToolValue(thought, "Average ="))
+            Dim output As String = RunWindowsCommand("ping -n 4 """ & address.Replace("""", "") & """")
+            Ping_Tool_DataGridView.Rows.Add(server.ToString, address, PingToolValue(output, "Lost ="), PingToolValue(output, "Minimum ="), PingToolValue(output, "Maximum ="), PingToolValue(output, "Average ="))
         Next
     End Sub
 
@@ -51,10 +51,10 @@ Partial Public Class Form1
     ''' = 12ms" gives "12ms", "Lost = 0 (0% loss)," gives "0 (0% loss)". Without replies ping prints
     ''' no times, and the value is "N/A".
     ''' </summary>
-    Private Function PingToolValue(thought As String, key As String) As String
-        Dim chr As Integer = InStr(thought, key)
+    Private Function PingToolValue(output As String, key As String) As String
+        Dim chr As Integer = InStr(output, key)
         If chr = 0 Then Return "N/A"
-        Return thought.Substring(chr + key.Length).Split(","c, ControlChars.Cr, ControlChars.Lf)(0)
+        Return output.Substring(chr + key.Length).Split(","c, ControlChars.Cr, ControlChars.Lf)(0)
     End Function
 
     '----------------------------------------------

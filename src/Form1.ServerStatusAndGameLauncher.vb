@@ -14,28 +14,28 @@ Partial Public Class Form1
         commandstart.CreateNoWindow = True
         command.StartInfo = commandstart
         command.Start()
-        Dim thought As String
+        Dim output As String
         ' ReadToEnd returns only after ping exits, so the form waits for both replies or timeouts.
         Using reader As StreamReader = command.StandardOutput
-            thought = reader.ReadToEnd
+            output = reader.ReadToEnd
         End Using
         command.WaitForExit()
         command.Dispose()
         ' -n 2 sends two echo requests. The server counts as online only when both replies come
         ' back, so one lost reply shows Offline.
-        If thought.Contains("Received = 2") = True Then
+        If output.Contains("Received = 2") = True Then
             Server_Status_Label.Text = "Status: Server Online"
             Server_Status_Label.ForeColor = Color.Green
         Else
             Server_Status_Label.Text = "Status: Server Offline"
             Server_Status_Label.ForeColor = Color.Red
         End If
-        If thought.Contains("Average =") = True Then
+        If output.Contains("Average =") = True Then
             Dim key As String = "Average ="
-            Dim chr As Integer = InStr(thought, key)
+            Dim chr As Integer = InStr(output, key)
             ' InStr is 1-based, so this index lands one past the key and also skips the space
             ' after it. For "Average = 12ms" followed by CRLF, sw becomes "12ms" plus CRLF.
-            Dim sw As String = thought.Substring(chr + key.Length - 0)
+            Dim sw As String = output.Substring(chr + key.Length)
             Server_Status_Ping_Label.Text = "Ping: " & sw
             ' Dropping the last 4 characters removes "ms" and the line break, so "12ms" plus CRLF
             ' becomes "12", ready for CInt. This depends on ping's English summary layout.
@@ -85,14 +85,14 @@ Partial Public Class Form1
         commandstart.CreateNoWindow = True
         command.StartInfo = commandstart
         command.Start()
-        Dim thought As String
+        Dim output As String
         Dim localIP As String = String.Empty
         Using reader As StreamReader = command.StandardOutput
-            thought = reader.ReadToEnd
+            output = reader.ReadToEnd
         End Using
         command.WaitForExit()
         command.Dispose()
-        Server_Status_Quality_TextBox1.Text = thought
+        Server_Status_Quality_TextBox1.Text = output
         ' Every IPv4 entry overwrites localIP, so the last one in the address list is shown. If
         ' there is none, the label shows an empty address.
         For Each thing As IPAddress In Dns.GetHostEntry(Dns.GetHostName).AddressList
@@ -141,15 +141,15 @@ Partial Public Class Form1
             Exit Sub
         End If
         If Launch_Tab_Game_Launch_Optimise_CheckBox.Checked = True Then
-            Dim commandd As New Process
-            Dim commandstartt As New ProcessStartInfo("cmd.exe", " /c Rundll32.exe advapi32.dll,ProcessIdleTasks")
-            commandstartt.UseShellExecute = False
-            commandstartt.RedirectStandardOutput = True
-            commandstartt.CreateNoWindow = True
-            commandd.StartInfo = commandstartt
-            commandd.Start()
+            Dim command As New Process
+            Dim commandstart As New ProcessStartInfo("cmd.exe", " /c Rundll32.exe advapi32.dll,ProcessIdleTasks")
+            commandstart.UseShellExecute = False
+            commandstart.RedirectStandardOutput = True
+            commandstart.CreateNoWindow = True
+            command.StartInfo = commandstart
+            command.Start()
             ' Waiting here makes the idle tasks finish before the game process starts.
-            commandd.WaitForExit()
+            command.WaitForExit()
         End If
         Timer1.Stop()
         Dim g As New System.Diagnostics.Process
