@@ -681,56 +681,56 @@ SkipActivation:
             ' out-of-range trackbar value or a missing comma part, jumps to the Catch below and
             ' skips every remaining line.
             For Each line As String In File.ReadLines(localappdata & "\ValdaNix\Easy Gamer Utility\config.txt")
-                Dim eguconfigvalue As String = line
+                Dim eguconfigfilepath As String = line
                 ' This runs on the whole line, key included, and is used only for GamePath
                 ' entries. For example, GamePath=C:\Games\foo.exe gives foo.
-                Dim gamenameNOextension As String = Path.GetFileNameWithoutExtension(eguconfigvalue)
+                Dim gamenameNOextension As String = Path.GetFileNameWithoutExtension(eguconfigfilepath)
                 If line.Contains("GamePath=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GamePath=", "")
-                    Launch_Games_ListBox.Items.Add(eguconfigvalue)
+                    eguconfigfilepath = eguconfigfilepath.Replace("GamePath=", "")
+                    Launch_Games_ListBox.Items.Add(eguconfigfilepath)
                     ' Each game is inserted at position 0, so the context menu lists games in the
                     ' reverse of their order in the file.
                     ContextMenuStrip1.Items.Insert(0, New ToolStripMenuItem(gamenameNOextension))
                 End If
                 If line.Contains("GameStart=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GameStart=", "")
+                    eguconfigfilepath = eguconfigfilepath.Replace("GameStart=", "")
                     ' The string is converted to Boolean by Visual Basic rules. Text that is
                     ' neither a Boolean nor a number raises InvalidCastException into the Catch
                     ' below.
-                    Launch_Start_Game_Windows_CheckBox.Checked = eguconfigvalue
+                    Launch_Start_Game_Windows_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("GameStartDIR=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GameStartDIR=", "")
-                    Launch_Game_Selected_Label.Text = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("GameStartDIR=", "")
+                    Launch_Game_Selected_Label.Text = eguconfigfilepath
                 End If
                 If line.Contains("GameOptimiseStart=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GameOptimiseStart=", "")
-                    Launch_Tab_Game_Launch_Optimise_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("GameOptimiseStart=", "")
+                    Launch_Tab_Game_Launch_Optimise_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("Priority_Bar=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("Priority_Bar=", "")
+                    eguconfigfilepath = eguconfigfilepath.Replace("Priority_Bar=", "")
                     ' TrackBar.Value throws when the number lies outside Minimum..Maximum, which
                     ' ends the config load in the Catch.
-                    Launch_Priority_TrackBar.Value = eguconfigvalue
+                    Launch_Priority_TrackBar.Value = eguconfigfilepath
                 End If
                 If line.Contains("EGU_Shared=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("EGU_Shared=", "")
-                    EGUShareVerified = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("EGU_Shared=", "")
+                    EGUShareVerified = eguconfigfilepath
                 End If
                 If line.Contains("ForceGame=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("ForceGame=", "")
-                    Force_Game_Priority_ListBox.Items.Add(eguconfigvalue)
+                    eguconfigfilepath = eguconfigfilepath.Replace("ForceGame=", "")
+                    Force_Game_Priority_ListBox.Items.Add(eguconfigfilepath)
                 End If
                 If line.Contains("WindowsStartup=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("WindowsStartup=", "")
-                    Settings_Start_With_Windows_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("WindowsStartup=", "")
+                    Settings_Start_With_Windows_CheckBox.Checked = eguconfigfilepath
                 End If
 
                 If line.Contains("EGUDesktopPosition=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("EGUDesktopPosition=", "")
+                    eguconfigfilepath = eguconfigfilepath.Replace("EGUDesktopPosition=", "")
                     ' The value must be "x,y". A missing second part throws
                     ' IndexOutOfRangeException, and a non-integer throws FormatException.
-                    Dim parts As String() = eguconfigvalue.Split(","c)
+                    Dim parts As String() = eguconfigfilepath.Split(","c)
                     Dim x As Integer = Integer.Parse(parts(0))
                     Dim y As Integer = Integer.Parse(parts(1))
                     Dim position As New Point(x, y)
@@ -752,10 +752,10 @@ SkipActivation:
                 ' under HKLM replaces it if that key can be opened. Registry errors are ignored
                 ' and the file value is kept. CDbl throws on non-numeric text.
                 If line.Contains("RT=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("RT=", "")
-                    Game_Fixer_Label_Trial.Text = eguconfigvalue
-                    Game_Fixer_Label_Trial3.Text = eguconfigvalue
-                    If CDbl(eguconfigvalue) > 0 Then
+                    eguconfigfilepath = eguconfigfilepath.Replace("RT=", "")
+                    Game_Fixer_Label_Trial.Text = eguconfigfilepath
+                    Game_Fixer_Label_Trial3.Text = eguconfigfilepath
+                    If CDbl(eguconfigfilepath) > 0 Then
                         Dim regPath As String = "SOFTWARE\ValdaNix\Easy Gamer Utility"
                         Dim keyName As String = "RTLog"
                         Try
@@ -764,7 +764,7 @@ SkipActivation:
                                 Dim value = regKey.GetValue(keyName)
                                 Game_Fixer_Label_Trial.Text = CStr(value)
                                 Game_Fixer_Label_Trial3.Text = CStr(value)
-                                eguconfigvalue = CStr(value)
+                                eguconfigfilepath = CStr(value)
                                 regKey.Close()
                             End If
                         Catch ex As Exception
@@ -774,7 +774,7 @@ SkipActivation:
                     If Activate_Label.Visible Then
                         ' The upgrade prompts appear only in free mode and only when the value is
                         ' exactly the text "0".
-                        If eguconfigvalue = "0" Then
+                        If eguconfigfilepath = "0" Then
                             Game_Fixer_Upgrade_PRO_Label.Visible = True
                             Game_Fixer_Upgrade_PRO_Label2.Visible = True
                             Game_Fixer_Upgrade_PRO_Label3.Visible = True
@@ -786,53 +786,53 @@ SkipActivation:
                 ' checkboxes keep their designer state. Activate_Label must therefore hold its
                 ' final value before this loop runs.
                 If line.Contains("WindowsStartupClearCache=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("WindowsStartupClearCache=", "")
+                    eguconfigfilepath = eguconfigfilepath.Replace("WindowsStartupClearCache=", "")
                     If Not Activate_Label.Visible Then
-                        Settings_Clear_Cache_Windows_Startup_CheckBox.Checked = eguconfigvalue
+                        Settings_Clear_Cache_Windows_Startup_CheckBox.Checked = eguconfigfilepath
                     End If
                 End If
                 If line.Contains("NU=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("NU=", "")
+                    eguconfigfilepath = eguconfigfilepath.Replace("NU=", "")
                     If Not Activate_Label.Visible Then
-                        Settings_Show_Update_Window_CheckBox.Checked = eguconfigvalue
+                        Settings_Show_Update_Window_CheckBox.Checked = eguconfigfilepath
                     End If
                 End If
                 If line.Contains("APU=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("APU=", "")
-                    adpopupdate = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("APU=", "")
+                    adpopupdate = eguconfigfilepath
                 End If
                 If line.Contains("APU2=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("APU2=", "")
-                    feedbackpopupdate = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("APU2=", "")
+                    feedbackpopupdate = eguconfigfilepath
                 End If
                 If line.Contains("APU3=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("APU3=", "")
-                    pushadpopup = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("APU3=", "")
+                    pushadpopup = eguconfigfilepath
                 End If
                 ' Auto-update is restored only for a Lifetime plan outside free mode.
                 If line.Contains("EGUAUTO=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("EGUAUTO=", "")
+                    eguconfigfilepath = eguconfigfilepath.Replace("EGUAUTO=", "")
                     If Not Activate_Label.Visible Then
                         If EGU_User_Plan_Label.Text = "Lifetime" Then
-                            Settings_Auto_Update_CheckBox.Checked = eguconfigvalue
+                            Settings_Auto_Update_CheckBox.Checked = eguconfigfilepath
                         End If
                     End If
                 End If
                 If line.Contains("GL2ShowInstalled=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2ShowInstalled=", "")
-                    Settings_GL2_Show_Non_Detected_Games_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2ShowInstalled=", "")
+                    Settings_GL2_Show_Non_Detected_Games_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("GL2EnableGameBooster=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2EnableGameBooster=", "")
-                    Settings_GL2_Enable_Game_Booster_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2EnableGameBooster=", "")
+                    Settings_GL2_Enable_Game_Booster_CheckBox.Checked = eguconfigfilepath
                 End If
                 ' The tray update notice relies on the update check above having run first. It
                 ' opens only when an update is available and the executable was last written at
                 ' least 30 days ago, for example 45 days gives 45 >= 30. File errors skip the
                 ' notice.
                 If line.Contains("DisableSTrayUpdateNotifications=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("DisableSTrayUpdateNotifications=", "")
-                    Settings_Disable_System_Tray_Update_Notification_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("DisableSTrayUpdateNotifications=", "")
+                    Settings_Disable_System_Tray_Update_Notification_CheckBox.Checked = eguconfigfilepath
                     If Settings_Disable_System_Tray_Update_Notification_CheckBox.Checked = False Then
                         If Check_For_Updates_Label.Text = "New Update Available" Then
                             Try
@@ -849,8 +849,8 @@ SkipActivation:
                     End If
                 End If
                 If line.Contains("EnableResourceMonitorAlerts=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("EnableResourceMonitorAlerts=", "")
-                    Settings_Resource_Monitor_Alerts_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("EnableResourceMonitorAlerts=", "")
+                    Settings_Resource_Monitor_Alerts_CheckBox.Checked = eguconfigfilepath
 
                     ' The monitor timer starts during load whenever the saved setting is on.
                     If Settings_Resource_Monitor_Alerts_CheckBox.Checked = True Then
@@ -861,17 +861,17 @@ SkipActivation:
 
                 End If
                 If line.Contains("EnableAnalytics=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("EnableAnalytics=", "")
-                    Settings_Share_Usage_Analytics_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("EnableAnalytics=", "")
+                    Settings_Share_Usage_Analytics_CheckBox.Checked = eguconfigfilepath
                 End If
                 ' In free mode each widget is opened only while the shared counter is at most 2,
                 ' and each opened widget adds 1. Widgets listed earlier in the file take the slots
                 ' first. Outside free mode every enabled widget opens and the counter is not
                 ' touched.
                 If line.Contains("GL2EnableSteamDesktop=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2EnableSteamDesktop=", "")
-                    Settings_GL2_Enable_DesktopGL2SteamForm_CheckBox.Checked = eguconfigvalue
-                    If eguconfigvalue = "True" Then
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2EnableSteamDesktop=", "")
+                    Settings_GL2_Enable_DesktopGL2SteamForm_CheckBox.Checked = eguconfigfilepath
+                    If eguconfigfilepath = "True" Then
                         If Activate_Label.Visible Then
                             'Only Enable if upto 2 are enabled
                             If CDbl(GL2WidgetsCurrentlyEnabled) <= 2 Then
@@ -889,9 +889,9 @@ SkipActivation:
                     End If
                 End If
                 If line.Contains("GL2EnableEAAppDesktop=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2EnableEAAppDesktop=", "")
-                    Settings_GL2_Enable_DesktopGL2EAAppForm_CheckBox.Checked = eguconfigvalue
-                    If eguconfigvalue = "True" Then
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2EnableEAAppDesktop=", "")
+                    Settings_GL2_Enable_DesktopGL2EAAppForm_CheckBox.Checked = eguconfigfilepath
+                    If eguconfigfilepath = "True" Then
                         If Activate_Label.Visible Then
                             'Only Enable if upto 2 are enabled
                             If CDbl(GL2WidgetsCurrentlyEnabled) <= 2 Then
@@ -907,9 +907,9 @@ SkipActivation:
                     End If
                 End If
                 If line.Contains("GL2EnableXboxAppDesktop=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2EnableXboxAppDesktop=", "")
-                    Settings_GL2_Enable_DesktopGL2XboxAppForm_CheckBox.Checked = eguconfigvalue
-                    If eguconfigvalue = "True" Then
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2EnableXboxAppDesktop=", "")
+                    Settings_GL2_Enable_DesktopGL2XboxAppForm_CheckBox.Checked = eguconfigfilepath
+                    If eguconfigfilepath = "True" Then
                         If Activate_Label.Visible Then
                             'Only Enable if upto 2 are enabled
                             If CDbl(GL2WidgetsCurrentlyEnabled) <= 2 Then
@@ -925,9 +925,9 @@ SkipActivation:
                     End If
                 End If
                 If line.Contains("GL2EnableUbisoftAppDesktop=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2EnableUbisoftAppDesktop=", "")
-                    Settings_GL2_Enable_DesktopGL2UbisoftAppForm_CheckBox.Checked = eguconfigvalue
-                    If eguconfigvalue = "True" Then
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2EnableUbisoftAppDesktop=", "")
+                    Settings_GL2_Enable_DesktopGL2UbisoftAppForm_CheckBox.Checked = eguconfigfilepath
+                    If eguconfigfilepath = "True" Then
                         If Activate_Label.Visible Then
                             'Only Enable if upto 2 are enabled
                             If CDbl(GL2WidgetsCurrentlyEnabled) <= 2 Then
@@ -945,9 +945,9 @@ SkipActivation:
                 ' The value must hold name##tag. Without ## the index 1 lookup throws, which ends
                 ' the config load. The name is used as both the item text and its image key.
                 If line.Contains("RobloxListViewList=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("RobloxListViewList=", "")
+                    eguconfigfilepath = eguconfigfilepath.Replace("RobloxListViewList=", "")
                     Dim boosterSep = "##"
-                    Dim robloxvalue = eguconfigvalue
+                    Dim robloxvalue = eguconfigfilepath
                     Dim lvItem As ListViewItem = Nothing
                     Dim robloxparts = robloxvalue.Split(New String() {boosterSep}, StringSplitOptions.None)
                     Dim robloxkey = robloxparts(0)
@@ -958,9 +958,9 @@ SkipActivation:
                     LaunchTab_Game_launching2_Tab_RobloxListView.Items.Add(lvItem)
                 End If
                 If line.Contains("GL2EnableRobloxDesktop=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2EnableRobloxDesktop=", "")
-                    Settings_GL2_Enable_DesktopGL2RobloxForm_CheckBox.Checked = eguconfigvalue
-                    If eguconfigvalue = "True" Then
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2EnableRobloxDesktop=", "")
+                    Settings_GL2_Enable_DesktopGL2RobloxForm_CheckBox.Checked = eguconfigfilepath
+                    If eguconfigfilepath = "True" Then
                         If Activate_Label.Visible Then
                             'Only Enable if upto 2 are enabled
                             If CDbl(GL2WidgetsCurrentlyEnabled) <= 2 Then
@@ -976,21 +976,21 @@ SkipActivation:
                     End If
                 End If
                 If line.Contains("GL2DesktopWidgetsOpacity=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2DesktopWidgetsOpacity=", "")
-                    Settings_GL2_DesktopGL2Forms_Opacity_TrackBar.Value = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2DesktopWidgetsOpacity=", "")
+                    Settings_GL2_DesktopGL2Forms_Opacity_TrackBar.Value = eguconfigfilepath
                 End If
                 ' Size and position lines may come before or after the widget's Show line. Setting
                 ' Size and Location directly works in either case.
                 If line.Contains("GL2SteamDesktopSize=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2SteamDesktopSize=", "")
-                    Dim parts As String() = eguconfigvalue.Split(","c)
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2SteamDesktopSize=", "")
+                    Dim parts As String() = eguconfigfilepath.Split(","c)
                     Dim w As Integer = Integer.Parse(parts(0))
                     Dim H As Integer = Integer.Parse(parts(1))
                     DesktopGL2SteamForm.Size = New Size(w, H)
                 End If
                 If line.Contains("GL2SteamDesktopPosition=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2SteamDesktopPosition=", "")
-                    Dim parts As String() = eguconfigvalue.Split(","c)
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2SteamDesktopPosition=", "")
+                    Dim parts As String() = eguconfigfilepath.Split(","c)
                     Dim x As Integer = Integer.Parse(parts(0))
                     Dim y As Integer = Integer.Parse(parts(1))
 
@@ -998,15 +998,15 @@ SkipActivation:
                     DesktopGL2SteamForm.Location = New Point(x, y)
                 End If
                 If line.Contains("GL2EAAppDesktopSize=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2EAAppDesktopSize=", "")
-                    Dim parts As String() = eguconfigvalue.Split(","c)
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2EAAppDesktopSize=", "")
+                    Dim parts As String() = eguconfigfilepath.Split(","c)
                     Dim w As Integer = Integer.Parse(parts(0))
                     Dim H As Integer = Integer.Parse(parts(1))
                     DesktopGL2EAAppForm.Size = New Size(w, H)
                 End If
                 If line.Contains("GL2EAAppDesktopPosition=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2EAAppDesktopPosition=", "")
-                    Dim parts As String() = eguconfigvalue.Split(","c)
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2EAAppDesktopPosition=", "")
+                    Dim parts As String() = eguconfigfilepath.Split(","c)
                     Dim x As Integer = Integer.Parse(parts(0))
                     Dim y As Integer = Integer.Parse(parts(1))
 
@@ -1014,15 +1014,15 @@ SkipActivation:
                     DesktopGL2EAAppForm.Location = New Point(x, y)
                 End If
                 If line.Contains("GL2XboxAppDesktopSize=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2XboxAppDesktopSize=", "")
-                    Dim parts As String() = eguconfigvalue.Split(","c)
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2XboxAppDesktopSize=", "")
+                    Dim parts As String() = eguconfigfilepath.Split(","c)
                     Dim w As Integer = Integer.Parse(parts(0))
                     Dim H As Integer = Integer.Parse(parts(1))
                     DesktopGL2XboxAppForm.Size = New Size(w, H)
                 End If
                 If line.Contains("GL2XboxAppDesktopPosition=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2XboxAppDesktopPosition=", "")
-                    Dim parts As String() = eguconfigvalue.Split(","c)
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2XboxAppDesktopPosition=", "")
+                    Dim parts As String() = eguconfigfilepath.Split(","c)
                     Dim x As Integer = Integer.Parse(parts(0))
                     Dim y As Integer = Integer.Parse(parts(1))
 
@@ -1030,15 +1030,15 @@ SkipActivation:
                     DesktopGL2XboxAppForm.Location = New Point(x, y)
                 End If
                 If line.Contains("GL2UbisoftAppDesktopSize=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2UbisoftAppDesktopSize=", "")
-                    Dim parts As String() = eguconfigvalue.Split(","c)
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2UbisoftAppDesktopSize=", "")
+                    Dim parts As String() = eguconfigfilepath.Split(","c)
                     Dim w As Integer = Integer.Parse(parts(0))
                     Dim H As Integer = Integer.Parse(parts(1))
                     DesktopGL2UbisoftAppForm.Size = New Size(w, H)
                 End If
                 If line.Contains("GL2UbisoftAppDesktopPosition=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2UbisoftAppDesktopPosition=", "")
-                    Dim parts As String() = eguconfigvalue.Split(","c)
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2UbisoftAppDesktopPosition=", "")
+                    Dim parts As String() = eguconfigfilepath.Split(","c)
                     Dim x As Integer = Integer.Parse(parts(0))
                     Dim y As Integer = Integer.Parse(parts(1))
 
@@ -1046,15 +1046,15 @@ SkipActivation:
                     DesktopGL2UbisoftAppForm.Location = New Point(x, y)
                 End If
                 If line.Contains("GL2RobloxDesktopSize=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2RobloxDesktopSize=", "")
-                    Dim parts As String() = eguconfigvalue.Split(","c)
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2RobloxDesktopSize=", "")
+                    Dim parts As String() = eguconfigfilepath.Split(","c)
                     Dim w As Integer = Integer.Parse(parts(0))
                     Dim H As Integer = Integer.Parse(parts(1))
                     DesktopGL2RobloxForm.Size = New Size(w, H)
                 End If
                 If line.Contains("GL2RobloxDesktopPosition=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GL2RobloxDesktopPosition=", "")
-                    Dim parts As String() = eguconfigvalue.Split(","c)
+                    eguconfigfilepath = eguconfigfilepath.Replace("GL2RobloxDesktopPosition=", "")
+                    Dim parts As String() = eguconfigfilepath.Split(","c)
                     Dim x As Integer = Integer.Parse(parts(0))
                     Dim y As Integer = Integer.Parse(parts(1))
 
@@ -1064,174 +1064,174 @@ SkipActivation:
                 ' The startup tab is opened by calling the label's click handler with Nothing as
                 ' EventArgs, so those handlers must not read e.
                 If line.Contains("EGUStartUp1=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("EGUStartUp1=", "")
-                    Settings_Startup_Tab_ComboBox1.Text = eguconfigvalue
-                    If eguconfigvalue = "Clean Tab" Then
+                    eguconfigfilepath = eguconfigfilepath.Replace("EGUStartUp1=", "")
+                    Settings_Startup_Tab_ComboBox1.Text = eguconfigfilepath
+                    If eguconfigfilepath = "Clean Tab" Then
                         Tab_Control_Clean_Label_Click(Tab_Control_Clean_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Files Tab" Then
+                    If eguconfigfilepath = "Files Tab" Then
                         Tab_Control_Game_Files_Label_Click(Tab_Control_Game_Files_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Graphics Tab" Then
+                    If eguconfigfilepath = "Graphics Tab" Then
                         Tab_Control_GPU_Drivers_Label_Click(Tab_Control_GPU_Drivers_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Network Tab" Then
+                    If eguconfigfilepath = "Network Tab" Then
                         Tab_Control_Network_Label_Click(Tab_Control_Network_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Launch Tab" Then
+                    If eguconfigfilepath = "Launch Tab" Then
                         Tab_Control_Launch_Label_Click(Tab_Control_Launch_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Fix Tab" Then
+                    If eguconfigfilepath = "Fix Tab" Then
                         Tab_Control_Game_Fixer_Label_Click(Tab_Control_Game_Fixer_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Tweaks Tab" Then
+                    If eguconfigfilepath = "Tweaks Tab" Then
                         Tab_Control_Tweaks_Label_Click(Tab_Control_Tweaks_Label, Nothing)
                     End If
                 End If
                 If line.Contains("EGUStartUp2=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("EGUStartUp2=", "")
-                    Settings_Startup_Tab_ComboBox2.Text = eguconfigvalue
-                    If eguconfigvalue = "Game Launchers" Then
+                    eguconfigfilepath = eguconfigfilepath.Replace("EGUStartUp2=", "")
+                    Settings_Startup_Tab_ComboBox2.Text = eguconfigfilepath
+                    If eguconfigfilepath = "Game Launchers" Then
                         Clean_Tab_TabControl_Game_Launchers_Label_Click(Clean_Tab_TabControl_Game_Launchers_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Graphics" Then
+                    If eguconfigfilepath = "Graphics" Then
                         Clean_Tab_TabControl_Graphics_Label_Click(Clean_Tab_TabControl_Graphics_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Games Apps" Then
+                    If eguconfigfilepath = "Games Apps" Then
                         Clean_Tab_TabControl_Games_Label_Click(Clean_Tab_TabControl_Games_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Apps" Then
+                    If eguconfigfilepath = "Apps" Then
                         Clean_Tab_TabControl_Software_Label_Click(Clean_Tab_TabControl_Apps_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Troubleshoot" Then
+                    If eguconfigfilepath = "Troubleshoot" Then
                         Network_Tab_TabControl_Troubleshoot_Label_Click(Network_Tab_TabControl_Troubleshoot_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Server Status" Then
+                    If eguconfigfilepath = "Server Status" Then
                         Network_Tab_TabControl_Server_Status_Label_Click(Network_Tab_TabControl_Server_Status_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Game Launching" Then
+                    If eguconfigfilepath = "Game Launching" Then
                         Launch_Tab_TabControl_Game_Launching_Label_Click(Launch_Tab_TabControl_Game_Launching_Label, Nothing)
                     End If
-                    If eguconfigvalue = "GL2" Then
+                    If eguconfigfilepath = "GL2" Then
                         Launch_Tab_TabControl_Game_Launching2_Label_Click(Launch_Tab_TabControl_Game_Launching2_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Windows Launching" Then
+                    If eguconfigfilepath = "Windows Launching" Then
                         Launch_Tab_TabControl_Windows_Launching_Label_Click(Launch_Tab_TabControl_Windows_Launching_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Force Game High Priority" Then
+                    If eguconfigfilepath = "Force Game High Priority" Then
                         Launch_Tab_TabControl_Force_Game_Priority_Label_Click(Launch_Tab_TabControl_Force_Game_Priority_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Games" Then
+                    If eguconfigfilepath = "Games" Then
                         Game_Fixer_Tab_TabControl_Games_Label_Click(Game_Fixer_Tab_TabControl_Games_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Emulators" Then
+                    If eguconfigfilepath = "Emulators" Then
                         Game_Fixer_Tab_TabControl_Emulators_Label_Click(Game_Fixer_Tab_TabControl_Emulators_Label, Nothing)
                     End If
-                    If eguconfigvalue = "Custom Game Fixing" Then
+                    If eguconfigfilepath = "Custom Game Fixing" Then
                         Game_Fixer_Tab_TabControl_Custom_Game_Fixing_Label_Click(Game_Fixer_Tab_TabControl_Custom_Game_Fixing_Label, Nothing)
                     End If
                 End If
                 If line.Contains("SettingsUbisoftConnectPath=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("SettingsUbisoftConnectPath=", "")
-                    Settings_Ubisoft_Connect_Path_TextBox.Text = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("SettingsUbisoftConnectPath=", "")
+                    Settings_Ubisoft_Connect_Path_TextBox.Text = eguconfigfilepath
                     ' This turns the executable path into its cache folder. For example,
                     ' C:\Ubisoft\UbisoftConnect.exe becomes C:\Ubisoft\cache\.
                     ubisoftconnectTextBoxpath = Settings_Ubisoft_Connect_Path_TextBox.Text.Replace("UbisoftConnect.exe", "cache\")
                     ubisoftconnectpath = ubisoftconnectTextBoxpath
                 End If
                 If line.Contains("SaveDataBackupPathBackup=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("SaveDataBackupPathBackup=", "")
-                    SaveDataBackup_Backup_Path_TextBox.Text = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("SaveDataBackupPathBackup=", "")
+                    SaveDataBackup_Backup_Path_TextBox.Text = eguconfigfilepath
                 End If
                 If line.Contains("SaveDataBackupCheckedList=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("SaveDataBackupCheckedList=", "")
+                    eguconfigfilepath = eguconfigfilepath.Replace("SaveDataBackupCheckedList=", "")
                     ' Names must match a property name exactly. Names not in the list are ignored.
-                    Dim index As Integer = SaveDataBackup_Games_Backup_CheckedListBox.Items.IndexOf(eguconfigvalue)
+                    Dim index As Integer = SaveDataBackup_Games_Backup_CheckedListBox.Items.IndexOf(eguconfigfilepath)
                     If index <> -1 Then
                         SaveDataBackup_Games_Backup_CheckedListBox.SetItemChecked(index, True)
                     End If
                 End If
                 If line.Contains("SaveDataBackupEnableAutoBackupsChecked=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("SaveDataBackupEnableAutoBackupsChecked=", "")
-                    SaveDataBackup_Enable_Auto_Backups_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("SaveDataBackupEnableAutoBackupsChecked=", "")
+                    SaveDataBackup_Enable_Auto_Backups_CheckBox.Checked = eguconfigfilepath
                     If SaveDataBackup_Enable_Auto_Backups_CheckBox.Checked = True Then
                         Auto_Backup_Timer.Enabled = True
                         Auto_Backup_Timer.Start()
                     End If
                 End If
                 If line.Contains("BoosterStopWServices=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterStopWServices=", "")
-                    Booster_Tab_Stop_Windows_Services_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterStopWServices=", "")
+                    Booster_Tab_Stop_Windows_Services_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterStopWExplorer=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterStopWExplorer=", "")
-                    Booster_Tab_Stop_Windows_Explorer_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterStopWExplorer=", "")
+                    Booster_Tab_Stop_Windows_Explorer_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterShowGBBar=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterShowGBBar=", "")
-                    Booster_Tab_Show_GB_Bar_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterShowGBBar=", "")
+                    Booster_Tab_Show_GB_Bar_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterCloseGPUPanels=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterCloseGPUPanels=", "")
-                    Booster_Tab_Close_GPU_Panels_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterCloseGPUPanels=", "")
+                    Booster_Tab_Close_GPU_Panels_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterCloseWebBrowsers=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterCloseWebBrowsers=", "")
-                    Booster_Tab_Close_Web_Browsers_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterCloseWebBrowsers=", "")
+                    Booster_Tab_Close_Web_Browsers_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterChangePowerPlan=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterChangePowerPlan=", "")
-                    Booster_Tab_Change_Power_Plan_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterChangePowerPlan=", "")
+                    Booster_Tab_Change_Power_Plan_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterGameMode=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterGameMode=", "")
-                    Booster_Tab_Windows_Game_Mode_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterGameMode=", "")
+                    Booster_Tab_Windows_Game_Mode_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterPauseWUpdates=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterPauseWUpdates=", "")
-                    Booster_Tab_Pause_Windows_Updates_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterPauseWUpdates=", "")
+                    Booster_Tab_Pause_Windows_Updates_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterSecondaryMonitors=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterSecondaryMonitors=", "")
-                    Booster_Tab_Disable_Secondary_Monitors_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterSecondaryMonitors=", "")
+                    Booster_Tab_Disable_Secondary_Monitors_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterReducePriority=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterReducePriority=", "")
-                    Booster_Tab_Reduce_Priority_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterReducePriority=", "")
+                    Booster_Tab_Reduce_Priority_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterCustomPrograms=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterCustomPrograms=", "")
-                    Booster_Tab_Custom_Close_Programs_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterCustomPrograms=", "")
+                    Booster_Tab_Custom_Close_Programs_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterCustomServices=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterCustomServices=", "")
-                    Booster_Tab_Custom_Close_Services_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterCustomServices=", "")
+                    Booster_Tab_Custom_Close_Services_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterAutoGame=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterAutoGame=", "")
-                    Booster_Tab_Game_Boost_Auto_Games_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterAutoGame=", "")
+                    Booster_Tab_Game_Boost_Auto_Games_CheckBox.Checked = eguconfigfilepath
                 End If
                 ' The value is an interval in milliseconds and goes into both the counter and the
                 ' timer. A value of zero or less makes Interval throw, which ends the config load.
                 If line.Contains("BoosterAutoFreeMemoryTimer=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterAutoFreeMemoryTimer=", "")
-                    AmountGameBoosterTimerRuns = eguconfigvalue
-                    Game_Booster_Auto_Free_Memory_Timer.Interval = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterAutoFreeMemoryTimer=", "")
+                    AmountGameBoosterTimerRuns = eguconfigfilepath
+                    Game_Booster_Auto_Free_Memory_Timer.Interval = eguconfigfilepath
                 End If
                 If line.Contains("BoosterAutoFreeMemory=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterAutoFreeMemory=", "")
-                    Booster_Tab_Auto_Free_Memory_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterAutoFreeMemory=", "")
+                    Booster_Tab_Auto_Free_Memory_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("ShowBoosterAutoFreeMemoryNotification=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("ShowBoosterAutoFreeMemoryNotification=", "")
-                    Booster_Tab_Show_Auto_Free_Memory_Notification_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("ShowBoosterAutoFreeMemoryNotification=", "")
+                    Booster_Tab_Show_Auto_Free_Memory_Notification_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("BoosterCustomList1=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterCustomList1=", "")
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterCustomList1=", "")
                     ' The list is comma-separated and empty parts are skipped. For example,
                     ' a.exe,,b.exe, adds a.exe and b.exe. Items are appended without clearing, so
                     ' a repeated key adds the entries again.
-                    Dim items As String() = eguconfigvalue.Split(","c)
+                    Dim items As String() = eguconfigfilepath.Split(","c)
                     For Each item In items
                         If item.Length >= 1 Then
                             Booster_Tab_Custom_Panel_ListBox1.Items.Add(item)
@@ -1239,8 +1239,8 @@ SkipActivation:
                     Next
                 End If
                 If line.Contains("BoosterCustomList2=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterCustomList2=", "")
-                    Dim items As String() = eguconfigvalue.Split(","c)
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterCustomList2=", "")
+                    Dim items As String() = eguconfigfilepath.Split(","c)
                     For Each item In items
                         If item.Length >= 1 Then
                             Booster_Tab_Custom_Panel_ListBox2.Items.Add(item)
@@ -1248,8 +1248,8 @@ SkipActivation:
                     Next
                 End If
                 If line.Contains("BoosterCustomList3=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterCustomList3=", "")
-                    Dim items As String() = eguconfigvalue.Split(","c)
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterCustomList3=", "")
+                    Dim items As String() = eguconfigfilepath.Split(","c)
                     For Each item In items
                         If item.Length >= 1 Then
                             Booster_Tab_Custom_Panel_ListBox3.Items.Add(item)
@@ -1257,16 +1257,16 @@ SkipActivation:
                     Next
                 End If
                 If line.Contains("BoosterTotalRunTime=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("BoosterTotalRunTime=", "")
-                    Booster_Tab_Game_Booster_All_Time_Label.Text = eguconfigvalue
-                    DesktopStatsWidgetForm.Game_Booster_All_Time_Label.Text = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("BoosterTotalRunTime=", "")
+                    Booster_Tab_Game_Booster_All_Time_Label.Text = eguconfigfilepath
+                    DesktopStatsWidgetForm.Game_Booster_All_Time_Label.Text = eguconfigfilepath
                 End If
                 If line.Contains("MonitorPriceWatchList=") Then
                     ' The key is cut off by length rather than replaced, so this line must start
                     ' with the key. Each entry is AppID:Name:TargetPrice, for example
                     ' 730:Game:9.99. Entries with fewer than three parts are dropped, and the
                     ' current price shows ? until it is refreshed.
-                    Dim value As String = eguconfigvalue.Substring("MonitorPriceWatchList=".Length)
+                    Dim value As String = eguconfigfilepath.Substring("MonitorPriceWatchList=".Length)
                     Dim saved As String() = value.Split(","c)
                     ' The grid is cleared first, so a repeated key replaces the earlier rows
                     ' instead of adding to them.
@@ -1279,12 +1279,12 @@ SkipActivation:
                     Next
                 End If
                 If line.Contains("EnablePriceMonitor=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("EnablePriceMonitor=", "")
-                    Tab_Control_Monitor_Tab_Enable_Price_Monitor_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("EnablePriceMonitor=", "")
+                    Tab_Control_Monitor_Tab_Enable_Price_Monitor_CheckBox.Checked = eguconfigfilepath
                 End If
                 If line.Contains("EGUGameLightTheme=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("EGUGameLightTheme=", "")
-                    Settings_Enable_Light_Theme_CheckBox.Checked = eguconfigvalue
+                    eguconfigfilepath = eguconfigfilepath.Replace("EGUGameLightTheme=", "")
+                    Settings_Enable_Light_Theme_CheckBox.Checked = eguconfigfilepath
                 End If
             Next
         Catch ex As Exception
@@ -1788,21 +1788,21 @@ SkipActivation:
             ' A missing progress file or a non-numeric value skips the rest of this block,
             ' including LoadGameUnlocks.
             For Each line As String In File.ReadLines(localappdata & "\ValdaNix\Easy Gamer Utility\myprogress.txt")
-                Dim eguconfigvalue As String = line
-                Dim gamenameNOextension As String = Path.GetFileNameWithoutExtension(eguconfigvalue)
+                Dim eguconfigfilepath As String = line
+                Dim gamenameNOextension As String = Path.GetFileNameWithoutExtension(eguconfigfilepath)
                 If line.Contains("CurrentGameLevel=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("CurrentGameLevel=", "")
-                    CurrentGameLevel = CInt(eguconfigvalue)
+                    eguconfigfilepath = eguconfigfilepath.Replace("CurrentGameLevel=", "")
+                    CurrentGameLevel = CInt(eguconfigfilepath)
                     Tab_Control_Game_Progress_Label.Text = "Level: " & CurrentGameLevel
                 End If
                 If line.Contains("CurrentGamePoints=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("CurrentGamePoints=", "")
-                    CurrentGamePoints = CInt(eguconfigvalue)
+                    eguconfigfilepath = eguconfigfilepath.Replace("CurrentGamePoints=", "")
+                    CurrentGamePoints = CInt(eguconfigfilepath)
                     Game_Points_Label.Text = CurrentGamePoints
                 End If
                 If line.Contains("GamePointsPerClick=") Then
-                    eguconfigvalue = eguconfigvalue.Replace("GamePointsPerClick=", "")
-                    GamePointsPerClick = CInt(eguconfigvalue)
+                    eguconfigfilepath = eguconfigfilepath.Replace("GamePointsPerClick=", "")
+                    GamePointsPerClick = CInt(eguconfigfilepath)
                     Game_Points_Per_Click_Label.Text = GamePointsPerClick
                 End If
             Next
