@@ -1556,6 +1556,7 @@ SkipActivation:
                         NotificationsForm.Show()
                         Timer_Task.Interval = "5000"
                         Timer_Task.Start()
+                        StartupGameLaunchDue = "True"
                     End If
                     ' The shortcut in the Startup folder is removed once these checks have run.
                     ' The same removal at the end of Load covers every other start mode.
@@ -1585,6 +1586,7 @@ SkipActivation:
                         NotificationsForm.Show()
                         Timer_Task.Interval = "5000"
                         Timer_Task.Start()
+                        StartupGameLaunchDue = "True"
                     End If
                     Exit For
                 ElseIf EnvironmentCommand.ToLower() = "-reset" Then

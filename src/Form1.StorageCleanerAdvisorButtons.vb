@@ -303,8 +303,10 @@ Partial Public Class Form1
 
 		Tab_Control_Performance_Advisor_Status_Label.Text = "Scanning system..."
 
-		' Run scan on background thread
-		Dim issues = Await Task.Run(Function() PerformanceAdvisorCheck.RunScan("C:\XboxGames\Forza Horizon 6", True))
+		' Run scan on background thread. The game checked is the one selected in the Launch tab's
+		' list; with none selected only the PC is checked.
+		Dim gameExe As String = CStr(Launch_Games_ListBox.SelectedItem)
+		Dim issues = Await Task.Run(Function() PerformanceAdvisorCheck.RunScan(Path.GetDirectoryName(gameExe), gameExe <> ""))
 
 		' Display each issue as a card in the FlowLayoutPanel
 		For Each issue In issues

@@ -399,11 +399,12 @@ Partial Public Class Form1
         ' One-shot: Timer_Task stops itself, so each Start gives exactly one tick.
         Timer_Task.Stop()
 
-        ' The startup launch takes precedence. On success it exits before the checks below, so a
-        ' pending update is not handled on this tick. On failure the window is shown and the
-        ' checks below still run.
-        If Launch_Start_Game_Windows_CheckBox.Checked = True Then
+        ' The startup launch, once Load has scheduled it, takes precedence. On success it exits
+        ' before the checks below, so a pending update is not handled on this tick. On failure the
+        ' window is shown and the checks below still run. Either way it runs only once.
+        If Launch_Start_Game_Windows_CheckBox.Checked = True AndAlso StartupGameLaunchDue = "True" Then
             'Launch selected game to start in windows start
+            StartupGameLaunchDue = "False"
 
             Try
                 NotificationsForm.Close()

@@ -145,6 +145,8 @@ Public Module globalvariables
     'SIDEBAR INFO
     '-----------------------
     Public EGUStartedWithWindows As String = "False"
+    ' "True" from the moment Load schedules the start-with-Windows game until Timer_Task starts it.
+    Public StartupGameLaunchDue As String = "False"
     Public EGUFirstLoadDontSave As String = "False"
     ' ---------------------------
     ' UPDATE SYSTEM variables

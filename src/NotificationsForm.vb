@@ -34,6 +34,7 @@ Public Class NotificationsForm
 
     Private Sub Game_Launch_Tab_Cancel_Cancel_Launch_Button_Click(sender As System.Object, e As System.EventArgs) Handles Game_Launch_Tab_Cancel_Cancel_Launch_Button.Click
         Form1.Timer_Task.Stop()
+        StartupGameLaunchDue = "False"
         Me.Close()
     End Sub
 

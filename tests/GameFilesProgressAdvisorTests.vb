@@ -75,15 +75,26 @@ Public Class GameFilesProgressAdvisorTests
     <Fact>
     Public Sub Performance_advisor_scan_shows_this_machines_issues_and_scores_them()
         Dim form = MainForm()
-        Ui(Sub()
-               ClickOn(form.Tab_Control_Performance_Advisor_Label)
-               form.Tab_Control_Performance_Advisor_Tab_Run_Scan_Button.PerformClick()
-           End Sub)
-        Assert.True(WaitFor(Function() form.Tab_Control_Performance_Advisor_Status_Label.Text.EndsWith(" issue(s) found")))
-        Dim cards = Ui(Function() form.Tab_Control_Performance_Advisor_Tab_FlowLayoutPanel.Controls.Cast(Of Control)().Select(Function(card) card.Controls(0).Text).ToList())
+        ' The game checked is the one selected in the Launch tab's list; this one's folder is gone.
+        Dim game = Path.Combine(DataHome, "uninstalled-game", "game.exe")
+        Dim cards, descriptions As List(Of String)
+        Try
+            Ui(Sub()
+                   form.Launch_Games_ListBox.Items.Add(game)
+                   form.Launch_Games_ListBox.SelectedItem = game
+                   ClickOn(form.Tab_Control_Performance_Advisor_Label)
+                   form.Tab_Control_Performance_Advisor_Tab_Run_Scan_Button.PerformClick()
+               End Sub)
+            Assert.True(WaitFor(Function() form.Tab_Control_Performance_Advisor_Status_Label.Text.EndsWith(" issue(s) found")))
+            cards = Ui(Function() form.Tab_Control_Performance_Advisor_Tab_FlowLayoutPanel.Controls.Cast(Of Control)().Select(Function(card) card.Controls(0).Text).ToList())
+            descriptions = Ui(Function() form.Tab_Control_Performance_Advisor_Tab_FlowLayoutPanel.Controls.Cast(Of Control)().Select(Function(card) card.Controls(1).Text).ToList())
+        Finally
+            Ui(Sub() form.Launch_Games_ListBox.Items.Remove(game))
+        End Try
         Dim shown = Ui(Function() {form.Tab_Control_Performance_Advisor_Status_Label.Text, form.Tab_Control_Performance_Advisor_Tab_HealthScore_Label.Text})
-        ' No game is installed in the scanned folder here, and the CPU check goes by this machine's threads.
+        ' The CPU check goes by this machine's threads.
         Assert.Contains("Game folder not found (Low)", cards)
+        Assert.Contains(Path.GetDirectoryName(game) & " does not exist.", descriptions)
         Assert.Equal(Environment.ProcessorCount < 4, cards.Contains("Few CPU threads (Medium)"))
         Assert.Contains("cmd.exe /c powercfg /getactivescheme", StubLog())
         ' 100 less 25 per High, 10 per Medium and 5 per Low issue.

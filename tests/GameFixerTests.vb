@@ -82,6 +82,37 @@ Public Class GameFixerTests
     End Sub
 
     <Fact>
+    Public Sub Custom_fix_that_does_whatever_it_takes_starts_its_game_later_even_with_a_start_with_Windows_game_ticked()
+        Dim form = MainForm()
+        Dim marker = Path.Combine(DataHome, "custom-fix-game-ran")
+        Dim game = GameScript("custom-fix-game.sh", marker)
+        ' The start-with-Windows box is ticked, but this run was not started with Windows.
+        Ui(Sub()
+               form.Launch_Start_Game_Windows_CheckBox.Checked = True
+               form.Game_Fixer_Locate_Game_TextBox.Text = game
+               form.Game_Fixer_Do_Whatever_To_Fix_CheckBox.Checked = True
+           End Sub)
+        Try
+            PressFixer(form, form.Game_Fixer_Tab_TabControl_Custom_Game_Fixing_Label, form.Game_Fixer_Attempt_Fix_All_Games_Button, "5")
+            Assert.Equal("Game will start in 20 seconds, try launching it manually if it fails :)", Ui(Function() form.Game_Fixer_All_Games_Label.Text))
+            ' The 20 seconds, shortened.
+            Ui(Sub() form.Timer_Task.Interval = 100)
+            Assert.True(WaitFor(Function() File.Exists(marker)))
+            Assert.Equal("All Done, Attempting To Launch Game. Try launching it manually if it fails :)", Ui(Function() form.Game_Fixer_All_Games_Label.Text))
+        Finally
+            Ui(Sub()
+                   form.Timer_Task.Stop()
+                   form.Launch_Start_Game_Windows_CheckBox.Checked = False
+                   form.Game_Fixer_Do_Whatever_To_Fix_CheckBox.Checked = False
+                   form.Game_Fixer_Locate_Game_TextBox.Text = ""
+                   form.Info_Textbox.Visible = False
+                   form.Info_Textbox_Label.Visible = False
+                   form.SaveSettingsSub()
+               End Sub)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Launcher_fixer_backs_up_and_clears_the_Riot_Client_logs()
         Dim form = MainForm()
         Dim log = LayOut("fixer-riotclient.log", "Riot Games", "Riot Client", "Logs")
